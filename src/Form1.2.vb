@@ -1,0 +1,339 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Clears Panel1 first so that only one lesson's content is on screen at a time.
+    ''' </summary>
+    Private Sub basicsTips()
+        Panel1.Controls.Clear()
+        Dim basicTips As New RichTextBox
+        basicTips.Height = 400
+        basicTips.Width = 800
+        basicTips.ReadOnly = True
+        basicTips.Font = New Font("Verdana", 13)
+        basicTips.ForeColor = Color.FromArgb(125, 89, 223)
+        basicTips.Location = New Point(30, 10)
+        basicTips.Text = "1. Basic Tips For Touch Typing " & vbCrLf & "Touch typing is a technique for typing quicker and more accurately with all ten fingers without ever having to look at the keyboard." & vbCrLf & "After completing the typing course  you will know how to:-" & vbCrLf & "1. Type faster with all ten fingers ." & vbCrLf & "2. Type without errors." & vbCrLf & "3. Type without looking at the keyboard." & vbCrLf & "4. Improve your computing habits for better  ergonomics." & vbCrLf & "This mean you will be able to type your documents and emails much faster  with  fewer" & vbCrLf & " errors-- saving you lots of time and  making typing much more enjoyble."
+        basicTips.BorderStyle = BorderStyle.None
+        basicTips.BackColor = Color.FromArgb(218, 252, 166)
+        Panel1.Controls.Add(basicTips)
+    End Sub
+    ''' <summary>
+    ''' Scale factors assume a design size of 1280 x 1024. For example, a 1920 x 1080 screen gives
+    ''' Xratio 1.5 and Yratio about 1.055.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        intX = Screen.PrimaryScreen.Bounds.Width
+        intY = Screen.PrimaryScreen.Bounds.Height
+        Xratio = intX / 1280
+        Yratio = intY / 1024
+
+        Dim objchildcontrol As Control
+
+        ' Adds the top-level controls first. GetTheChildren then skips anything whose parent is
+        ' the form, so those controls are not added twice.
+        For Each objchildcontrol In Me.Controls
+
+            CtlArray.Add(objchildcontrol)
+
+        Next
+
+        ' The ratios must be set before ResizeThem runs, and ResizeThem must run only once,
+        ' because each pass multiplies the sizes again.
+        Call GetTheChildren()
+        Call ResizeThem()
+        Panel2.Enabled = False
+        Button5.Enabled = False
+        TabControl1.DrawMode = TabDrawMode.OwnerDrawFixed
+        lession5.ForeColor = Color.FromArgb(112, 75, 215)
+        Lession4.ForeColor = Color.FromArgb(112, 75, 215)
+        Lession3.ForeColor = Color.FromArgb(112, 75, 215)
+        Lession2.ForeColor = Color.FromArgb(112, 75, 215)
+        lession6.ForeColor = Color.FromArgb(112, 75, 215)
+        lession1.ForeColor = Color.FromArgb(112, 75, 215)
+        TabPage1.ForeColor = Color.FromArgb(112, 75, 215)
+        Me.ControlBox = False
+        Me.FormBorderStyle = FormBorderStyle.None
+        ' The first tick renders lesson 0. Each button click restarts the timer to render the new
+        ' lesson.
+        Timer1.Start()
+
+        Me.WindowState = FormWindowState.Maximized
+
+
+
+    End Sub
+
+
+
+    ''' <summary>
+    ''' Adds every descendant that is not directly on the form. TabPages themselves are never added,
+    ''' but the controls placed on them are.
+    ''' </summary>
+    Private Sub GetTheChildren()
+        Dim ctls() As Control
+        Dim intX As Integer
+
+        ctls = GetAllControls(Me)
+
+        For intX = 0 To ctls.Length - 1
+
+            If ctls(intX).Parent Is Me Then
+
+                'this gets the children of all tabpages
+            ElseIf TypeOf ctls(intX).Parent Is TabPage Then
+                If ctls(intX).Name = "" Then
+                    CtlArray.Add(ctls(intX))
+                Else
+                    CtlArray.Add(ctls(intX))
+                End If
+            ElseIf Not TypeOf ctls(intX) Is TabPage Then
+                If ctls(intX).Name = "" Then
+
+                    CtlArray.Add(ctls(intX))
+                Else
+                    CtlArray.Add(ctls(intX))
+                End If
+            End If
+        Next intX
+    End Sub
+    ''' <summary>
+    ''' Depth-first walk. Each control is listed before its children, and the container itself is
+    ''' left out.
+    ''' </summary>
+    Public Function GetAllControls(ByVal container As Control) As Control()
+        Dim alControls As New ArrayList
+        For Each ctl As Control In container.Controls
+            GetControlsWithChildren(ctl, alControls)
+        Next
+        Return DirectCast(alControls.ToArray(GetType(Control)), Control())
+    End Function
+    Public Sub GetControlsWithChildren(ByVal container As Control, ByVal al As ArrayList)
+        al.Add(container)
+        For Each ctl As Control In container.Controls
+            GetControlsWithChildren(ctl, al)
+        Next
+    End Sub
+    ''' <summary>
+    ''' CtlArray items are typed as Object, so these property calls are late-bound. The scaled
+    ''' values are rounded when they are assigned back to the Integer properties.
+    ''' </summary>
+    Private Sub ResizeThem()
+
+        Dim count As Integer
+
+        For count = 0 To CtlArray.Count - 1
+
+            If TypeOf CtlArray(count) Is MenuStrip Then
+
+            ElseIf TypeOf CtlArray(count) Is Panel And (CtlArray(count).parent Is Me) = False Then
+
+            Else
+
+                If TypeOf CtlArray(count) Is TabControl Then
+
+                    CtlArray(count).autosize = False
+
+                    CtlArray(count).dock = 0
+
+
+                    ' Font size follows the vertical ratio only, so text height tracks screen
+                    ' height.
+                    CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
+
+                    ' The TabControl gets 50 extra pixels of width. For example, width 800 at
+                    ' Xratio 1.5 becomes 1250.
+                    CtlArray(count).width = CtlArray(count).width * Xratio + 50
+
+                    CtlArray(count).left = CtlArray(count).left * Xratio
+
+                    CtlArray(count).height = CtlArray(count).height * Yratio
+
+
+                    CtlArray(count).top = CtlArray(count).top * Yratio
+
+                End If
+
+                ' A LinkLabel is also a Label, so it passes through both this block and the Label
+                ' block below.
+                If TypeOf CtlArray(count) Is LinkLabel Then
+
+                    CtlArray(count).autosize = False
+
+                    CtlArray(count).dock = 0
+
+
+                    CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
+
+                    ' Other controls get 1 extra pixel. For example, width 100 at Xratio 1.5
+                    ' becomes 151.
+                    CtlArray(count).width = CtlArray(count).width * Xratio + 1
+
+
+                    CtlArray(count).left = CtlArray(count).left * Xratio
+
+                    CtlArray(count).height = CtlArray(count).height * Yratio
+
+
+                    CtlArray(count).top = CtlArray(count).top * Yratio
+
+                End If
+
+                If TypeOf CtlArray(count) Is Button Then
+
+                    CtlArray(count).autosize = False
+
+                    CtlArray(count).dock = 0
+
+
+                    CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
+
+                    CtlArray(count).width = CtlArray(count).width * Xratio + 1
+
+
+                    CtlArray(count).left = CtlArray(count).left * Xratio
+
+                    CtlArray(count).height = CtlArray(count).height * Yratio
+
+
+                    CtlArray(count).top = CtlArray(count).top * Yratio
+
+                End If
+
+                If TypeOf CtlArray(count) Is Label Then
+
+                    CtlArray(count).autosize = False
+
+                    CtlArray(count).dock = 0
+
+                    CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
+
+                    CtlArray(count).width = CtlArray(count).width * Xratio + 1
+
+
+                    CtlArray(count).left = CtlArray(count).left * Xratio
+
+                    CtlArray(count).height = CtlArray(count).height * Yratio
+
+
+                    CtlArray(count).top = CtlArray(count).top * Yratio
+
+                End If
+
+                If TypeOf CtlArray(count) Is ComboBox Then
+
+                    CtlArray(count).autosize = False
+
+                    CtlArray(count).dock = 0
+
+                    CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
+
+                    CtlArray(count).width = CtlArray(count).width * Xratio + 1
+
+
+                    CtlArray(count).left = CtlArray(count).left * Xratio
+
+                    CtlArray(count).height = CtlArray(count).height * Yratio
+
+
+                    CtlArray(count).top = CtlArray(count).top * Yratio
+
+                End If
+
+            End If
+
+        Next count
+
+    End Sub
+
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' No upper check here. Timer1_Tick clamps slider back to 4 before using it.
+        slider = slider + 1
+        Timer1.Start()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Going below 0 is clamped to 0 on the next tick.
+        slider = slider - 1
+        Timer1.Start()
+        ' Keeps the forward button above any control that overlaps it.
+        Button2.BringToFront()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+
+        ' Clamping runs before the Select, so every tick matches exactly one case.
+        If slider > 4 Then
+            slider = 4
+        ElseIf slider < 0 Then
+            slider = 0
+        End If
+        Select Case slider
+            Case 0
+                Label1.Text = "Basic Tips"
+                Label1.ForeColor = Color.FromArgb(125, 89, 223)
+                basicsTips()
+                ' Each case stops the timer after rendering once, so a lesson is rebuilt only when
+                ' a button restarts it.
+                ResizeFormClass.SubResize(Me, 75.7, 68.1)
+                Timer1.Stop()
+
+            Case 1
+
+                Label1.Text = "Finger Position"
+                Label1.ForeColor = Color.FromArgb(125, 89, 223)
+                fingerPosition()
+
+                ResizeFormClass.SubResize(Me, 75.7, 68.1)
+                Timer1.Stop()
+
+            Case 2
+                Label1.Text = "Pressing Buttons"
+                Label1.ForeColor = Color.FromArgb(125, 89, 223)
+
+                pressingButtons()
+                ResizeFormClass.SubResize(Me, 75.7, 68.1)
+                Timer1.Stop()
+
+
+            Case 3
+                Label1.Text = "Learning Tips"
+                Label1.ForeColor = Color.FromArgb(125, 89, 223)
+                learningTips()
+                ResizeFormClass.SubResize(Me, 75.7, 68.1)
+                Timer1.Stop()
+
+            Case 4
+                Label1.Text = "Ready To Start"
+                Label1.ForeColor = Color.FromArgb(125, 89, 223)
+                readytoStart()
+                ResizeFormClass.SubResize(Me, 75.7, 68.1)
+                Timer1.Stop()
+
+        End Select
+
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Form3's controls are shown and RadioButton2 is preselected before this form closes.
+        Form3.Panel1.Show()
+        Form3.Button1.Show()
+        Form3.Label2.Show()
+        Form3.RadioButton2.Show()
+        Form3.RadioButton1.Show()
+        Form3.Label3.Show()
+        Form3.RadioButton2.Checked = True
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,24 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Button61 As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+
+    Dim time As Integer
+    Dim alarmTime As DateTime
+    Dim con As Boolean
+
+    Private Function timeloader()
+        ' Clearing con means only the first call after it is set fixes the deadline; later calls
+        ' keep it.
+        If (con = True) Then
+            con = False
+            ' time is in minutes: 5 at 10:00 gives 10:05.
+            alarmTime = DateTime.Now.AddMinutes(time)
+        End If
+        Return 0
+    End Function
+
+End Class

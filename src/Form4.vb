@@ -1,0 +1,281 @@
+Partial Public Class Form4
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The hi1–hi11 and h12 links are the Hindi chapters, and ch2–ch12 are the English ones. The
+    ''' handlers below read only their Name strings.
+    ''' </summary>
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents ch12 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ch2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents hi1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents hi11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents h12 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+
+    ''' <summary>
+    ''' Each chapter handler passes the link's design-time Name, not its visible text, into
+    ''' Form11.TextBox1. Renaming a control therefore changes the value Form11 receives. The
+    ''' handler's own number does not match the chapter: this one sends ch2's Name.
+    ''' </summary>
+    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        ' Form11 and Form3 are Visual Basic default instances, so every click reuses the same
+        ' Form11 and overwrites the chapter and duration from the previous choice. MdiParent is
+        ' set before Show so the window opens inside Form3.
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch2.Name
+        ' SelectedItem is Nothing when no duration has been picked in ComboBox1, and that Nothing
+        ' is passed on as-is.
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch3.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch4.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch5.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel19_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch6.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch7.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch8.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch9.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch10.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch11.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch12.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    ''' <summary>
+    ''' The Hindi handlers follow the same steps as the English ones, sending the Name of one of
+    ''' hi1–hi11 or h12.
+    ''' </summary>
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi1.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi2.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi3.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi4.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi5.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi6.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi7.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi8.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi9.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi10.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = hi11.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = h12.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' Cancelling the dialog does nothing, and the lesson screen stays visible.
+        If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim filetype As String = System.IO.Path.GetExtension(OpenFileDialog1.FileName)
+
+            ' This is an exact string comparison against the extension. Under the default binary
+            ' comparison, ".TXT" is rejected, and a file with no extension yields an empty string
+            ' and is rejected too.
+            If filetype = ".txt" Then
+                ' The return value of readfile1 is ignored here.
+                readfile1(OpenFileDialog1.FileName)
+            Else
+                MsgBox("Please upload .txt file", MsgBoxStyle.Critical)
+
+            End If
+
+        End If
+
+    End Sub
+Public Function readfile1(ByVal path As String)
+    Me.TabControl1.Hide()
+        ' Passing True makes the reader pick the encoding from a byte-order mark, so a Hindi
+        ' passage saved as UTF-16 or UTF-8 with a mark reads correctly.
+        Dim read As New System.IO.StreamReader(path, True)
+        ' The whole passage is shown once in a message box before practice starts. The file is
+        ' then read a second time for Form9.
+        MsgBox(read.ReadToEnd)
+        read.Close()
+        Form9.MdiParent = Form3
+        ' ReadAllText reopens the file independently of the reader closed above. If the file
+        ' changes between the two reads, the preview and the practice text can differ.
+        Form9.TextBox1.Text = System.IO.File.ReadAllText(path)
+        ' The same duration handoff as Form11 is used: Nothing if no duration is selected.
+        Form9.ttt = Me.ComboBox1.SelectedItem
+        Form9.check = True
+        Form9.Show()
+        ' The function has no declared type, so it returns Object, and the value is always 0.
+        Return 0
+
+    End Function
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Show is modeless and Dialog3 is a default instance, so repeated clicks bring up the same
+        ' dialog rather than stacking new ones.
+        Dialog3.Show()
+    End Sub
+
+
+End Class
