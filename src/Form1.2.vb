@@ -19,6 +19,44 @@ Partial Public Class Form1
         Panel1.Controls.Add(basicTips)
     End Sub
     ''' <summary>
+    ''' Shows one instruction slide in Panel1 in the manner of basicsTips, with its pictures on the right.
+    ''' </summary>
+    Private Sub showSlide(ByVal text As String, ByVal ParamArray pictures() As Image)
+        Panel1.Controls.Clear()
+        Dim slide As New RichTextBox
+        slide.Height = 400
+        slide.Width = 800
+        slide.ReadOnly = True
+        slide.Font = New Font("Verdana", 13)
+        slide.ForeColor = Color.FromArgb(125, 89, 223)
+        slide.Location = New Point(30, 10)
+        slide.Text = text
+        slide.BorderStyle = BorderStyle.None
+        slide.BackColor = Color.FromArgb(218, 252, 166)
+        Panel1.Controls.Add(slide)
+        For n As Integer = 0 To pictures.Length - 1
+            Dim picture As New PictureBox
+            picture.Image = pictures(n)
+            picture.SizeMode = PictureBoxSizeMode.Zoom
+            picture.Size = New Size(220, 190)
+            picture.Location = New Point(Panel1.Width - 240, 10 + n * 200)
+            picture.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            Panel1.Controls.Add(picture)
+        Next
+    End Sub
+    Private Sub fingerPosition()
+        showSlide("2. Finger Position" & vbCrLf & "Rest your fingers on the middle row of letters, the home row." & vbCrLf & "Left hand: little finger on A, ring finger on S, middle finger on D, index finger on F." & vbCrLf & "Right hand: index finger on J, middle finger on K, ring finger on L, little finger on ;." & vbCrLf & "Both thumbs rest on the space bar." & vbCrLf & "Feel the small bumps on F and J: they let you find the home row without looking.", My.Resources.fingerposition, My.Resources.fingerposition2)
+    End Sub
+    Private Sub pressingButtons()
+        showSlide("3. Pressing Buttons" & vbCrLf & "Each finger presses only the keys of its own column, above and below its home key." & vbCrLf & "Strike a key lightly with the tip of the finger, then let the finger go back to its home key." & vbCrLf & "Press Shift with the little finger of the other hand: Shift on the right for a capital A, Shift on the left for a capital J." & vbCrLf & "Press the space bar with your thumb." & vbCrLf & "On the typing screens the key to press next is lit, and the finger that presses it is shown.", My.Resources.nextfinger, My.Resources.nextfinger2)
+    End Sub
+    Private Sub learningTips()
+        showSlide("4. Learning Tips" & vbCrLf & "1. Keep your eyes on the text, not on the keyboard." & vbCrLf & "2. Type slowly and correctly first; speed comes with practice." & vbCrLf & "3. Keep a steady rhythm, with the same time between keys." & vbCrLf & "4. Sit up straight, with your feet flat and your wrists level." & vbCrLf & "5. Practise a little every day and take a short break when your hands feel tired.")
+    End Sub
+    Private Sub readytoStart()
+        showSlide("5. Ready To Start" & vbCrLf & "Open the Beginner tab and start with lesson 1, The Home Row Keys." & vbCrLf & "Type the text shown on the screen; the marked character is the one to type next." & vbCrLf & "A wrong key is counted and crossed on the keyboard." & vbCrLf & "Your time, gross speed, net speed and accuracy are shown as you type." & vbCrLf & "When the lessons are done, test your speed in the Test Typing Speed and Exam Mode tabs.")
+    End Sub
+    ''' <summary>
     ''' Scale factors assume a design size of 1280 x 1024. For example, a 1920 x 1080 screen gives
     ''' Xratio 1.5 and Yratio about 1.055.
     ''' </summary>
@@ -315,6 +353,14 @@ Partial Public Class Form1
 
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' Load sets owner drawing, so each tab caption is drawn here in its page's ForeColor.
+    ''' </summary>
+    Private Sub TabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
+        Dim page As TabPage = TabControl1.TabPages(e.Index)
+        TextRenderer.DrawText(e.Graphics, page.Text, e.Font, e.Bounds, page.ForeColor)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -1423,7 +1423,6 @@ Partial Class Form1
         'Form1
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(118, Byte), Integer), CType(CType(163, Byte), Integer), CType(CType(238, Byte), Integer))
         Me.BackgroundImage = My.Resources.Resources._887241_simple_blue_wallpaper
         Me.ClientSize = New System.Drawing.Size(1276, 998)

@@ -87,6 +87,16 @@ Partial Public Class Form1
     Public Declare Function DwmExtendFrameIntoClientArea Lib "dwmapi.dll" (ByVal hwnd As Int32, ByRef pmarinset As margins) As Int32
 
     ''' <summary>
+    ''' The MARGINS structure that DwmExtendFrameIntoClientArea takes: widths of the frame in pixels.
+    ''' </summary>
+    Public Structure margins
+        Public cxLeftWidth As Int32
+        Public cxRightWidth As Int32
+        Public cyTopHeight As Int32
+        Public cyBottomHeight As Int32
+    End Structure
+
+    ''' <summary>
     ''' InitializeComponent must run before any control field is used, because every WithEvents
     ''' field above is Nothing until it does.
     ''' </summary>

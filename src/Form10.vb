@@ -1,6 +1,18 @@
 Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
+    Dim CtlArray As New ArrayList
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim Xratio As Single
+    Dim Yratio As Single
+    Public check As Boolean
+    Public ttt As Integer
+    Dim back As Boolean
+    Dim inc, j, wrongcount, charlength As Integer
+    Dim typedChar() As Char
+    Dim str As String
+
     ''' <summary>
     ''' Lights the key, or keys, for the character at index i of RichTextBox1 and shows the finger
     ''' images for both hands. PictureBox1 always takes a left* or cs1 image and PictureBox2 a

@@ -1,6 +1,15 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    Dim CtlArray As New ArrayList
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim Xratio As Single
+    Dim Yratio As Single
+    Dim inc As Integer
+    Dim j, k, l, p As Integer
+    Dim typedChar() As Char
+
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Button61 As System.Windows.Forms.Button
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList

@@ -125,8 +125,6 @@ Partial Class Form3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScrollMargin = New System.Drawing.Size(0, 10)
-        Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(211, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(254, Byte), Integer))
         Me.BackgroundImage = My.Resources.Resources._887241_simple_blue_wallpaper
         Me.ClientSize = New System.Drawing.Size(1276, 998)

@@ -31,6 +31,103 @@ Partial Public Class Form4
     Friend WithEvents hi11 As System.Windows.Forms.LinkLabel
     Friend WithEvents h12 As System.Windows.Forms.LinkLabel
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents nshift2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ushift2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents bshift2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ushift As System.Windows.Forms.LinkLabel
+    Friend WithEvents uper_ki_line_11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents uper_ki_line_k_8_aksher As System.Windows.Forms.LinkLabel
+    Friend WithEvents nshift As System.Windows.Forms.LinkLabel
+    Friend WithEvents niche_ki_line_k_11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents niche_ki_line_k_8_aksher As System.Windows.Forms.LinkLabel
+    Friend WithEvents bshift As System.Windows.Forms.LinkLabel
+    Friend WithEvents bich_ki_line_k_11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents bich_ki_line_k_8_aksher As System.Windows.Forms.LinkLabel
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents s10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents s1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents v5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents v4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents v3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents v2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents v1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ch1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel12 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel13 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel14 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel15 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel16 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel17 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel18 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel19 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel20 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel21 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel22 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel23 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel24 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Each chapter handler passes the link's design-time Name, not its visible text, into
@@ -271,11 +368,32 @@ Public Function readfile1(ByVal path As String)
         Return 0
 
     End Function
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' An exam passage is starting: the exam tab's upload, which the chosen time showed, is hidden
+    ''' again until a time is chosen anew.
+    ''' </summary>
+    Private Sub hides()
+        Button6.Hide()
+        Label7.Hide()
+        Label8.Hide()
+    End Sub
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         ' Show is modeless and Dialog3 is a default instance, so repeated clicks bring up the same
         ' dialog rather than stacking new ones.
         Dialog3.Show()
     End Sub
 
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Form3's controls are shown and RadioButton1 (English) is preselected before this form closes.
+        Form3.Panel1.Show()
+        Form3.Button1.Show()
+        Form3.Label2.Show()
+        Form3.RadioButton2.Show()
+        Form3.RadioButton1.Show()
+        Form3.Label3.Show()
+        Form3.RadioButton1.Checked = True
+        Me.Close()
+    End Sub
 
 End Class

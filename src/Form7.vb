@@ -1,6 +1,17 @@
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
+    Dim CtlArray As New ArrayList
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim Xratio As Single
+    Dim Yratio As Single
+    Public check As Boolean
+    Dim back As Boolean
+    Dim inc, j, wrongcount, charlength As Integer
+    Dim typedChar() As Char
+    Dim str As String
+
     ''' <summary>
     ''' Shows the hint for the character at index i of RichTextBox1. It lights that character's key
     ''' button and, for shifted characters, a shift button as well. It sets the left-hand picture in

@@ -1,6 +1,17 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
+    Dim CtlArray As New ArrayList
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim Xratio As Single
+    Dim Yratio As Single
+    Public check As Boolean
+    Public ttt As Integer
+    Dim TargetDT As DateTime
+    Dim inc, time1 As Integer
+    Dim count As Integer = 60
+
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label

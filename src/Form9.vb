@@ -1,6 +1,21 @@
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
+    Dim CtlArray As New ArrayList
+    Dim intX As Integer
+    Dim intY As Integer
+    Dim Xratio As Single
+    Dim Yratio As Single
+    Public check As Boolean
+    Public ttt As Integer
+    Dim TargetDT As DateTime
+    Dim back As Boolean
+    Dim inc, j, time1 As Integer
+    Dim count As Integer = 60
+    Dim typedChar() As Char
+    Dim wrongchar() As Char
+    Dim str As String
+
     Friend WithEvents Button16 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
     Friend WithEvents Button14 As System.Windows.Forms.Button
@@ -55,6 +70,33 @@ Partial Public Class Form9
         End If
 
         Return 0
+    End Function
+
+    ''' <summary>
+    ''' The report at "Time up", as Form8's difficulty gives it: each mistyped character once, with
+    ''' its misses as a share of how often it stands in the passage.
+    ''' </summary>
+    Sub difficulty()
+        Dim misses As String = New String(wrongchar)
+        Dim cd As String = ""
+        For Each ch As Char In misses
+            If cd.IndexOf(ch) < 0 Then cd = cd & ch
+        Next
+        If cd <> "" Then
+            MsgBox("You have problem in typing with these characters:- " + cd)
+        End If
+        Dim display As String = "You have typing problem in " + vbNewLine
+        For Each ch As Char In cd
+            display = display & ch & "=" & CInt(CountCharacter(misses, ch) / CountCharacter(RichTextBox1.Text, ch) * 100) & "% " & vbNewLine
+        Next
+        MsgBox(display)
+    End Sub
+    Public Function CountCharacter(ByVal value As String, ByVal ch As Char) As Integer
+        Dim cnt As Integer = 0
+        For Each c As Char In value
+            If c = ch Then cnt = cnt + 1
+        Next
+        Return cnt
     End Function
 
 End Class
