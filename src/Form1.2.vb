@@ -382,4 +382,93 @@ Partial Public Class Form1
         Form3.RadioButton2.Checked = True
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' A lesson link opens Form2 on the lesson its Name names, as Form4's links open form11.
+    ''' </summary>
+    Private Sub lesson_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles _
+            _1the_home_row_keys.LinkClicked, _2the_top_row_keys.LinkClicked, _
+            _3the_bottom_row_key.LinkClicked, _4home_row_and_beyond.LinkClicked, _
+            _5venturing_out.LinkClicked, _6easy_home__row_words.LinkClicked, _
+            _7easy_top_row_words.LinkClicked, _8easy_bottom_row_words.LinkClicked, _
+            _9begineer_wrap_up.LinkClicked, _1alphabet_soup_A_M_.LinkClicked, _
+            _2alphabet_soup_N_Z_.LinkClicked, _3learn_to_burst_a_capital_letter.LinkClicked, _
+            _4learn_to_burst_capital_word.LinkClicked, _5basic_punctuation.LinkClicked, _
+            _6most_common_english_word.LinkClicked, _7numbers_letters_numbers.LinkClicked, _
+            _8speed_drills.LinkClicked, _9intermediate_wrap_up.LinkClicked, _
+            _1keyboard_quaderents.LinkClicked, _2skil_builder.LinkClicked, _
+            _3symbol_and_advance_punctuation.LinkClicked, _4accuracy_drills.LinkClicked, _
+            _5advance_wrap_up.LinkClicked
+        Me.TabControl1.Hide()
+        Form2.MdiParent = Form3
+        Form2.TextBox1.Text = sender.Name
+        Form2.Show()
+    End Sub
+    ''' <summary>
+    ''' A Test Typing Speed link opens Form7 on the passage its Name names.
+    ''' </summary>
+    Private Sub story_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles _
+            _1The_Californians_Tale.LinkClicked, _2The_Childs_Story.LinkClicked, _
+            _3Babes_in_the_Jungle.LinkClicked, _4The_Devil_in_the_Belfry.LinkClicked, _
+            _5Romeo___Juliet_Act_1__Scene_1.LinkClicked, _6.LinkClicked, _7.LinkClicked, _8.LinkClicked, _
+            _9.LinkClicked, _10.LinkClicked, _11.LinkClicked, _12.LinkClicked, ch13.LinkClicked, _
+            ch14.LinkClicked, ch15.LinkClicked, ch16.LinkClicked, ch17.LinkClicked, ch18.LinkClicked, _
+            ch19.LinkClicked, ch20.LinkClicked, ch21.LinkClicked, ch22.LinkClicked, ch23.LinkClicked, _
+            ch24.LinkClicked
+        Me.TabControl1.Hide()
+        Form7.MdiParent = Form3
+        Form7.TextBox1.Text = sender.Name
+        Form7.Show()
+    End Sub
+    ''' <summary>
+    ''' Choosing the minutes enables the exam links and shows the upload.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Panel2.Enabled = True
+        Button5.Enabled = True
+        Button5.Show()
+        Label6.Show()
+        Label8.Show()
+    End Sub
+    ''' <summary>
+    ''' An exam link is captioned like one Test Typing Speed story: Form10 opens on that story's
+    ''' passage for the chosen minutes.
+    ''' </summary>
+    Private Sub exam_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles _
+            LinkLabel1.LinkClicked, LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, LinkLabel4.LinkClicked, _
+            LinkLabel5.LinkClicked, LinkLabel6.LinkClicked, LinkLabel7.LinkClicked, LinkLabel8.LinkClicked, _
+            LinkLabel9.LinkClicked, LinkLabel10.LinkClicked, LinkLabel11.LinkClicked, _
+            LinkLabel12.LinkClicked, LinkLabel13.LinkClicked, LinkLabel14.LinkClicked, _
+            LinkLabel15.LinkClicked, LinkLabel16.LinkClicked, LinkLabel17.LinkClicked, _
+            LinkLabel18.LinkClicked, LinkLabel19.LinkClicked, LinkLabel20.LinkClicked, _
+            LinkLabel21.LinkClicked, LinkLabel22.LinkClicked, LinkLabel23.LinkClicked, _
+            LinkLabel24.LinkClicked
+        For Each story As Control In Lession4.Controls
+            If TypeOf story Is LinkLabel AndAlso story.Text = sender.Text Then
+                Me.TabControl1.Hide()
+                Form10.MdiParent = Form3
+                Form10.TextBox1.Text = story.Name
+                Form10.ttt = Me.ComboBox1.SelectedItem
+                Form10.Show()
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' Upload: a .txt file opens Form8 on its text for the chosen minutes, as Form4's upload opens
+    ''' Form9; any other file is refused.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            If System.IO.Path.GetExtension(OpenFileDialog1.FileName) = ".txt" Then
+                Me.TabControl1.Hide()
+                Form8.MdiParent = Form3
+                Form8.TextBox1.Text = System.IO.File.ReadAllText(OpenFileDialog1.FileName)
+                Form8.ttt = Me.ComboBox1.SelectedItem
+                Form8.check = True
+                Form8.Show()
+            Else
+                MsgBox("Please upload .txt file", MsgBoxStyle.Critical)
+            End If
+        End If
+    End Sub
 End Class

@@ -134,7 +134,7 @@ Partial Public Class Form4
     ''' Form11.TextBox1. Renaming a control therefore changes the value Form11 receives. The
     ''' handler's own number does not match the chapter: this one sends ch2's Name.
     ''' </summary>
-    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
         Me.TabControl1.Hide()
         ' Form11 and Form3 are Visual Basic default instances, so every click reuses the same
         ' Form11 and overwrites the chapter and duration from the previous choice. MdiParent is
@@ -147,7 +147,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch3.Name
@@ -155,7 +155,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch4.Name
@@ -163,7 +163,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch5.Name
@@ -171,7 +171,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel19_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel19_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel19.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch6.Name
@@ -179,7 +179,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch7.Name
@@ -187,7 +187,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch8.Name
@@ -195,7 +195,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch9.Name
@@ -203,7 +203,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch10.Name
@@ -211,7 +211,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch11.Name
@@ -219,7 +219,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch12.Name
@@ -231,7 +231,7 @@ Partial Public Class Form4
     ''' The Hindi handlers follow the same steps as the English ones, sending the Name of one of
     ''' hi1–hi11 or h12.
     ''' </summary>
-    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi1.Name
@@ -239,7 +239,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi2.Name
@@ -247,7 +247,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi3.Name
@@ -255,7 +255,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi4.Name
@@ -263,7 +263,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi5.Name
@@ -271,7 +271,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi6.Name
@@ -279,7 +279,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi7.Name
@@ -287,7 +287,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi8.Name
@@ -295,7 +295,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi9.Name
@@ -303,7 +303,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi10.Name
@@ -311,7 +311,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi11.Name
@@ -319,7 +319,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = h12.Name
@@ -327,7 +327,7 @@ Partial Public Class Form4
         hides()
         Form11.Show()
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         ' Cancelling the dialog does nothing, and the lesson screen stays visible.
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -394,6 +394,44 @@ Public Function readfile1(ByVal path As String)
         Form3.Label3.Show()
         Form3.RadioButton1.Checked = True
         Me.Close()
+    End Sub
+    Private Sub LinkLabel24_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel24.LinkClicked
+        Me.TabControl1.Hide()
+        Form11.MdiParent = Form3
+        Form11.TextBox1.Text = ch1.Name
+        Form11.ttt = Me.ComboBox1.SelectedItem
+        hides()
+        Form11.Show()
+    End Sub
+    ''' <summary>
+    ''' A lesson link opens form6 on the lesson its Name names; a shift lesson's number label
+    ''' (bshift2, nshift2, ushift2) is the same item as its shift link.
+    ''' </summary>
+    Private Sub lesson_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles _
+            bich_ki_line_k_8_aksher.LinkClicked, bich_ki_line_k_11.LinkClicked, bshift.LinkClicked, _
+            bshift2.LinkClicked, niche_ki_line_k_8_aksher.LinkClicked, niche_ki_line_k_11.LinkClicked, _
+            nshift.LinkClicked, nshift2.LinkClicked, uper_ki_line_k_8_aksher.LinkClicked, _
+            uper_ki_line_11.LinkClicked, ushift.LinkClicked, ushift2.LinkClicked, v1.LinkClicked, _
+            v2.LinkClicked, v3.LinkClicked, v4.LinkClicked, v5.LinkClicked, s1.LinkClicked, s2.LinkClicked, _
+            s3.LinkClicked, s4.LinkClicked, s5.LinkClicked, s6.LinkClicked, s7.LinkClicked, s8.LinkClicked, _
+            s9.LinkClicked, s10.LinkClicked, ch1.LinkClicked, ch2.LinkClicked, ch3.LinkClicked, _
+            ch4.LinkClicked, ch5.LinkClicked, ch6.LinkClicked, ch7.LinkClicked, ch8.LinkClicked, _
+            ch9.LinkClicked, ch10.LinkClicked, ch11.LinkClicked, ch12.LinkClicked, hi1.LinkClicked, _
+            hi2.LinkClicked, hi3.LinkClicked, hi4.LinkClicked, hi5.LinkClicked, hi6.LinkClicked, _
+            hi7.LinkClicked, hi8.LinkClicked, hi9.LinkClicked, hi10.LinkClicked, hi11.LinkClicked, _
+            h12.LinkClicked
+        Me.TabControl1.Hide()
+        form6.MdiParent = Form3
+        form6.TextBox1.Text = sender.Name.Replace("shift2", "shift")
+        form6.Show()
+    End Sub
+    ''' <summary>
+    ''' Choosing the minutes shows the exam tab's upload, as Form1's Exam Mode does.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Button6.Show()
+        Label7.Show()
+        Label8.Show()
     End Sub
 
 End Class
