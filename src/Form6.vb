@@ -13,7 +13,7 @@ Partial Public Class form6
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label17 As System.Windows.Forms.Label
 
-    Dim CtlArray As ArrayList
+    Dim CtlArray As New ArrayList
     Dim intX As Integer
     Dim intY As Integer
     Dim Xratio As Single
@@ -21,7 +21,7 @@ Partial Public Class form6
     Dim i As Integer
     Public check As Boolean
 
-    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
         ' Layout was designed at 1280x1024. On a 1920x1080 screen Xratio is 1.5 and Yratio about

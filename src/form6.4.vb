@@ -723,7 +723,7 @@ Partial Public Class form6
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
 
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             Case 27
                 PictureBox2.Image = My.Resources.right5
 

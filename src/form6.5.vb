@@ -48,6 +48,7 @@ Partial Public Class form6
             If myarray(i) = e.KeyChar Then
                 e.Handled = True
                 blink2 = False
+                removecross()
                 If back Then
                     If Asc(e.KeyChar) = Keys.Back Then
                         e.Handled = True
@@ -66,12 +67,14 @@ Partial Public Class form6
                 RichTextBox1.Select(i + 1, 1)
                 RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                 i += 1
+                dehighlighter()
+                nhighliter()
                 result(wrongcount)
 
             Else
                 ' The logged character is the expected one, myarray(i), not the key pressed. A
-                ' wrong key that is itself a space is not logged.
-                If Not e.KeyChar = " " Then
+                ' wrong key that is itself a space, or a backspace, is not logged.
+                If Not e.KeyChar = " " And Not Asc(e.KeyChar) = Keys.Back Then
                     ReDim Preserve wrongchar(p)
                     wrongchar(p) = myarray(i)
                     p = p + 1
@@ -92,6 +95,8 @@ Partial Public Class form6
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         i += 1
+                        dehighlighter()
+                        nhighliter()
                     End If
 
                 ElseIf Not back Then
@@ -106,9 +111,12 @@ Partial Public Class form6
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         i += 1
+                        dehighlighter()
+                        nhighliter()
 
                     End If
                 End If
+                showcross(e.KeyChar.ToString)
                 result(wrongcount)
 
             End If
@@ -144,10 +152,9 @@ Partial Public Class form6
         Dim correctword, speed, accuracy As Integer
         Dim word As String
         word = New String(typedChar)
-        ' Below five characters the labels keep their previous values. From five on, inc must be
-        ' above zero, because a zero divisor yields infinity and the Integer assignment then
-        ' throws OverflowException.
-        If word.Length < 5 Then
+        ' Below five characters, or before the first tick (inc = 0), the labels keep their
+        ' previous values.
+        If word.Length < 5 Or inc = 0 Then
             speed = 1
         Else
             ' A word is five characters, and inc is treated as seconds. 50 characters after 60
@@ -163,8 +170,8 @@ Partial Public Class form6
                 Label5.Text = correctword
             End If
 
-            ' Accuracy is net speed over gross speed: 9 and 10 give 90.
-            accuracy = (correctword / speed) * 100
+            ' Accuracy is net speed over gross speed: 9 and 10 give 90. A gross speed of 0 gives 0.
+            If speed > 0 Then accuracy = (correctword / speed) * 100
             If accuracy < 0 Then
                 Label7.Text = 0
             Else
@@ -457,6 +464,10 @@ Partial Public Class form6
     Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' A click on the key takes the focus from the typing box, so it is given back.
+        RichTextBox1.Focus()
+    End Sub
     Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
         Me.Close()
     End Sub
@@ -492,10 +503,10 @@ Partial Public Class form6
             ' On Error Resume Next stays in force until view returns, so any later error in the
             ' loop below is also skipped without a message.
             On Error Resume Next
-            ' Collection.Add throws when the key is already present, and Collection keys ignore
-            ' case. str2 therefore holds each mistyped character once, in first-seen order, and
-            ' "a" and "A" share one entry.
-            c.Add(key, key)
+            ' Collection.Add throws when the key is already present. Collection keys ignore case,
+            ' so the key is the character code: in Kruti Dev "k" and "K" are different letters.
+            ' str2 therefore holds each mistyped character once, in first-seen order.
+            c.Add(key, AscW(key).ToString)
             If Err.Number = 0 Then
 
                 str2 = str2 + key
@@ -531,10 +542,10 @@ Partial Public Class form6
         Next
         Return cnt
     End Function
-    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Form4.TabControl1.Show()
     End Sub
-    Private Sub Button59_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button59_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         showcontrol()
     End Sub
     Private c As Boolean
