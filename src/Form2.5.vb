@@ -1,12 +1,12 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Shows the tab control on Form1's default instance again when this screen closes.
         Form1.TabControl1.Show()
 
     End Sub
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
         ' The layout was designed for 1280 x 1024. At 1920 x 1080, Xratio is 1.5 and Yratio is
@@ -239,16 +239,17 @@ Partial Public Class Form2
 
             gross = 1
         Else
-            ' Characters are counted as five-letter words and inc is read as elapsed seconds: 150
-            ' correct characters after 60 seconds give (150 / 5) / (60 / 60) = 30.
-            gross = (zz.Length / 5) / (inc / 60)
+            ' Characters are counted as five-letter words and inc is read as elapsed seconds, at
+            ' least 1 so that keys inside the first second do not divide by 0: 150 correct
+            ' characters after 60 seconds give (150 / 5) / (60 / 60) = 30.
+            gross = (zz.Length / 5) / (Math.Max(inc, 1) / 60)
             Label3.Text = (gross)
 
 
             ' Each miss removes one character before the same scaling. With 10 misses this is (140
             ' / 5) / 1 = 28. More misses than stored characters make it negative, which is shown
             ' as 0.
-            net = ((zz.Length - wrongcount) / 5) / (inc / 60)
+            net = ((zz.Length - wrongcount) / 5) / (Math.Max(inc, 1) / 60)
 
             If net < 0 Then
                 Label5.Text = (0)
@@ -257,8 +258,8 @@ Partial Public Class Form2
                 Label5.Text = (net)
             End If
             ' Net as a share of gross, rounded when assigned to Integer: 28 / 30 * 100 = 93.33,
-            ' stored as 93.
-            error_percent = (net / gross) * 100
+            ' stored as 93. A gross that rounds to 0 counts as 1.
+            error_percent = (net / Math.Max(gross, 1)) * 100
 
             If error_percent < 0 Then
                 Label7.Text = (0)
