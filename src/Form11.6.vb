@@ -7,10 +7,10 @@ Partial Public Class form11
 #Region "function"
 
     ''' <summary>
-    ''' Reads the character at i + 1 of RichTextBox1 and colours the on-screen key that types it,
-    ''' plus Button43 or Button54 when the character is a shifted one. It only sets colours, text
-    ''' and fonts and never restores them, so an earlier highlight stays lit unless something clears
-    ''' it before this call.
+    ''' Reads the character at i + 1 of RichTextBox1 and gives the on-screen key that types it,
+    ''' plus Button43 or Button54 when the character is a shifted one, its resting colour, text and
+    ''' font: dehighlighter for the next character. A backspace calls it after moving i back, to
+    ''' clear the key that was lit.
     ''' </summary>
     Private Function ehighlighter()
         Dim ua As Integer

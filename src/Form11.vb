@@ -9,7 +9,7 @@ Partial Public Class form11
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Dim CtlArray As ArrayList 'Will be used to hold our controls...
+    Dim CtlArray As New ArrayList 'Will be used to hold our controls...
     Dim intX As Integer 'Screen width in pixels
     Dim intY As Integer 'Screen height in pixels
     Dim Xratio As Single 'Used to adjust our X axis
@@ -21,7 +21,7 @@ Partial Public Class form11
     ''' <summary>
     ''' ttt is multiplied by 60 on each load, so 5 becomes 300.
     ''' </summary>
-    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ttt = ttt * 60
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height

@@ -104,6 +104,8 @@ Partial Public Class form11
                         RichTextBox1.Select(i + 0, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j -= 1
+                        ehighlighter()
+                        nhighliter()
                     End If
                 Else
                     charlength = savetypedchar(e.KeyChar.ToString)
@@ -124,6 +126,7 @@ Partial Public Class form11
                 If charArrary(i) = e.KeyChar Then 'CHARACTER IS CORRECT
                     e.Handled = True
                     blink2 = False
+                    removecross()
 
 
                     If back = True Then
@@ -152,13 +155,15 @@ Partial Public Class form11
 
 
                     i = i + 1
+                    dehighlighter()
+                    nhighliter()
 
                     ' The wrongcount argument is not used by result; it reads the field.
                     Call result(wrongcount)
                 Else
                     ' Spaces are counted as errors but never stored in wrongchar, so the report
-                    ' never lists a space.
-                    If Convert.ToString(e.KeyChar) <> " " Then
+                    ' never lists a space. A backspace is no error, so it is not stored either.
+                    If Convert.ToString(e.KeyChar) <> " " And Asc(e.KeyChar) <> 8 Then
                         ReDim Preserve wrongchar(p)
                         ' The expected character is stored, not the typed one, so the report is
                         ' grouped by characters of the text.
@@ -179,6 +184,8 @@ Partial Public Class form11
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
+                            dehighlighter()
+                            nhighliter()
                         End If
 
                     ElseIf back = False Then
@@ -195,9 +202,12 @@ Partial Public Class form11
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
+                            dehighlighter()
+                            nhighliter()
                         End If
 
                     End If
+                    showcross(e.KeyChar.ToString)
                     Call result(wrongcount)
                 End If
 
@@ -238,8 +248,8 @@ Partial Public Class form11
     Private Function result(ByVal key As String)
         Dim y As Integer
         Dim typedstring As New String(typedChar)
-        ' Below five keys the labels keep their previous values.
-        If typedstring.Length < 5 Then
+        ' Below five keys, or before the first second, the labels keep their previous values.
+        If typedstring.Length < 5 Or inc = 0 Then
             y = 1
         Else
             ' CInt rounds to the nearest whole number, with halves going to the even number.
@@ -258,8 +268,8 @@ Partial Public Class form11
             End If
 
             Dim x As Integer
-            ' x follows the sign of t, so it is clamped the same way.
-            x = CInt((t / y) * 100)
+            ' x follows the sign of t, so it is clamped the same way; with no gross speed it stays 0.
+            If y > 0 Then x = CInt((t / y) * 100)
             If (x < 0) Then
                 Label7.Text = 0
             Else
@@ -599,13 +609,13 @@ Partial Public Class form11
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The timer stops once inc reaches ttt, but inc is still raised on this tick.
+        inc = inc + 1
+
+        ' The timer stops on the tick on which inc reaches ttt, so the clock ends on the limit.
         If inc >= ttt Then
             Timer1.Stop()
 
         End If
-
-        inc = inc + 1
 
         ' k holds the seconds within the current minute, and Label1 holds the minutes as text.
         k = k + 1
@@ -689,9 +699,10 @@ Partial Public Class form11
             temp = Mid(wrong, index, 1)
             ' Collection.Add throws on a key it already holds, so Err.Number is 0 only for the
             ' first occurrence. duplicateitems therefore ends up holding distinct characters.
-            ' Collection keys ignore case, so upper and lower case forms share one entry.
+            ' Collection keys ignore case, so the key is the character code: in Kruti Dev upper
+            ' and lower case are different letters.
             On Error Resume Next
-            charcoll.Add(temp, temp)
+            charcoll.Add(temp, AscW(temp).ToString)
             If (Err.Number = 0) Then
                 duplicateitems = duplicateitems & temp
             End If
@@ -706,7 +717,7 @@ Partial Public Class form11
                 findit = CountCharacter(wrong, duplicateitems.Substring(loop1, 1))
 
 
-                ' CountCharacter is case-sensitive, unlike the Collection keys above.
+                ' CountCharacter is case-sensitive, like the keys above.
                 total = CountCharacter(RichTextBox1.Text, duplicateitems.Substring(loop1, 1))
                 c = CInt((findit / total) * 100)
                 ' Characters whose share rounds to 0 percent are left out of the report.
@@ -731,11 +742,11 @@ Partial Public Class form11
         Return cnt
     End Function
 
-    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Form4.TabControl1.Show()
     End Sub
 
-    Private Sub Button59_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button59_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         showcontrol()
     End Sub
     ''' <summary>
@@ -765,6 +776,10 @@ Partial Public Class form11
         End If
         Return c
     End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        RichTextBox1.Focus()
+    End Sub
 
     Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
         Call enable()

@@ -971,7 +971,7 @@ Partial Class form11
         Me.Button59.Size = New System.Drawing.Size(170, 45)
         Me.Button59.TabIndex = 67
         Me.Button59.TabStop = False
-        Me.Button59.Text = "Hide Keyboard"
+        Me.Button59.Text = "Show/Hide Keyboard"
         Me.Button59.UseVisualStyleBackColor = False
         '
         'Button60
@@ -1020,7 +1020,7 @@ Partial Class form11
         'form11
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(218, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(166, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1280, 1024)
         Me.Controls.Add(Me.Button63)
