@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' Form4's tab control is shown again when this form closes.
         Form4.TabControl1.Show()
 
@@ -14,7 +14,7 @@ Partial Public Class Form9
 
     End Sub
 
-    Private Sub Form8_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form8_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim controlz As Control
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
@@ -176,7 +176,7 @@ Partial Public Class Form9
     End Function
     Private Sub enable()
 
-        RichTextBox1.Focus()
+        RichTextBox2.Focus()
         ' The button text names what the next click will do, not the current state.
         If (back = True) Then
             back = False
@@ -203,11 +203,12 @@ Partial Public Class Form9
         Dim wpm, speed, acc As Integer
         Dim str1 As New String(typedChar)
         ' Under five characters no labels are updated and the previous values stay on screen.
-        If str1.Length < 5 Then
+        ' Before the first tick (inc = 0) there is no elapsed time to divide by, so the labels
+        ' wait too.
+        If str1.Length < 5 Or inc = 0 Then
             wpm = 1
         Else
-            ' inc counts timer ticks and is read as seconds, so inc / 60 is minutes. It must be
-            ' above zero here, or the division yields infinity and the Integer assignment throws.
+            ' inc counts timer ticks and is read as seconds, so inc / 60 is minutes.
             wpm = str1.Length / 5 / (inc / 60)
             Label3.Text = wpm
             ' key is multiplied as a number of errors, each costing five characters. Example: 250
@@ -221,7 +222,8 @@ Partial Public Class Form9
             End If
             ' speed keeps its negative value even when Label5 shows 0, so accuracy can come out
             ' negative here and is clamped to 0 below. With the numbers above, 24 / 25 * 100 = 96.
-            acc = (speed / wpm) * 100
+            ' A gross speed rounded to 0 gives an accuracy of 0.
+            acc = If(wpm = 0, 0, (speed / wpm) * 100)
             If (acc < 0) Then
                 Label7.Text = 0
             Else

@@ -14,6 +14,7 @@ Partial Public Class Form9
     Dim count As Integer = 60
     Dim typedChar() As Char
     Dim wrongchar() As Char
+    Dim wrongcount, p As Integer
     Dim str As String
 
     Friend WithEvents Button16 As System.Windows.Forms.Button
@@ -98,5 +99,96 @@ Partial Public Class Form9
         Next
         Return cnt
     End Function
+
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
+        enable()
+    End Sub
+
+    ''' <summary>
+    ''' A click on a key or a label takes the focus away from the typing box: it goes back there.
+    ''' </summary>
+    Private Sub Key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, _
+            Button7.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, _
+            Button14.Click, Button15.Click, Button16.Click, Label2.Click, Label3.Click, Label4.Click, _
+            Label5.Click, Label6.Click, Label7.Click, Label9.Click, Label10.Click, Label11.Click, _
+            Label14.Click, Label15.Click, Label16.Click
+        RichTextBox2.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' As Form8's: each key typed in RichTextBox2 is checked against character i of the passage;
+    ''' the keyboard hint moves on as in Form2 and a wrong key is crossed on its key.
+    ''' </summary>
+    Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox2.KeyPress
+        ' Starting a timer that is already running has no effect, so the first key starts the
+        ' countdown.
+        Timer1.Start()
+        Dim typestring2 As Char() = RichTextBox1.Text.ToCharArray()
+        Dim charlength As Integer
+        If Asc(e.KeyChar) = Asc(vbBack) Then
+            ' The box keeps what the code puts in it: with backspace off the text is restored.
+            e.Handled = True
+            If back = False Then
+                RichTextBox2.Text = str
+                RichTextBox2.SelectionStart = RichTextBox2.TextLength
+            ElseIf j = 0 Then
+                MsgBox("You did not type any character.")
+            Else
+                ' The last typed key is taken back: typedChar, i and j step back together and the
+                ' hint goes back to character i (dehighlighter clears character i - 1).
+                ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
+                j = j - 1
+                i = i + 1
+                dehighlighter()
+                i = i - 2
+                nhighliter()
+                RichTextBox2.Text = RichTextBox2.Text.Substring(0, i)
+                RichTextBox2.SelectionStart = i
+                str = RichTextBox2.Text
+            End If
+            Return
+        End If
+        str = RichTextBox2.Text + e.KeyChar.ToString
+        charlength = savetypedchar(e.KeyChar.ToString)
+        ' The exercise ends once charlength reaches the length of the passage.
+        If charlength < typestring2.Length Then
+            If typestring2(i) = e.KeyChar Then
+                ' A right key is swallowed and the passage's character appended in its place.
+                e.Handled = True
+                removecross()
+                i = i + 1
+                dehighlighter()
+                nhighliter()
+                RichTextBox2.AppendText(RichTextBox1.Text.Substring(i - 1, 1))
+                result(wrongcount)
+            Else
+                ' The wrong key stays in the box and stands for character i. wrongchar records
+                ' the expected character, so the report lists the characters missed.
+                ReDim Preserve wrongchar(p)
+                wrongchar(p) = typestring2(i)
+                p = p + 1
+                showcross(e.KeyChar.ToString)
+                wrongcount = wrongcount + 1
+                ' With backspace off a mistake cannot be mended and counts twice, as in Form8.
+                If back = False Then
+                    wrongcount = wrongcount + 1
+                End If
+                i = i + 1
+                dehighlighter()
+                nhighliter()
+                result(wrongcount)
+            End If
+        Else
+            ' The exercise is over: like "Time up", the box takes no more keys.
+            Timer1.Stop()
+            RichTextBox2.Enabled = False
+            MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
+        End If
+    End Sub
 
 End Class
