@@ -2,7 +2,7 @@ Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Form1.TabControl1.Show()
     End Sub
@@ -11,7 +11,7 @@ Partial Public Class Form10
 
     End Sub
 
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' result treats inc / 60 as minutes, so inc counts seconds; scaling by 60 puts the limit
         ' in the same unit, e.g. 5 becomes 300.
         ttt = ttt * 60
@@ -242,6 +242,31 @@ Partial Public Class Form10
         End If
     End Sub
 
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
+        enable()
+    End Sub
+
+    ''' <summary>
+    ''' Closing the screen brings back Form1's tabs (FormClosing).
+    ''' </summary>
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' inc counts the seconds since the first key; Label1 shows them as minutes and Label8 as the
+    ''' seconds of the running minute. The clock stops once inc reaches the limit ttt, which Load
+    ''' turned into seconds, so a 1 minute test stops at 01:00.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        inc = inc + 1
+        Label1.Text = Format(inc \ 60, "00")
+        Label8.Text = Format(inc Mod 60, "00")
+        If inc >= ttt Then
+            Timer1.Stop()
+        End If
+    End Sub
+
     Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
         ' After the time limit no key is scored, and the key is left unhandled.
         If (inc >= ttt) Then
@@ -340,6 +365,9 @@ Partial Public Class Form10
                     RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                     i = i + 1
+                    removecross()
+                    dehighlighter()
+                    nhighliter()
                     result(CStr(wrongcount))
 
                 Else
@@ -362,6 +390,9 @@ Partial Public Class Form10
 
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
+                            showcross(e.KeyChar.ToString)
+                            dehighlighter()
+                            nhighliter()
 
 
                         End If
@@ -385,6 +416,9 @@ Partial Public Class Form10
 
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
+                            showcross(e.KeyChar.ToString)
+                            dehighlighter()
+                            nhighliter()
 
 
                         End If
@@ -430,8 +464,9 @@ Partial Public Class Form10
         Dim netwpm As Integer
         Dim star As Integer
         str2 = New String(typedChar)
-        ' Below five typed characters the labels keep their old values.
-        If str2.Length < 5 Then
+        ' Below five typed characters, or before the first second, the labels keep their old
+        ' values.
+        If str2.Length < 5 Or inc = 0 Then
             cwpm = 1
         Else
             ' Five characters count as one word and inc / 60 is minutes, so 250 characters in 120
@@ -449,8 +484,9 @@ Partial Public Class Form10
                 Label5.Text = CStr(netwpm)
             End If
             ' Accuracy is net over gross speed, e.g. 24 / 25 * 100 = 96. Assigning a Double to an
-            ' Integer rounds half to even rather than truncating.
-            star = ((netwpm / cwpm) * 100)
+            ' Integer rounds half to even rather than truncating. A gross speed of 0 counts as 1
+            ' here, giving 0.
+            star = ((netwpm / Math.Max(cwpm, 1)) * 100)
             If star < 0 Then
                 Label7.Text = CStr(0)
 
@@ -758,5 +794,59 @@ Partial Public Class Form10
                 Button6.Image = My.Resources.cross
 
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Clears every button that showcross can mark.
+    ''' </summary>
+    Private Sub removecross()
+        Me.Button19.Image = Nothing
+        Me.Button18.Image = Nothing
+        Me.Button17.Image = Nothing
+        Me.Button14.Image = Nothing
+        Me.Button13.Image = Nothing
+        Me.Button12.Image = Nothing
+        Me.Button11.Image = Nothing
+        Me.Button10.Image = Nothing
+        Me.Button2.Image = Nothing
+        Me.Button7.Image = Nothing
+        Me.Button4.Image = Nothing
+        Me.Button3.Image = Nothing
+        Me.Button1.Image = Nothing
+        Me.Button9.Image = Nothing
+        Me.Button6.Image = Nothing
+        Me.Button5.Image = Nothing
+        Me.Button29.Image = Nothing
+        Me.Button49.Image = Nothing
+        Me.Button51.Image = Nothing
+        Me.Button31.Image = Nothing
+        Me.Button28.Image = Nothing
+        Me.Button41.Image = Nothing
+        Me.Button37.Image = Nothing
+        Me.Button34.Image = Nothing
+        Me.Button20.Image = Nothing
+        Me.Button30.Image = Nothing
+        Me.Button40.Image = Nothing
+        Me.Button33.Image = Nothing
+        Me.Button47.Image = Nothing
+        Me.Button48.Image = Nothing
+        Me.Button22.Image = Nothing
+        Me.Button21.Image = Nothing
+        Me.Button16.Image = Nothing
+        Me.Button27.Image = Nothing
+        Me.Button39.Image = Nothing
+        Me.Button26.Image = Nothing
+        Me.Button23.Image = Nothing
+        Me.Button50.Image = Nothing
+        Me.Button24.Image = Nothing
+        Me.Button52.Image = Nothing
+        Me.Button25.Image = Nothing
+        Me.Button53.Image = Nothing
+        Me.Button55.Image = Nothing
+        Me.Button44.Image = Nothing
+        Me.Button45.Image = Nothing
+        Me.Button46.Image = Nothing
+        Me.Button32.Image = Nothing
+        Me.Button35.Image = Nothing
     End Sub
 End Class
