@@ -189,6 +189,7 @@ Partial Public Class Form8
                 clearpicture()
 
                 PictureBox1.Image = My.Resources.left2
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button10.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             ' '^' is code 94, so it lands at 62. It shares Button2 with '6'.

@@ -14,7 +14,7 @@ Imports Microsoft.Win32
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form8_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form8_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Form1.TabControl1.Show()
 
     End Sub
@@ -23,7 +23,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         intX = Screen.PrimaryScreen.Bounds.Width
@@ -89,15 +89,15 @@ Partial Public Class Form8
 
         highlighter()
 
-        RichTextBox2.Focus()
-
         Label1.Text = ttt - 1
 
         Label8.Text = count
 
         ' enable toggles back rather than setting it, so this call flips whatever value back held
-        ' before Load.
+        ' before Load. It focuses RichTextBox1, so the typing box takes the focus after it.
         enable()
+
+        RichTextBox2.Focus()
 
         Me.WindowState = FormWindowState.Maximized
 
@@ -283,15 +283,14 @@ Partial Public Class Form8
 
         s = New String(typedChar)
 
-        ' Under five characters no speed is worked out and the labels keep their old values.
-        If s.Length < 5 Then
+        ' Under five characters, or before the first second, no speed is worked out and the
+        ' labels keep their old values.
+        If s.Length < 5 Or inc = 0 Then
             out = 1
 
         Else
 
-            ' inc must be above zero, because the Double division then gives Infinity and
-            ' converting it to Integer throws OverflowException. For 300 characters in 120 s,
-            ' gross is 300 / 5 / 2 = 30.
+            ' For 300 characters in 120 s, gross is 300 / 5 / 2 = 30.
             out = s.Length / 5 / (inc / 60)
             Label3.Text = out
             ' Each error takes off one word (5 characters). With 3 errors, (300 - 15) / 5 / 2 =
@@ -306,8 +305,9 @@ Partial Public Class Form8
             End If
 
 
-            ' Accuracy is net over gross. 28 / 30 * 100 = 93.3 is shown as 93.
-            outtt = (outt / out) * 100
+            ' Accuracy is net over gross. 28 / 30 * 100 = 93.3 is shown as 93. A gross speed of 0
+            ' counts as 1 here, giving 0.
+            outtt = (outt / Math.Max(out, 1)) * 100
 
             If outtt < 0 Then
                 Label7.Text = 0

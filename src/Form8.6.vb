@@ -221,6 +221,9 @@ Partial Public Class Form8
 
                 End If
                 i = i + 1
+                removecross()
+                dehighlighter()
+                nhighliter()
 
                 result(wrongcount)
                 v = 0
@@ -239,6 +242,8 @@ Partial Public Class Form8
                     Else
                         i = i + 1
                         showcross(e.KeyChar.ToString)
+                        dehighlighter()
+                        nhighliter()
                     End If
                 ElseIf back = False Then
                     ' A backspace here restores the last stored text and takes back the mistake
@@ -254,6 +259,8 @@ Partial Public Class Form8
                     Else
                         wrongcount = wrongcount + 1
                         i = i + 1
+                        dehighlighter()
+                        nhighliter()
                     End If
 
                 End If
