@@ -1,7 +1,7 @@
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing this screen shows the tab control on Form1 again.
         Form1.TabControl1.Show()
     End Sub
@@ -9,7 +9,7 @@ Partial Public Class Form7
     Private Sub Form7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
 
     End Sub
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Dim ctl As Control
@@ -239,6 +239,7 @@ Partial Public Class Form7
             ' move.
             If a(i) = e.KeyChar Then                          ''''''checking for the character whether key pressed is in proper sequence or not
                 e.Handled = True
+                removecross()
 
                 '''''''handling backspace
                 If back = True Then
@@ -261,6 +262,8 @@ Partial Public Class Form7
                 RichTextBox1.Select(i + 1, 1)
                 RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) '''''change the preious text color to the original
                 i = i + 1       '' to detect the next character
+                dehighlighter()
+                nhighliter()
                 result(wrongcount)
             Else
 
@@ -281,6 +284,8 @@ Partial Public Class Form7
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                         i = i + 1           '' to detect the next character
+                        dehighlighter()
+                        nhighliter()
                     End If
                 ElseIf back = False Then
 
@@ -296,8 +301,11 @@ Partial Public Class Form7
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                         i = i + 1           '' to detect the next character
+                        dehighlighter()
+                        nhighliter()
                     End If
                 End If
+                Me.showcross(e.KeyChar.ToString)
                 result(wrongcount)
 
 
@@ -332,7 +340,7 @@ Partial Public Class Form7
         Dim rt1 As Integer
         Dim rt2 As Integer
 
-        ' Below 5 typed characters no label is updated. Past that, inc and rt must be above zero,
+        ' Below 5 typed characters no label is updated. Past that, inc and rt count as at least 1,
         ' because a division by zero gives Infinity or NaN and converting that to Integer throws.
         If typedText.Length < 5 Then
             rt = 1
@@ -341,11 +349,11 @@ Partial Public Class Form7
             ' Gross speed counts every 5 typed characters as one word, and inc is divided by 60,
             ' so inc is taken as seconds. For example, 250 characters in 120 seconds gives 50 / 2
             ' = 25.
-            rt = (typedText.Length / 5) / (inc / 60)
+            rt = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
             Label3.Text = rt
             ' Net speed takes wrongcount off the typed count first. With 10 wrong keys that is 240
             ' / 5 / 2 = 24, and accuracy is 24 / 25 * 100 = 96. Integer results are rounded.
-            rt1 = (typedText.Length - wrongcount) / 5 / (inc / 60)
+            rt1 = (typedText.Length - wrongcount) / 5 / (Math.Max(inc, 1) / 60)
 
             ' Net speed goes below zero when wrongcount is larger than the typed count, so the
             ' label is held at 0.
@@ -355,7 +363,7 @@ Partial Public Class Form7
                 Label5.Text = rt1
             End If
 
-            rt2 = (CType(rt1, Double) / CType(rt, Double)) * 100
+            rt2 = (CType(rt1, Double) / CType(Math.Max(rt, 1), Double)) * 100
             If rt2 < 0 Then
                 Label7.Text = 0
             Else
@@ -569,6 +577,96 @@ Partial Public Class Form7
                 Button6.Image = My.Resources.cross
         End Select
 
+    End Sub
+    ''' <summary>
+    ''' Clears every cross showcross can put on a key; called on each right key.
+    ''' </summary>
+    Private Sub removecross()
+        Me.Button19.Image = Nothing
+        Me.Button18.Image = Nothing
+        Me.Button17.Image = Nothing
+        Me.Button14.Image = Nothing
+        Me.Button13.Image = Nothing
+        Me.Button12.Image = Nothing
+        Me.Button11.Image = Nothing
+        Me.Button10.Image = Nothing
+        Me.Button2.Image = Nothing
+        Me.Button7.Image = Nothing
+        Me.Button4.Image = Nothing
+        Me.Button3.Image = Nothing
+        Me.Button1.Image = Nothing
+        Me.Button9.Image = Nothing
+        Me.Button6.Image = Nothing
+        Me.Button5.Image = Nothing
+
+        Me.Button29.Image = Nothing
+        Me.Button49.Image = Nothing
+        Me.Button51.Image = Nothing
+        Me.Button31.Image = Nothing
+        Me.Button28.Image = Nothing
+        Me.Button41.Image = Nothing
+        Me.Button37.Image = Nothing
+        Me.Button34.Image = Nothing
+        Me.Button20.Image = Nothing
+        Me.Button30.Image = Nothing
+        Me.Button40.Image = Nothing
+        Me.Button33.Image = Nothing
+        Me.Button47.Image = Nothing
+        Me.Button48.Image = Nothing
+        Me.Button22.Image = Nothing
+        Me.Button21.Image = Nothing
+        Me.Button16.Image = Nothing
+        Me.Button27.Image = Nothing
+        Me.Button39.Image = Nothing
+        Me.Button26.Image = Nothing
+        Me.Button23.Image = Nothing
+        Me.Button50.Image = Nothing
+        Me.Button24.Image = Nothing
+        Me.Button52.Image = Nothing
+        Me.Button25.Image = Nothing
+        Me.Button53.Image = Nothing
+
+        Me.Button55.Image = Nothing
+        Me.Button44.Image = Nothing
+        Me.Button45.Image = Nothing
+        Me.Button46.Image = Nothing
+        Me.Button32.Image = Nothing
+        Me.Button35.Image = Nothing
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' inc counts the seconds for result(). k holds the seconds within the current minute,
+        ' shown in Label8, and Label1 holds the minutes as text.
+        inc = inc + 1
+
+        k = k + 1
+        If k < 10 Then
+            Label8.Text = "0" & k
+        Else
+            Label8.Text = k
+        End If
+        If k = 60 Then
+            ' Label1.Text is converted to a number here, and + binds tighter than &, so "03"
+            ' becomes "0" & 4, which is "04".
+            If Label1.Text < 10 Then
+                Label1.Text = "0" & Label1.Text + 1
+                Label8.Text = "00"
+                k = 0
+            Else
+                Label1.Text = Label1.Text + 1
+                Label8.Text = "00"
+                k = 0
+            End If
+        End If
+
+    End Sub
+
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
+        enable()
     End Sub
 
 End Class

@@ -8,7 +8,7 @@ Partial Public Class Form7
     Dim Yratio As Single
     Public check As Boolean
     Dim back As Boolean
-    Dim inc, j, wrongcount, charlength As Integer
+    Dim inc, j, k, wrongcount, charlength As Integer
     Dim typedChar() As Char
     Dim str As String
 
