@@ -1,6 +1,5 @@
 ''' <summary>Job 6: the English exam, Form10 on a stored passage and Form8 on an uploaded .txt.</summary>
 Public Class EnglishExamTests
-    Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
     Private Shared ReadOnly Lit As Color = Color.FromArgb(130, 244, 107)
     Private Shared ReadOnly Rest As Color = Color.FromArgb(186, 208, 246)
 
@@ -16,27 +15,9 @@ Public Class EnglishExamTests
         Return menu
     End Function
 
-    ''' <summary>
-    ''' Runs the action, answering the file dialog it opens with the given path (Mono's dialog: its
-    ''' file name box and Open button), and closing each message box; returns the boxes' texts.
-    ''' </summary>
+    ''' <summary>Answers the file dialog the action opens with the path; returns the message boxes' texts.</summary>
     Private Function Uploading(ByVal dialog As FileDialog, ByVal path As String, ByVal action As Action) As List(Of String)
-        Dim answerer As New Timer With {.Interval = 50}
-        AddHandler answerer.Tick, Sub()
-                                      Dim box As ComboBox = GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog)
-                                      If box.FindForm() IsNot Nothing AndAlso box.FindForm().Visible Then
-                                          answerer.Stop()
-                                          box.Text = path
-                                          CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
-                                      End If
-                                  End Sub
-        answerer.Start()
-        Try
-            Return Answering(action)
-        Finally
-            answerer.Stop()
-            answerer.Dispose()
-        End Try
+        Return Answering(Sub() Choosing(dialog, path, action))
     End Function
 
     Private Function TempFile(ByVal name As String, ByVal text As String) As String

@@ -14,31 +14,10 @@ Public Class HindiUploadTests
         menu.TabControl1.SelectedTab = menu.TabPage6
         menu.ComboBox1.SelectedIndex = 0
         Assert.True(menu.Button6.Visible)
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "ixralin-upload" & extension)
+        Dim path = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName, "upload" & extension)
         IO.File.WriteAllText(path, Passage)
         Return Answering(Sub() Choosing(menu.OpenFileDialog1, path, Sub() menu.Button6.PerformClick()))
     End Function
-
-    ''' <summary>Runs the action; the file dialog it opens is answered with path and Open.</summary>
-    Private Shared Sub Choosing(ByVal dialog As FileDialog, ByVal path As String, ByVal action As Action)
-        Dim hidden = BindingFlags.Instance Or BindingFlags.NonPublic
-        Dim chooser As New Timer With {.Interval = 50}
-        AddHandler chooser.Tick, Sub()
-                                     Dim shown As Form = GetType(CommonDialog).GetField("form", hidden).GetValue(dialog)
-                                     If shown IsNot Nothing AndAlso shown.Visible Then
-                                         chooser.Stop()
-                                         CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = path
-                                         CType(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
-                                     End If
-                                 End Sub
-        chooser.Start()
-        Try
-            action()
-        Finally
-            chooser.Stop()
-            chooser.Dispose()
-        End Try
-    End Sub
 
     Private Function Exam(ByVal minutes As Integer) As ixralin.Form9
         Start()

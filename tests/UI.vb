@@ -83,4 +83,28 @@ Module UI
         End Try
         Return texts
     End Function
+
+    ''' <summary>Runs the action; the file dialog it opens is answered with the path and Open.</summary>
+    Sub Choosing(ByVal dialog As FileDialog, ByVal path As String, ByVal action As Action)
+        ' Mono's dialog opens in the folder it last saw, which may be gone or slow to list: start it
+        ' in the file's own folder.
+        dialog.InitialDirectory = IO.Path.GetDirectoryName(path)
+        Dim chooser As New Timer With {.Interval = 50}
+        AddHandler chooser.Tick, Sub()
+                                     Dim shown As Form = GetType(CommonDialog).GetField("form", Hidden).GetValue(dialog)
+                                     ' Tried on each tick while the dialog stays open: a click made while it
+                                     ' is still settling can be missed.
+                                     If shown IsNot Nothing AndAlso shown.Visible Then
+                                         CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = path
+                                         CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
+                                     End If
+                                 End Sub
+        chooser.Start()
+        Try
+            action()
+        Finally
+            chooser.Stop()
+            chooser.Dispose()
+        End Try
+    End Sub
 End Module
