@@ -272,6 +272,7 @@ Partial Class Form2
         Me.Panel1.Controls.Add(Me.Button54)
         Me.Panel1.Controls.Add(Me.Button55)
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(252, Byte), Integer))
+        Me.Panel1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Panel1.Location = New System.Drawing.Point(200, 300)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(880, 300)

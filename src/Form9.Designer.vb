@@ -359,6 +359,7 @@ Partial Class Form9
         Me.Panel2.Controls.Add(Me.Button54)
         Me.Panel2.Controls.Add(Me.Button55)
         Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(252, Byte), Integer))
+        Me.Panel2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Panel2.Location = New System.Drawing.Point(200, 300)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(880, 300)
