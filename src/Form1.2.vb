@@ -1,25 +1,12 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Clears Panel1 first so that only one lesson's content is on screen at a time.
-    ''' </summary>
     Private Sub basicsTips()
-        Panel1.Controls.Clear()
-        Dim basicTips As New RichTextBox
-        basicTips.Height = 400
-        basicTips.Width = 800
-        basicTips.ReadOnly = True
-        basicTips.Font = New Font("Verdana", 13)
-        basicTips.ForeColor = Color.FromArgb(125, 89, 223)
-        basicTips.Location = New Point(30, 10)
-        basicTips.Text = "1. Basic Tips For Touch Typing " & vbCrLf & "Touch typing is a technique for typing quicker and more accurately with all ten fingers without ever having to look at the keyboard." & vbCrLf & "After completing the typing course  you will know how to:-" & vbCrLf & "1. Type faster with all ten fingers ." & vbCrLf & "2. Type without errors." & vbCrLf & "3. Type without looking at the keyboard." & vbCrLf & "4. Improve your computing habits for better  ergonomics." & vbCrLf & "This mean you will be able to type your documents and emails much faster  with  fewer" & vbCrLf & " errors-- saving you lots of time and  making typing much more enjoyble."
-        basicTips.BorderStyle = BorderStyle.None
-        basicTips.BackColor = Color.FromArgb(218, 252, 166)
-        Panel1.Controls.Add(basicTips)
+        showSlide("1. Basic Tips For Touch Typing " & vbCrLf & "Touch typing is a technique for typing quicker and more accurately with all ten fingers without ever having to look at the keyboard." & vbCrLf & "After completing the typing course  you will know how to:-" & vbCrLf & "1. Type faster with all ten fingers ." & vbCrLf & "2. Type without errors." & vbCrLf & "3. Type without looking at the keyboard." & vbCrLf & "4. Improve your computing habits for better  ergonomics." & vbCrLf & "This mean you will be able to type your documents and emails much faster  with  fewer" & vbCrLf & " errors-- saving you lots of time and  making typing much more enjoyble.")
     End Sub
     ''' <summary>
-    ''' Shows one instruction slide in Panel1 in the manner of basicsTips, with its pictures on the right.
+    ''' Shows one instruction slide in Panel1, with its pictures on the right. Clears Panel1 first so
+    ''' that only one lesson's content is on screen at a time.
     ''' </summary>
     Private Sub showSlide(ByVal text As String, ByVal ParamArray pictures() As Image)
         Panel1.Controls.Clear()
