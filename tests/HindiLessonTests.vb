@@ -10,8 +10,9 @@ Public Class HindiLessonTests
         f.Button1.PerformClick()
         Pump()
         Dim menu = Program.Form4
-        menu.TabControl1.SelectedTab = menu.TabPage1
-        ClickLink(menu.TabPage1.Controls(link))
+        Dim target = menu.TabControl1.Controls.Find(link, True)(0)
+        menu.TabControl1.SelectedTab = target.Parent
+        ClickLink(target)
         Return Program.form6
     End Function
 
@@ -71,18 +72,15 @@ Public Class HindiLessonTests
 
     <Fact>
     Sub AltCodeCharacterShowsItsHintOnTheAltKey()
-        Start()
-        Dim lesson = Program.form6
-        lesson.MdiParent = Program.Form3
-        lesson.check = True
-        lesson.TextBox1.Text = "kªk"
-        lesson.Show()
-        Pump()
+        Dim lesson = OpenLesson("v4")
+        Dim text = lesson.RichTextBox1.Text
+        Dim at = text.IndexOf("Å"c)
+        Type(lesson.RichTextBox1, text.Substring(0, at - 1))
         Assert.Equal("", lesson.Label17.Text)
-        Press(lesson.RichTextBox1, "k"c)
-        Assert.Equal("To type this character press Alt + 0170", lesson.Label17.Text)
+        Press(lesson.RichTextBox1, text(at - 1))
+        Assert.Equal("To type this character press Alt + 0197", lesson.Label17.Text)
         Assert.Equal(Lit, lesson.Button58.BackColor)
-        Press(lesson.RichTextBox1, "ª"c)
+        Press(lesson.RichTextBox1, "Å"c)
         Assert.Equal("", lesson.Label17.Text)
         Assert.Equal(Rest, lesson.Button58.BackColor)
     End Sub
