@@ -222,8 +222,8 @@ Partial Public Class Form9
             End If
             ' speed keeps its negative value even when Label5 shows 0, so accuracy can come out
             ' negative here and is clamped to 0 below. With the numbers above, 24 / 25 * 100 = 96.
-            ' A gross speed rounded to 0 gives an accuracy of 0.
-            acc = If(wpm = 0, 0, (speed / wpm) * 100)
+            ' A gross speed rounded to 0 counts as 1 here, giving 0.
+            acc = (speed / Math.Max(wpm, 1)) * 100
             If (acc < 0) Then
                 Label7.Text = 0
             Else

@@ -268,8 +268,9 @@ Partial Public Class form11
             End If
 
             Dim x As Integer
-            ' x follows the sign of t, so it is clamped the same way; with no gross speed it stays 0.
-            If y > 0 Then x = CInt((t / y) * 100)
+            ' x follows the sign of t, so it is clamped the same way. A gross speed of 0
+            ' counts as 1 here, giving 0.
+            x = CInt((t / Math.Max(y, 1)) * 100)
             If (x < 0) Then
                 Label7.Text = 0
             Else

@@ -170,8 +170,9 @@ Partial Public Class form6
                 Label5.Text = correctword
             End If
 
-            ' Accuracy is net speed over gross speed: 9 and 10 give 90. A gross speed of 0 gives 0.
-            If speed > 0 Then accuracy = (correctword / speed) * 100
+            ' Accuracy is net speed over gross speed: 9 and 10 give 90. A gross speed of 0
+            ' counts as 1 here, giving 0.
+            accuracy = (correctword / Math.Max(speed, 1)) * 100
             If accuracy < 0 Then
                 Label7.Text = 0
             Else
