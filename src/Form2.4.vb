@@ -16,9 +16,10 @@ Partial Public Class Form2
     Private Function nhighliter()
         Dim c As Char
         ' The text is copied into a new array on every call, so the hint always follows the
-        ' current contents of the box. i must lie between 0 and the text length minus 1. With an
-        ' empty box no i is valid, and indexing throws IndexOutOfRangeException.
+        ' current contents of the box. i lies between 0 and the text length minus 1, or equals
+        ' the length once the last character is typed: then there is no key left to light.
         Dim chars() As Char = RichTextBox1.Text.ToCharArray()
+        If i = chars.Length Then Return 0
         c = chars(i)
         ' Asc gives the character code, and each Case below is such a code: 97 to 122 are a to z,
         ' 65 to 90 are A to Z, 48 to 57 are 0 to 9, 32 is the space, and the rest are punctuation.

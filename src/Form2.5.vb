@@ -155,11 +155,11 @@ Partial Public Class Form2
         Timer1.Start()
 
         ' The key is stored before it is checked. The returned count includes this key, so the
-        ' branch below runs while that count stays under the exercise length, and the else branch
-        ' handles the rest.
+        ' branch below runs while that count is at most the exercise length: the last character
+        ' is checked like any other. Once i is past it, the exercise is complete.
         Dim typedLength As Integer = Me.savetypedchar(e.KeyChar.ToString)
         Dim typeexample() As Char = RichTextBox1.Text.ToCharArray
-        If typedLength < typeexample.Length Then
+        If typedLength <= typeexample.Length Then
             If typeexample(i) = e.KeyChar Then
 
                 'kill the event
@@ -202,7 +202,8 @@ Partial Public Class Form2
 
                 result(wrongcount)
             End If
-        Else
+        End If
+        If i = typeexample.Length Then
 
             'congrates
             Timer1.Stop()

@@ -10,9 +10,10 @@ Partial Public Class Form7
         Dim currentChar As Char
         Dim chars() As Char
         chars = RichTextBox1.Text.ToCharArray
-        ' i must be from 0 to Text.Length - 1. An empty box, or i at or past the end of the text,
-        ' throws IndexOutOfRangeException. ToCharArray copies the whole text on every call, so
+        ' i is from 0 to Text.Length - 1, or equals Text.Length once the last character is typed:
+        ' then there is no key left to light. ToCharArray copies the whole text on every call, so
         ' each call costs time in proportion to the text length.
+        If i = chars.Length Then Return 0
         currentChar = chars(i)
         Dim code As Integer
         ' Asc returns the code in the system ANSI code page, which agrees with ASCII for the

@@ -229,9 +229,10 @@ Partial Public Class Form7
 
         End If
 
-        ' charlength is the number of keys stored so far. Once it reaches the passage length,
-        ' every further key only stops the timer and shows the completion message.
-        If Me.charlength < (a.Length) Then
+        ' i is the index of the character to check, so the last character is checked like any
+        ' other. Once i is past it, every key only stops the timer and shows the completion
+        ' message.
+        If i < (a.Length) Then
 
 
             ' e.Handled is set to True on a correct key so the typed character is not inserted
@@ -311,7 +312,8 @@ Partial Public Class Form7
 
             End If
 
-        Else
+        End If
+        If i = a.Length Then
             Timer1.Stop()
             MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
         End If

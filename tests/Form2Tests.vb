@@ -96,9 +96,14 @@ Public Class Form2Tests
         Dim lesson = OpenHomeRowLesson()
         Dim box = lesson.RichTextBox1
         Type(box, box.Text.Substring(0, box.Text.Length - 1))
-        Dim texts = Answering(Sub() Press(box, ";"c))
-        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."}, texts)
-        Assert.False(lesson.Timer1.Enabled)
         Assert.Empty(Answering(Sub() lesson.Button59.PerformClick()))
+        ' A wrong last key is crossed and counted like any other; the lesson goes on.
+        Assert.Empty(Answering(Sub() Press(box, "x"c)))
+        Assert.NotNull(lesson.Button52.Image)
+        Assert.True(lesson.Timer1.Enabled)
+        Dim times = box.Text.Count(Function(ch) ch = ";"c)
+        Dim texts = Answering(Sub() Press(box, ";"c))
+        Assert.Equal({"You have typing problem in " & vbCrLf & ";=" & CInt(100 / times) & "% " & vbCrLf, "Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."}, texts)
+        Assert.False(lesson.Timer1.Enabled)
     End Sub
 End Class

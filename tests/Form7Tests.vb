@@ -102,8 +102,14 @@ Public Class Form7Tests
         Assert.Equal("0", story.Label7.Text)
         Dim text = box.Text
         Type(box, text.Substring(5, text.Length - 6))
+        Dim done = "Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."
+        ' A wrong last key is crossed like any other before the passage is done.
+        Assert.Equal({done}, Answering(Sub() Press(box, "x"c)))
+        Assert.NotNull(story.Button52.Image)
+        ' Stepped back, the right last key finishes it.
+        Press(box, ChrW(8))
         Dim texts = Answering(Sub() Press(box, text.Last()))
-        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."}, texts)
+        Assert.Equal({done}, texts)
         Assert.False(story.Timer1.Enabled)
     End Sub
 End Class
