@@ -293,9 +293,7 @@ Partial Public Class Form7
                     If Asc(e.KeyChar) = 8 Then
                         wrongcount = wrongcount - 1
                     Else
-                        ' With backspace blocked, a wrong key adds a second count on top of the
-                        ' one above, so each wrong key adds 2 to wrongcount.
-                        wrongcount = wrongcount + 1
+                        ' With backspace blocked, a wrong key counts once, as with it allowed.
                         RichTextBox1.Select(i + 0, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)

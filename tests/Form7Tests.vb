@@ -78,11 +78,11 @@ Public Class Form7Tests
         Assert.Equal("Enable backspace", story.Button61.Text)
         Press(box, ChrW(8))
         Assert.Equal(5, box.SelectionStart)
-        ' With backspace off a wrong key counts twice: six keys, three wrong.
+        ' With backspace off a wrong key counts once, too: six keys, two wrong.
         Press(box, "z"c)
         Assert.Equal("72", story.Label3.Text)
-        Assert.Equal("36", story.Label5.Text)
-        Assert.Equal("50", story.Label7.Text)
+        Assert.Equal("48", story.Label5.Text)
+        Assert.Equal("67", story.Label7.Text)
         story.Button61.PerformClick()
         Assert.Equal("Disable backspace", story.Button61.Text)
     End Sub
