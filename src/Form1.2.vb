@@ -180,8 +180,8 @@ Partial Public Class Form1
 
                 End If
 
-                ' A LinkLabel is also a Label, so it passes through both this block and the Label
-                ' block below.
+                ' A LinkLabel is also a Label: it is scaled in this block only, and the Label
+                ' block below leaves it out, so it is not scaled twice.
                 If TypeOf CtlArray(count) Is LinkLabel Then
 
                     CtlArray(count).autosize = False
@@ -226,7 +226,7 @@ Partial Public Class Form1
 
                 End If
 
-                If TypeOf CtlArray(count) Is Label Then
+                If TypeOf CtlArray(count) Is Label And Not TypeOf CtlArray(count) Is LinkLabel Then
 
                     CtlArray(count).autosize = False
 

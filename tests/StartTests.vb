@@ -29,6 +29,13 @@ Public Class StartTests
         Assert.True(menu.Visible)
         Assert.False(f.Panel1.Visible)
         Assert.Equal(TabDrawMode.OwnerDrawFixed, menu.TabControl1.DrawMode)
+        ' A link is scaled from its designed size once, like any label: at 1280 x 1024 it only
+        ' gains the one pixel of width.
+        Using designed As New ixralin.Form1()
+            Dim link = designed._1the_home_row_keys
+            Assert.Equal(CInt(link.Width * CSng(Screen.PrimaryScreen.Bounds.Width / 1280) + 1), menu._1the_home_row_keys.Width)
+            Assert.Equal(link.Font.Size * CSng(Screen.PrimaryScreen.Bounds.Height / 1024), menu._1the_home_row_keys.Font.Size)
+        End Using
         ' The caption of a tab is drawn in its page's colour.
         Using picture As New Bitmap(200, 40), g = Graphics.FromImage(picture)
             g.Clear(Color.White)
