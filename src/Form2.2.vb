@@ -420,7 +420,7 @@ Partial Public Class Form2
             Case 66
                 Call clearpicture()
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 
@@ -455,7 +455,7 @@ Partial Public Class Form2
             Case 71
                 Call clearpicture()
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 

@@ -367,7 +367,7 @@ Partial Public Class Form2
                 PictureBox2.Image = My.Resources.right5
             Case 66
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 67
@@ -392,7 +392,7 @@ Partial Public Class Form2
                 PictureBox2.Image = My.Resources.right5
             Case 71
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 72

@@ -342,7 +342,7 @@ Partial Public Class Form7
                     PictureBox2.Image = My.Resources.cs2
                 End If
             ' Uppercase 'A' to 'Z' are cases 33 to 58 (ASCII 65 to 90). Each lights the same key
-            ' button as its lowercase case, which is 32 higher, plus a Shift button. Usually, keys
+            ' button as its lowercase case, which is 32 higher, plus a Shift button. Keys
             ' with a left-hand finger picture pair with Button43 and right5, and right-hand keys
             ' pair with Button54 and left5.
             Case 33
@@ -352,7 +352,7 @@ Partial Public Class Form7
                 PictureBox2.Image = My.Resources.right5
             Case 34
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 35
@@ -377,7 +377,7 @@ Partial Public Class Form7
                 PictureBox2.Image = My.Resources.right5
             Case 39
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 40

@@ -376,7 +376,7 @@ Partial Public Class Form7
             Case 34
                 clearpicture()
                 PictureBox1.Image = My.Resources.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.Resources.right5
             Case 35
@@ -406,7 +406,7 @@ Partial Public Class Form7
             Case 39
                 clearpicture()
                 PictureBox1.Image = My.Resources.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.Resources.right5
             Case 40
