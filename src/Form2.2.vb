@@ -188,6 +188,7 @@ Partial Public Class Form2
             Case 37
                 Call clearpicture()
                 PictureBox1.Image = My.Resources.left2
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button10.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 

@@ -179,6 +179,7 @@ Partial Public Class Form7
             Case 5
                 clearpicture()
                 PictureBox1.Image = My.Resources.Resources.left2
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button10.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.Resources.right5
             ' 62, 6, 10, 8, 9 and 11 are '^', '&', '*', '(', ')' and '+'. Each lights the button
