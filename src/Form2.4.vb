@@ -534,14 +534,14 @@ Partial Public Class Form2
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             ' ';' (59) and ':' (58) share Button32; only ':' adds Button54.
             Case 59
                 PictureBox2.Image = My.Resources.right5
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             Case 45
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 

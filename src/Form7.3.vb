@@ -519,14 +519,14 @@ Partial Public Class Form7
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             Case 27
                 PictureBox2.Image = My.Resources.right5
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             ' Case 13 is '-' (45). '_' in case 63 lights the same Button6 together with Button54.
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
         End Select

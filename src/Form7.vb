@@ -569,7 +569,7 @@ Partial Public Class Form7
                 PictureBox1.Image = My.Resources.Resources.left5
             ' 26 is ':' (58) and 27 is ';' (59); both are on Button32, and only ':' adds shift.
             Case 26
-                PictureBox2.Image = My.Resources.Resources.right4
+                PictureBox2.Image = My.Resources.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.Resources.left5
@@ -579,7 +579,7 @@ Partial Public Class Form7
                 PictureBox1.Image = My.Resources.Resources.cs1
             ' 13 is '-' (45) and 63 is '_' (95); both are on Button6, and only '_' adds shift.
             Case 13
-                PictureBox2.Image = My.Resources.Resources.right4
+                PictureBox2.Image = My.Resources.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.Resources.cs1
             Case 63
