@@ -131,10 +131,9 @@ Partial Public Class Form2
 
                 If TypeOf CtlArray(i) Is System.Windows.Forms.Button Then
 
-                    ' Buttons are rebuilt from the font already scaled above, so their size is
-                    ' scaled twice, gains one point and becomes bold: 10 pt at Yratio 1.05 gives
-                    ' 10.5, then about 12.03.
-                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, (CtlArray(i).Font.Size * Yratio) + 1, FontStyle.Bold)
+                    ' Buttons are rebuilt from the font already scaled above, one point larger
+                    ' and bold: 10 pt at Yratio 1.05 gives 10.5, then 11.5.
+                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CtlArray(i).Font.Size + 1, FontStyle.Bold)
 
                 End If
 

@@ -149,7 +149,7 @@ Partial Public Class Form7
                 If TypeOf CtlArray(j) Is Button Then
 
                     ' Buttons get the scaled font plus one point, in bold.
-                    CtlArray(j).Font = New Font(CtlArray(j).Font.Name.ToString, CType(CtlArray(j).Font.Size * Yratio + 1, Single), FontStyle.Bold)
+                    CtlArray(j).Font = New Font(CtlArray(j).Font.Name.ToString, CType(CtlArray(j).Font.Size + 1, Single), FontStyle.Bold)
                 End If
             End If
 
