@@ -5,10 +5,13 @@ Partial Public Class Form1
         showSlide("1. Basic Tips For Touch Typing " & vbCrLf & "Touch typing is a technique for typing quicker and more accurately with all ten fingers without ever having to look at the keyboard." & vbCrLf & "After completing the typing course  you will know how to:-" & vbCrLf & "1. Type faster with all ten fingers ." & vbCrLf & "2. Type without errors." & vbCrLf & "3. Type without looking at the keyboard." & vbCrLf & "4. Improve your computing habits for better  ergonomics." & vbCrLf & "This mean you will be able to type your documents and emails much faster  with  fewer" & vbCrLf & " errors-- saving you lots of time and  making typing much more enjoyble.")
     End Sub
     ''' <summary>
-    ''' Shows one instruction slide in Panel1, with its pictures on the right. Clears Panel1 first so
-    ''' that only one lesson's content is on screen at a time.
+    ''' Shows one instruction slide in Panel1, with its pictures on the right. Disposes and clears the
+    ''' last slide's controls first so that only one lesson's content is on screen at a time.
     ''' </summary>
     Private Sub showSlide(ByVal text As String, ByVal ParamArray pictures() As Image)
+        For Each old As Control In New ArrayList(Panel1.Controls)
+            old.Dispose()
+        Next
         Panel1.Controls.Clear()
         Dim slide As New RichTextBox
         slide.Height = 400
