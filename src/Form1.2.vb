@@ -449,7 +449,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If System.IO.Path.GetExtension(OpenFileDialog1.FileName) = ".txt" Then
+            If System.IO.Path.GetExtension(OpenFileDialog1.FileName).ToLower() = ".txt" Then
                 Me.TabControl1.Hide()
                 Form8.MdiParent = Form3
                 Form8.TextBox1.Text = System.IO.File.ReadAllText(OpenFileDialog1.FileName)
