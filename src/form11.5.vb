@@ -194,9 +194,6 @@ Partial Public Class form11
 
                             wrongcount -= 1
                         Else
-                            ' In this mode each wrong key adds two to wrongcount, once above and
-                            ' once here.
-                            wrongcount += 1
                             RichTextBox1.Select(i + 0, 1)
                             RichTextBox1.SelectionBackColor = Color.Red
                             RichTextBox1.Select(i + 1, 1)

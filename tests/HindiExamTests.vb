@@ -101,4 +101,14 @@ Public Class HindiExamTests
         Assert.Contains("s & 33", report)
         Assert.Contains("S & 20", report)
     End Sub
+
+    <Fact>
+    Sub WithBackspaceOffAWrongKeyCountsOnce()
+        Dim exam = OpenExam(1)
+        exam.Button63.PerformClick()               ' backspace off
+        Press(exam.RichTextBox1, "f"c)
+        Tick(exam.Timer1)
+        Type(exam.RichTextBox1, "xlku")            ' one wrong key of five counts once
+        Assert.Equal({"60", "48", "80"}, {exam.Label3.Text, exam.Label5.Text, exam.Label7.Text})
+    End Sub
 End Class
