@@ -578,7 +578,7 @@ Partial Public Class form11
 
             Case 34 'B
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 
@@ -604,7 +604,7 @@ Partial Public Class form11
                 PictureBox2.Image = My.Resources.right5
             Case 39 'G
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             ' Cases 40 to 58 are the capitals H to Z in order (codes 72 to 90). Each one lights

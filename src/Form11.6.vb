@@ -432,8 +432,8 @@ Partial Public Class form11
             Case 0
                 Button55.BackColor = Color.FromArgb(186, 208, 246)
 
-            ' The uppercase letters "A" to "Z" (65 to 90) fall on cases 33 to 58. A, C, D, E, F,
-            ' Q, R, S, T, V, W, X and Z colour Button43, and the rest colour Button54.
+            ' The uppercase letters "A" to "Z" (65 to 90) fall on cases 33 to 58. A, B, C, D, E,
+            ' F, G, Q, R, S, T, V, W, X and Z colour Button43, and the rest colour Button54.
             Case 33
                 blink2 = False
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
@@ -444,7 +444,7 @@ Partial Public Class form11
 
             Case 34
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button49.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button49.Text = "  B    b"
@@ -485,7 +485,7 @@ Partial Public Class form11
 
             Case 39
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button37.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button37.Text = " G   g"

@@ -32,8 +32,8 @@ Partial Public Class form11
         ' cases can be reordered freely. A second case for the same code would never run.
         Select Case True
             ' A shifted character resets a Shift key as well as its character key. "~ ! @ # $ %"
-            ' and the letters A C D E F Q R S T V W X Z reset Button43. Every other shifted
-            ' character, including "{", B and G, resets Button54. This split has to match the one
+            ' and the letters A B C D E F G Q R S T V W X Z reset Button43. Every other shifted
+            ' character, including "{", resets Button54. This split has to match the one
             ' used when the keys were highlighted.
             Case code = 123
                 ' blink2 is cleared in every branch for a printable ASCII character except space;
@@ -377,7 +377,7 @@ Partial Public Class form11
                 Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 66
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button49.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button49.Text = "  B    b"
                 Button49.BackColor = Color.FromArgb(186, 208, 246)
@@ -407,7 +407,7 @@ Partial Public Class form11
                 Button41.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 71
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button37.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button37.Text = " G   g"
                 Button37.BackColor = Color.FromArgb(186, 208, 246)

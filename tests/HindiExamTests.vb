@@ -103,12 +103,19 @@ Public Class HindiExamTests
     End Sub
 
     <Fact>
-    Sub WithBackspaceOffAWrongKeyCountsOnce()
+    Sub WithBackspaceOffAWrongKeyCountsOnceAndCapitalBTakesTheRightShift()
         Dim exam = OpenExam(1)
         exam.Button63.PerformClick()               ' backspace off
+        Dim text = exam.RichTextBox1.Text
+        Dim b = text.IndexOf("B"c)
         Press(exam.RichTextBox1, "f"c)
         Tick(exam.Timer1)
         Type(exam.RichTextBox1, "xlku")            ' one wrong key of five counts once
         Assert.Equal({"60", "48", "80"}, {exam.Label3.Text, exam.Label5.Text, exam.Label7.Text})
+        Type(exam.RichTextBox1, text.Substring(5, b - 5))
+        Assert.True(IsLit(exam.Button43))          ' B is a left-hand capital: the right Shift
+        Assert.False(IsLit(exam.Button54))
+        Press(exam.RichTextBox1, "B"c)
+        Assert.False(IsLit(exam.Button43))
     End Sub
 End Class
