@@ -104,7 +104,8 @@ Partial Public Class form11
                         RichTextBox1.Select(i + 0, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j -= 1
-                        ehighlighter()
+                        ' Once the last character is done, no key at i + 1 is lit.
+                        If i + 1 < charArrary.Length Then ehighlighter()
                         nhighliter()
                     End If
                 Else
@@ -119,9 +120,9 @@ Partial Public Class form11
                 End If
             End If
 
-            ' charlength counts recorded keys including this one; the exercise ends once it
-            ' reaches the length of the text.
-            If (charlength < charArrary.Length) Then
+            ' Every character up to the last one is compared; the exercise ends once i has
+            ' passed the last character.
+            If (i < charArrary.Length) Then
                 ' A backspace also reaches this comparison, after i has already moved back.
                 If charArrary(i) = e.KeyChar Then 'CHARACTER IS CORRECT
                     e.Handled = True
@@ -156,7 +157,7 @@ Partial Public Class form11
 
                     i = i + 1
                     dehighlighter()
-                    nhighliter()
+                    If i < charArrary.Length Then nhighliter()
 
                     ' The wrongcount argument is not used by result; it reads the field.
                     Call result(wrongcount)
@@ -185,7 +186,7 @@ Partial Public Class form11
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
                             dehighlighter()
-                            nhighliter()
+                            If i < charArrary.Length Then nhighliter()
                         End If
 
                     ElseIf back = False Then
@@ -200,7 +201,7 @@ Partial Public Class form11
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
                             dehighlighter()
-                            nhighliter()
+                            If i < charArrary.Length Then nhighliter()
                         End If
 
                     End If
@@ -208,7 +209,8 @@ Partial Public Class form11
                     Call result(wrongcount)
                 End If
 
-            Else
+            End If
+            If (i >= charArrary.Length) Then
                 blink2 = False
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

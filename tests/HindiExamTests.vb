@@ -103,7 +103,7 @@ Public Class HindiExamTests
     End Sub
 
     <Fact>
-    Sub WithBackspaceOffAWrongKeyCountsOnceAndCapitalBTakesTheRightShift()
+    Sub WithBackspaceOffAWrongKeyCountsOnceCapitalBTakesTheRightShiftAndTheLastKeyIsScored()
         Dim exam = OpenExam(1)
         exam.Button63.PerformClick()               ' backspace off
         Dim text = exam.RichTextBox1.Text
@@ -117,5 +117,15 @@ Public Class HindiExamTests
         Assert.False(IsLit(exam.Button54))
         Press(exam.RichTextBox1, "B"c)
         Assert.False(IsLit(exam.Button43))
+        Type(exam.RichTextBox1, text.Substring(b + 1, text.Length - b - 2))
+        Dim texts = Answering(Sub() Press(exam.RichTextBox1, "x"c))   ' wrong on the last "A"
+        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."}, texts)
+        Assert.NotNull(exam.Button52.Image)
+        exam.Button63.PerformClick()               ' backspace on: back to the last "A", no message
+        Assert.Empty(Answering(Sub() Press(exam.RichTextBox1, ChrW(8))))
+        Assert.True(IsLit(exam.Button29))
+        exam.Button61.PerformClick()
+        Pump()
+        Assert.Contains("A & 50", Program.Dialog2.RichTextBox1.Text)
     End Sub
 End Class
