@@ -778,13 +778,13 @@ Partial Public Class form11
                 PictureBox1.Image = My.Resources.left5
 
 
-            ' Case 26 ':' (58) and Case 27 ';' (59) share Button32. Only the colon adds Button54,
-            ' yet it still shows cs1 rather than left5 on PictureBox1.
+            ' Case 26 ':' (58) and Case 27 ';' (59) share Button32. Only the colon adds Button54
+            ' and shows left5 on PictureBox1.
             Case 26
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             Case 27
                 PictureBox2.Image = My.Resources.right5
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
@@ -793,7 +793,7 @@ Partial Public Class form11
 
             ' Case 13 is '-' (45). It lights Button6, the same button Case 63 '_' uses.
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
         End Select
