@@ -89,9 +89,7 @@ Partial Public Class form11
 
             Case 17
                 blink2 = False
-                ' Button14 gets size 15 here but size 13 in the "!" case, so its caption size
-                ' depends on which character last highlighted it.
-                Button14.Font = New Font("Kruti Dev 011", 15, FontStyle.Bold)
+                Button14.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button14.Text = "   !     1"
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
 
@@ -183,10 +181,7 @@ Partial Public Class form11
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button12.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                ' Button12 gets "  #     3" here but "  #    3" in the "3" case, so its spacing
-                ' differs by which character lit it. Button11 differs the same way between the "$"
-                ' and "4" cases.
-                Button12.Text = "  #     3"
+                Button12.Text = "  #    3"
                 Button12.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 4
@@ -194,7 +189,7 @@ Partial Public Class form11
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button11.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                Button11.Text = "  $     4"
+                Button11.Text = "  $    4"
                 Button11.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 5

@@ -89,7 +89,7 @@ Partial Public Class form11
                 Button9.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 49
                 blink2 = False
-                Button14.Font = New Font("Kruti Dev 011", 15, FontStyle.Bold)
+                Button14.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button14.Text = "   !     1"
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 50
@@ -166,13 +166,13 @@ Partial Public Class form11
                 blink2 = False
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button12.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                Button12.Text = "  #     3"
+                Button12.Text = "  #    3"
                 Button12.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 36
                 blink2 = False
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button11.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                Button11.Text = "  $     4"
+                Button11.Text = "  $    4"
                 Button11.BackColor = Color.FromArgb(186, 208, 246)
             Case code = 37
                 blink2 = False
