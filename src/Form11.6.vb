@@ -89,9 +89,7 @@ Partial Public Class form11
 
             Case 17
                 blink2 = False
-                ' Button14 gets size 15 here but size 13 in the "!" case, so its caption size
-                ' depends on which character last highlighted it.
-                Button14.Font = New Font("Kruti Dev 011", 15, FontStyle.Bold)
+                Button14.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button14.Text = "   !     1"
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
 
@@ -183,10 +181,7 @@ Partial Public Class form11
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button12.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                ' Button12 gets "  #     3" here but "  #    3" in the "3" case, so its spacing
-                ' differs by which character lit it. Button11 differs the same way between the "$"
-                ' and "4" cases.
-                Button12.Text = "  #     3"
+                Button12.Text = "  #    3"
                 Button12.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 4
@@ -194,7 +189,7 @@ Partial Public Class form11
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button11.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
-                Button11.Text = "  $     4"
+                Button11.Text = "  $    4"
                 Button11.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 5
@@ -432,8 +427,8 @@ Partial Public Class form11
             Case 0
                 Button55.BackColor = Color.FromArgb(186, 208, 246)
 
-            ' The uppercase letters "A" to "Z" (65 to 90) fall on cases 33 to 58. A, C, D, E, F,
-            ' Q, R, S, T, V, W, X and Z colour Button43, and the rest colour Button54.
+            ' The uppercase letters "A" to "Z" (65 to 90) fall on cases 33 to 58. A, B, C, D, E,
+            ' F, G, Q, R, S, T, V, W, X and Z colour Button43, and the rest colour Button54.
             Case 33
                 blink2 = False
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
@@ -444,7 +439,7 @@ Partial Public Class form11
 
             Case 34
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button49.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button49.Text = "  B    b"
@@ -485,7 +480,7 @@ Partial Public Class form11
 
             Case 39
                 blink2 = False
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
 
                 Button37.Font = New Font("Kruti Dev 011", 13, FontStyle.Bold)
                 Button37.Text = " G   g"

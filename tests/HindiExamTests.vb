@@ -101,4 +101,31 @@ Public Class HindiExamTests
         Assert.Contains("s & 33", report)
         Assert.Contains("S & 20", report)
     End Sub
+
+    <Fact>
+    Sub WithBackspaceOffAWrongKeyCountsOnceCapitalBTakesTheRightShiftAndTheLastKeyIsScored()
+        Dim exam = OpenExam(1)
+        exam.Button63.PerformClick()               ' backspace off
+        Dim text = exam.RichTextBox1.Text
+        Dim b = text.IndexOf("B"c)
+        Press(exam.RichTextBox1, "f"c)
+        Tick(exam.Timer1)
+        Type(exam.RichTextBox1, "xlku")            ' one wrong key of five counts once
+        Assert.Equal({"60", "48", "80"}, {exam.Label3.Text, exam.Label5.Text, exam.Label7.Text})
+        Type(exam.RichTextBox1, text.Substring(5, b - 5))
+        Assert.True(IsLit(exam.Button43))          ' B is a left-hand capital: the right Shift
+        Assert.False(IsLit(exam.Button54))
+        Press(exam.RichTextBox1, "B"c)
+        Assert.False(IsLit(exam.Button43))
+        Type(exam.RichTextBox1, text.Substring(b + 1, text.Length - b - 2))
+        Dim texts = Answering(Sub() Press(exam.RichTextBox1, "x"c))   ' wrong on the last "A"
+        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."}, texts)
+        Assert.NotNull(exam.Button52.Image)
+        exam.Button63.PerformClick()               ' backspace on: back to the last "A", no message
+        Assert.Empty(Answering(Sub() Press(exam.RichTextBox1, ChrW(8))))
+        Assert.True(IsLit(exam.Button29))
+        exam.Button61.PerformClick()
+        Pump()
+        Assert.Contains("A & 50", Program.Dialog2.RichTextBox1.Text)
+    End Sub
 End Class
