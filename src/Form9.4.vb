@@ -9,10 +9,11 @@ Partial Public Class Form9
     Private Function nhighliter()
         Dim rc As Char
         Dim n As Char()
-        ' ToCharArray copies the whole text on every call. Indexing the copy needs 0 <= i <
-        ' Text.Length. An empty box, or i at or past the end, throws IndexOutOfRangeException
-        ' here.
+        ' ToCharArray copies the whole text on every call. i lies between 0 and Text.Length - 1,
+        ' or equals Text.Length once the last character is typed: then there is no key left to
+        ' light.
         n = RichTextBox1.Text.ToCharArray
+        If i = n.Length Then Return 0
         rc = n(i)
         ' Only codes 32 to 126 appear below. A tab, a line break or any other character matches no
         ' Case and leaves every picture and button as it was.

@@ -155,8 +155,9 @@ Partial Public Class Form9
         End If
         str = RichTextBox2.Text + e.KeyChar.ToString
         charlength = savetypedchar(e.KeyChar.ToString)
-        ' The exercise ends once charlength reaches the length of the passage.
-        If charlength < typestring2.Length Then
+        ' charlength counts this key too, so the last character is checked like any other; once
+        ' i is past it, the exercise is over.
+        If charlength <= typestring2.Length Then
             If typestring2(i) = e.KeyChar Then
                 ' A right key is swallowed and the passage's character appended in its place.
                 e.Handled = True
@@ -183,7 +184,8 @@ Partial Public Class Form9
                 nhighliter()
                 result(wrongcount)
             End If
-        Else
+        End If
+        If i = typestring2.Length Then
             ' The exercise is over: like "Time up", the box takes no more keys.
             Timer1.Stop()
             RichTextBox2.Enabled = False

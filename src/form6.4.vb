@@ -14,8 +14,9 @@ Partial Public Class form6
         ' ToCharArray copies the whole text on each call, so the cost grows with the length of the
         ' practice text.
         Dim chars As Char() = RichTextBox1.Text.ToCharArray()
-        ' i must lie between 0 and Length - 1. An empty RichTextBox1, or i at or past the end,
-        ' throws IndexOutOfRangeException here before anything on screen changes.
+        ' i lies between 0 and Length - 1, or equals Length once the last character is typed:
+        ' then there is no key left to light.
+        If i = chars.Length Then Return 0
         Dim ch As Char = chars(i)
         ' Asc returns the code in the system ANSI code page, not the Unicode code point. The Alt +
         ' 0 codes shown below therefore follow that code page, and the same character can fall

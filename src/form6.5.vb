@@ -42,9 +42,10 @@ Partial Public Class form6
                 charlength = savetypedchar(e.KeyChar.ToString)
             End If
         End If
-        ' The exercise ends once the recorded key count reaches the text length. For a
-        ' 10-character text, the tenth recorded key shows the completion message.
-        If charlength < myarray.Length Then
+        ' i is the index of the character to check, so the last character is checked like any
+        ' other. For a 10-character text, the tenth key is checked and then the completion
+        ' message follows.
+        If i < myarray.Length Then
             If myarray(i) = e.KeyChar Then
                 e.Handled = True
                 blink2 = False
@@ -121,7 +122,8 @@ Partial Public Class form6
 
             End If
 
-        Else
+        End If
+        If i = myarray.Length Then
             blink2 = False
             ' Stopping the timer freezes both the clock and inc, so later figures use the final
             ' time.
