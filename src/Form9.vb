@@ -174,11 +174,8 @@ Partial Public Class Form9
                 wrongchar(p) = typestring2(i)
                 p = p + 1
                 showcross(e.KeyChar.ToString)
+                ' A mistake counts once, whether backspace is on or off.
                 wrongcount = wrongcount + 1
-                ' With backspace off a mistake cannot be mended and counts twice, as in Form8.
-                If back = False Then
-                    wrongcount = wrongcount + 1
-                End If
                 i = i + 1
                 dehighlighter()
                 nhighliter()

@@ -104,9 +104,7 @@ Partial Public Class form6
                     If Asc(e.KeyChar) = Keys.Back Then
                         wrongcount -= 1
                     Else
-                        ' With backspace off, a wrong key adds two to wrongcount in total, one
-                        ' above and one here.
-                        wrongcount += 1
+                        ' The wrong key was counted once above, as with backspace on.
                         RichTextBox1.Select(i + 0, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
