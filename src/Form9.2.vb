@@ -166,6 +166,7 @@ Partial Public Class Form9
             Case 5
                 clearpicture()
                 PictureBox1.Image = left2
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button10.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = right5
             ' '^' (94) is case 62, '&' (38) is case 6, '*' (42) is case 10 and '(' (40) is case 8.
@@ -363,7 +364,7 @@ Partial Public Class Form9
             Case 34
                 clearpicture()
                 PictureBox1.Image = left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = right5
             Case 35
@@ -393,7 +394,7 @@ Partial Public Class Form9
             Case 39
                 clearpicture()
                 PictureBox1.Image = left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = right5
             Case 40

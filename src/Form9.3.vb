@@ -257,7 +257,7 @@ Partial Public Class Form9
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case 34
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button49.BackColor = Color.FromArgb(186, 208, 246)
             Case 35
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
@@ -273,7 +273,7 @@ Partial Public Class Form9
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button41.BackColor = Color.FromArgb(186, 208, 246)
             Case 39
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button37.BackColor = Color.FromArgb(186, 208, 246)
             Case 40
                 Button54.BackColor = Color.FromArgb(186, 208, 246)

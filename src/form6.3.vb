@@ -534,7 +534,7 @@ Partial Public Class form6
 
             Case 65
 
-                ' Q, W, E, R, T, A, S, D, F, Z, X, C and V reset Button43. B, G, H, Y, U, I, O, P,
+                ' Q, W, E, R, T, A, S, D, F, G, Z, X, C, V and B reset Button43. H, Y, U, I, O, P,
                 ' J, K, L, N and M reset Button54. Keep each letter paired with the same Shift
                 ' button that was lit for it.
                 blink2 = False
@@ -550,7 +550,7 @@ Partial Public Class form6
 
                 blink2 = False
 
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button49.Font = New Font("Kruti Dev 011", 13.0, FontStyle.Bold)
                 Button49.Text = "  B    b"
                 Button49.BackColor = Color.FromArgb(186, 208, 246)
@@ -605,7 +605,7 @@ Partial Public Class form6
 
                 blink2 = False
 
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button37.Font = New Font("Kruti Dev 011", 13.0, FontStyle.Bold)
                 Button37.Text = " G   g"
                 Button37.BackColor = Color.FromArgb(186, 208, 246)

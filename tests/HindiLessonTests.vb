@@ -71,6 +71,27 @@ Public Class HindiLessonTests
     End Sub
 
     <Fact>
+    Sub CapitalGLightsTheRightShiftAndTheLastKeyIsScoredOnceWithBackspaceOff()
+        Dim lesson = OpenLesson("bshift")
+        Dim text = lesson.RichTextBox1.Text
+        Dim g = text.IndexOf("G"c)
+        lesson.Button63.PerformClick()
+        Assert.Equal("Enable backspace", lesson.Button63.Text)
+        Type(lesson.RichTextBox1, text.Substring(0, g))
+        ' G is a left-hand key: the right Shift is lit, and put back once G is typed.
+        Assert.Equal({Lit, Lit, Rest}, {lesson.Button37.BackColor, lesson.Button43.BackColor, lesson.Button54.BackColor})
+        Press(lesson.RichTextBox1, "G"c)
+        Assert.Equal({Rest, Lit}, {lesson.Button43.BackColor, lesson.Button54.BackColor})
+        Tick(lesson.Timer1)
+        Type(lesson.RichTextBox1, text.Substring(g + 1, text.Length - g - 2))
+        ' A wrong last key is crossed and counted once (one tick: net = (keys - 1) / 5 * 60).
+        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."},
+                     Answering(Sub() Press(lesson.RichTextBox1, "x"c)))
+        Assert.NotNull(lesson.Button52.Image)
+        Assert.Equal(((text.Length - 1) * 12).ToString, lesson.Label5.Text)
+    End Sub
+
+    <Fact>
     Sub AltCodeCharacterShowsItsHintOnTheAltKey()
         Dim lesson = OpenLesson("v4")
         Dim text = lesson.RichTextBox1.Text

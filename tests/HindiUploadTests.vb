@@ -19,10 +19,10 @@ Public Class HindiUploadTests
         Return Answering(Sub() Choosing(menu.OpenFileDialog1, path, Sub() menu.Button6.PerformClick()))
     End Function
 
-    Private Function Exam(ByVal minutes As Integer) As ixralin.Form9
+    Private Function Exam(ByVal minutes As Integer, Optional ByVal text As String = Passage) As ixralin.Form9
         Start()
         Dim t = Program.Form9
-        t.TextBox1.Text = Passage
+        t.TextBox1.Text = text
         t.check = True
         t.ttt = minutes
         t.Show()
@@ -93,6 +93,25 @@ Public Class HindiUploadTests
         Assert.True(Press(t.RichTextBox2, ChrW(8)).Handled)
         Press(t.RichTextBox2, "e"c)
         Assert.Equal("jke", t.RichTextBox2.Text)
+    End Sub
+
+    <Fact>
+    Sub PercentAndCapitalGLightTheRightShiftAndTheLastKeyIsScoredOnceWithBackspaceOff()
+        ' % and G are left-hand keys: the right Shift is lit for them, and put back once typed.
+        Dim t = Exam(1, "%5")
+        Assert.Equal({Lit, Lit, Rest}, {t.Button10.BackColor, t.Button43.BackColor, t.Button54.BackColor})
+        t = Exam(1, "Gk " & Passage)
+        Assert.Equal({Lit, Lit, Rest}, {t.Button37.BackColor, t.Button43.BackColor, t.Button54.BackColor})
+        Press(t.RichTextBox2, "G"c)
+        Assert.Equal({Rest, Lit}, {t.Button43.BackColor, t.Button40.BackColor})
+        t.Button61.PerformClick()
+        Tick(t.Timer1)
+        Type(t.RichTextBox2, "k " & Passage.Substring(0, Passage.Length - 1))
+        ' A wrong last key is crossed and counted once (one tick: net = (23 - 5) / 5 * 60).
+        Assert.Equal({"Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."},
+                     Answering(Sub() Press(t.RichTextBox2, "x"c)))
+        Assert.NotNull(t.Button52.Image)
+        Assert.Equal("216", t.Label5.Text)
     End Sub
 
     <Fact>
