@@ -554,7 +554,7 @@ Partial Public Class Form9
                 PictureBox1.Image = left5
             ' ':' (58) is case 26 and ';' (59) is case 27. Both use Button32.
             Case 26
-                PictureBox2.Image = right4
+                PictureBox2.Image = right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = left5
@@ -564,7 +564,7 @@ Partial Public Class Form9
                 PictureBox1.Image = cs1
             ' '-' (45) is case 13 and '_' (95) is case 63. Both use Button6.
             Case 13
-                PictureBox2.Image = right4
+                PictureBox2.Image = right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = cs1
             Case 63

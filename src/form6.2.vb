@@ -881,7 +881,7 @@ Partial Public Class form6
                 PictureBox1.Image = My.Resources.left5
 
             Case 58 'S. 
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.left5
@@ -892,7 +892,7 @@ Partial Public Class form6
                 PictureBox1.Image = My.Resources.cs1
 
             Case 45 '.da
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 

@@ -732,7 +732,7 @@ Partial Public Class form6
                 PictureBox1.Image = My.Resources.cs1
             ' '-' (45) is case 13 and shares Button6 with '_' (case 63).
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
 
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
