@@ -333,10 +333,9 @@ Partial Public Class Form4
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim filetype As String = System.IO.Path.GetExtension(OpenFileDialog1.FileName)
 
-            ' This is an exact string comparison against the extension. Under the default binary
-            ' comparison, ".TXT" is rejected, and a file with no extension yields an empty string
-            ' and is rejected too.
-            If filetype = ".txt" Then
+            ' The extension is compared in lower case, so ".TXT" is accepted as well. A file with
+            ' no extension yields an empty string and is rejected.
+            If filetype.ToLower() = ".txt" Then
                 ' The return value of readfile1 is ignored here.
                 readfile1(OpenFileDialog1.FileName)
             Else
