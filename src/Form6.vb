@@ -127,7 +127,7 @@ Partial Public Class form6
                 ' Buttons get one extra point.
                 CtlArray(CtlNdx).Font = New Font(CtlArray(CtlNdx).Font.Name.ToString, CtlArray(CtlNdx).Font.Size * Yratio, FontStyle.Bold)
                 If TypeOf CtlArray(CtlNdx) Is Button Then
-                    CtlArray(CtlNdx).Font = New Font(CtlArray(CtlNdx).Font.Name.ToString, (CtlArray(CtlNdx).Font.Size * Yratio) + 1, FontStyle.Bold)
+                    CtlArray(CtlNdx).Font = New Font(CtlArray(CtlNdx).Font.Name.ToString, CtlArray(CtlNdx).Font.Size + 1, FontStyle.Bold)
                 End If
             End If
         Next

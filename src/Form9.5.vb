@@ -143,9 +143,9 @@ Partial Public Class Form9
                 CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString(), CtlArray(i).Font.Size * Yratio)
                 If (TypeOf (CtlArray(i)) Is Button) Then
 
-                    ' The bold font is built from the already scaled size, so button fonts are
-                    ' scaled twice. Example: 10 pt with Yratio 1.2 becomes 12, then 15.4.
-                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString(), CtlArray(i).Font.Size * Yratio + 1, FontStyle.Bold)
+                    ' The bold font is built from the already scaled size plus one point.
+                    ' Example: 10 pt with Yratio 1.2 becomes 12, then 13.
+                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString(), CtlArray(i).Font.Size + 1, FontStyle.Bold)
 
                 End If
 

@@ -109,7 +109,7 @@ Partial Public Class form6
 
                 blink2 = False
 
-                Button14.Font = New Font("Kruti Dev 011", 15.0, FontStyle.Bold)
+                Button14.Font = New Font("Kruti Dev 011", 13.0, FontStyle.Bold)
                 Button14.Text = "   !     1"
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
 
