@@ -6,9 +6,8 @@ Partial Public Class Form10
     ''' <summary>
     ''' Highlights the key for the character at index i of RichTextBox1 and shows which fingers to
     ''' use. PictureBox1 takes the left-hand picture and PictureBox2 the right-hand one. For most
-    ''' unshifted keys the hand that is not typing gets cs1 on the left or cs2 on the right. i must
-    ''' lie between 0 and Text.Length - 1, otherwise e(i) throws IndexOutOfRangeException, so an
-    ''' empty text box always throws.
+    ''' unshifted keys the hand that is not typing gets cs1 on the left or cs2 on the right. Once
+    ''' the last character is typed (i = Text.Length) there is no key left to light.
     ''' </summary>
     Private Function nhighliter()
 
@@ -17,6 +16,7 @@ Partial Public Class Form10
         ' ToCharArray copies the whole text on every call, so the cost of each call grows with the
         ' length of the practice text, not with i.
         e = RichTextBox1.Text.ToCharArray
+        If i >= e.Length Then Return 0
         b = e(i)
         ' Asc gives the character code, which for ASCII text is the standard code point; for
         ' example 'a' gives 97 and a space gives 32.

@@ -324,9 +324,9 @@ Partial Public Class Form10
 
 
             End If
-            ' Once typedChar holds as many characters as the text, the key ends the exercise
-            ' instead of being compared; for a 40-character text that is the 40th key.
-            If (Me.charlength < ar.Length) Then
+            ' While a character of the text is left at i the key is compared with it; the key on
+            ' the last character is scored like any other, and then the exercise ends.
+            If (i < ar.Length) Then
 
                 If ar(i) = e.KeyChar Then
 
@@ -427,7 +427,8 @@ Partial Public Class Form10
                     result(CStr(wrongcount))
                 End If
 
-            Else
+            End If
+            If (i >= ar.Length) Then
 
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

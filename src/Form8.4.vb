@@ -11,8 +11,8 @@ Partial Public Class Form8
         ' ToCharArray builds a new array of the whole text on every call, so the cost of each
         ' highlight grows with the length of the text.
         Dim c() As Char = RichTextBox1.Text.ToCharArray
-        ' i must lie between 0 and the text length minus one. An empty box, or an i at or past the
-        ' end, raises IndexOutOfRangeException here, before any key or picture is touched.
+        ' Once the last character is typed (i at the end) there is no key left to light.
+        If i >= c.Length Then Return 0
         chart = c(i)
 
         Dim aye As Integer

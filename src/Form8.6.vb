@@ -204,8 +204,9 @@ Partial Public Class Form8
             End If
 
         End If
-        ' The exercise ends once charlength reaches the length of the source text.
-        If charlength < typestring2.Length Then
+        ' While a source character is left at i the key is compared with it; the key on the last
+        ' character is scored like any other, and then the exercise ends.
+        If i < typestring2.Length Then
             ' A matching key is swallowed, and the source character at i is appended instead. The
             ' box therefore always shows the source text.
             If typestring2(i) = e.KeyChar Then
@@ -269,7 +270,8 @@ Partial Public Class Form8
             End If
 
 
-        Else
+        End If
+        If i >= typestring2.Length Then
             Timer1.Stop()
 
             MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

@@ -2,6 +2,7 @@
 Public Class EnglishExamTests
     Private Shared ReadOnly Lit As Color = Color.FromArgb(130, 244, 107)
     Private Shared ReadOnly Rest As Color = Color.FromArgb(186, 208, 246)
+    Private Const Done As String = "Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."
 
     ''' <summary>Start -> Start Typing -> Exam Mode; with minutes given, chooses them.</summary>
     Private Function ExamMode(ByVal minutes As Integer) As ixralin.Form1
@@ -66,6 +67,16 @@ Public Class EnglishExamTests
 
         exam.Button61.PerformClick()
         Assert.Equal("Enable backspace", exam.Button61.Text)
+        ' The rest of the passage, then x for its last character: that key is scored (crossed) like
+        ' any other, and then the exercise ends.
+        Dim passage = exam.RichTextBox1.Text
+        Type(exam.RichTextBox1, passage.Substring(6, passage.Length - 7))
+        Assert.Null(exam.Button52.Image)
+        Dim texts = Answering(Sub() Type(exam.RichTextBox1, "x"))
+        Assert.Equal({Done}, texts)
+        Assert.NotNull(exam.Button52.Image)
+        Assert.Equal(Rest, exam.Button45.BackColor)
+        Assert.Equal(passage, exam.RichTextBox1.Text)
         exam.Button60.PerformClick()
         Pump()
         Assert.False(exam.Visible)
@@ -133,6 +144,26 @@ Public Class EnglishExamTests
         Assert.Contains("c=100%", texts(2))
         Assert.False(exam.RichTextBox2.Enabled)
         Assert.Equal("00", exam.Label1.Text)
+    End Sub
+
+    <Fact>
+    Sub Form8ScoresTheLastKeyThenEnds()
+        Dim menu = ExamMode(3)
+        Uploading(menu.OpenFileDialog1, TempFile("short.txt", "abcdef"), Sub() menu.Button5.PerformClick())
+        Dim exam = Program.Form8
+        ' Five keys in two and a half minutes: a gross speed of 0 and an accuracy of 0, not an overflow.
+        Type(exam.RichTextBox2, "abcd")
+        For n As Integer = 1 To 150
+            Tick(exam.Timer1)
+        Next
+        Type(exam.RichTextBox2, "e")
+        Assert.Equal("0", exam.Label3.Text)
+        Assert.Equal("0", exam.Label7.Text)
+        ' The last key is compared and taken like any other, then the exercise ends.
+        Dim texts = Answering(Sub() Type(exam.RichTextBox2, "f"))
+        Assert.Equal({Done}, texts)
+        Assert.Equal("abcdef", exam.RichTextBox2.Text)
+        Assert.Equal(Rest, exam.Button41.BackColor)
     End Sub
 
     <Fact>
