@@ -404,9 +404,7 @@ Partial Public Class Form10
                         If Asc(e.KeyChar) = Keys.Back Then
                             wrongcount = wrongcount - 1
                         Else
-                            ' With backspace disabled a wrong key adds two to wrongcount, one
-                            ' above and one here.
-                            wrongcount = wrongcount + 1
+                            ' With backspace disabled the wrong key is counted once, above.
 
                             RichTextBox1.Select((i + 0), 1)
 

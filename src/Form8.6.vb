@@ -258,7 +258,6 @@ Partial Public Class Form8
                         RichTextBox2.SelectionStart = response + 1
                         wrongcount = wrongcount - 1
                     Else
-                        wrongcount = wrongcount + 1
                         i = i + 1
                         dehighlighter()
                         nhighliter()

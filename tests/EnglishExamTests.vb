@@ -67,10 +67,14 @@ Public Class EnglishExamTests
 
         exam.Button61.PerformClick()
         Assert.Equal("Enable backspace", exam.Button61.Text)
+        ' z for g is one mistake, as with backspace on: 7 keys with 2 mistakes in one second give
+        ' (7 - 2) / 5 * 60 = 60.
+        Type(exam.RichTextBox1, "z")
+        Assert.Equal("60", exam.Label5.Text)
         ' The rest of the passage, then x for its last character: that key is scored (crossed) like
         ' any other, and then the exercise ends.
         Dim passage = exam.RichTextBox1.Text
-        Type(exam.RichTextBox1, passage.Substring(6, passage.Length - 7))
+        Type(exam.RichTextBox1, passage.Substring(7, passage.Length - 8))
         Assert.Null(exam.Button52.Image)
         Dim texts = Answering(Sub() Type(exam.RichTextBox1, "x"))
         Assert.Equal({Done}, texts)
@@ -112,13 +116,13 @@ Public Class EnglishExamTests
     <Fact>
     Sub UploadedTxtOpensForm8WhichCountsDownToTimeUpAndTheReport()
         Dim menu = ExamMode(1)
-        Dim path = TempFile("mine.txt", "abc def")
+        Dim path = TempFile("mine.txt", "abc def ghi jkl")
         Dim texts = Uploading(menu.OpenFileDialog1, path, Sub() menu.Button5.PerformClick())
         Assert.Empty(texts)
         Dim exam = Program.Form8
         Assert.True(exam.Visible)
         Assert.Same(Program.Form3, exam.MdiParent)
-        Assert.Equal("abc def", exam.RichTextBox1.Text)
+        Assert.Equal("abc def ghi jkl", exam.RichTextBox1.Text)
         Assert.Equal("0", exam.Label1.Text)
         Assert.Equal("60", exam.Label8.Text)
         Assert.Equal(Lit, exam.Button29.BackColor)
@@ -133,15 +137,24 @@ Public Class EnglishExamTests
         Assert.Equal(Rest, exam.Button29.BackColor)
         Assert.Equal("0", exam.Label3.Text)
 
-        For n As Integer = 1 To 59
+        ' Backspace off: y for e is one mistake, as with backspace on. 14 keys with 2 mistakes in
+        ' one second: (14 - 2 * 5) / 5 * 60 = 48.
+        exam.Button61.PerformClick()
+        Assert.Equal("Enable backspace", exam.Button61.Text)
+        Tick(exam.Timer1)
+        Type(exam.RichTextBox2, "yf ghi jk")
+        Assert.Equal("48", exam.Label5.Text)
+
+        For n As Integer = 1 To 58
             Tick(exam.Timer1)
         Next
         Assert.Equal("0", exam.Label1.Text)
         Assert.Equal("1", exam.Label8.Text)
         texts = Answering(Sub() Tick(exam.Timer1))
         Assert.Equal("Time up...!", texts(0))
-        Assert.Contains("characters:- c", texts(1))
+        Assert.Contains("characters:- ce", texts(1))
         Assert.Contains("c=100%", texts(2))
+        Assert.Contains("e=100%", texts(2))
         Assert.False(exam.RichTextBox2.Enabled)
         Assert.Equal("00", exam.Label1.Text)
     End Sub
