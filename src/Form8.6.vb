@@ -231,10 +231,13 @@ Partial Public Class Form8
                 RichTextBox2.AppendText(RichTextBox1.Text.Substring(i - 1, 1))
             Else
                 ' Grows the array by one slot. It stores the expected source character, not the
-                ' typed one, so the report lists characters the learner missed.
-                ReDim Preserve wrongchar(p)
-                wrongchar(p) = typestring2(i)
-                p = p + 1
+                ' typed one, so the report lists characters the learner missed. A backspace is no
+                ' miss and is not stored.
+                If Asc(e.KeyChar) <> Asc(vbBack) Then
+                    ReDim Preserve wrongchar(p)
+                    wrongchar(p) = typestring2(i)
+                    p = p + 1
+                End If
                 showcross(e.KeyChar.ToString)
                 wrongcount = wrongcount + 1
                 If back = True Then

@@ -129,9 +129,10 @@ Public Class EnglishExamTests
         Assert.Same(exam.RichTextBox2, exam.ActiveControl)
         Assert.True(exam.Label8.Right <= Screen.PrimaryScreen.Bounds.Width)
 
-        ' a b right, x for c wrong, then space d right: five keys before the first tick.
-        Type(exam.RichTextBox2, "abx d")
-        Assert.Equal("ab d", exam.RichTextBox2.Text)
+        ' a b right, x for c wrong, a backspace (no mistake of its own), then c space d right:
+        ' five keys kept before the first tick.
+        Type(exam.RichTextBox2, "abx" & vbBack & "c d")
+        Assert.Equal("abc d", exam.RichTextBox2.Text)
         Assert.Null(exam.Button52.Image)
         Assert.Equal(Lit, exam.Button28.BackColor)
         Assert.Equal(Rest, exam.Button29.BackColor)
