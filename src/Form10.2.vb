@@ -287,15 +287,15 @@ Partial Public Class Form10
                 Me.Button55.BackColor = Color.FromArgb(186, 208, 246)
 
             ' Uppercase 'A' to 'Z' give 33 to 58. Each resets the same letter key as its lowercase
-            ' form (value minus 32) plus one Shift key. The Shift key differs by letter: 'A' uses
-            ' Button43 and 'B' uses Button54. Moving a letter key means changing both its
+            ' form (value minus 32) plus one Shift key, on the other hand's side: 'A' and 'B' use
+            ' Button43 and 'H' uses Button54. Moving a letter key means changing both its
             ' lowercase and uppercase cases.
             Case 33
                 Me.Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Me.Button29.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 34
-                Me.Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Me.Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Me.Button49.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 35
@@ -315,7 +315,7 @@ Partial Public Class Form10
                 Me.Button41.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 39
-                Me.Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Me.Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Me.Button37.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 40

@@ -466,7 +466,7 @@ Partial Public Class Form10
 
             Case 34
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 
@@ -502,7 +502,7 @@ Partial Public Class Form10
 
             Case 39
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 

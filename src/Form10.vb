@@ -370,7 +370,7 @@ Partial Public Class Form10
             Case 66
                 clearpicture()
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 67
@@ -400,7 +400,7 @@ Partial Public Class Form10
             Case 71
                 clearpicture()
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 72

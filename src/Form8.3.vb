@@ -240,7 +240,7 @@ Partial Public Class Form8
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case 66
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button49.BackColor = Color.FromArgb(186, 208, 246)
             Case 67
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
@@ -255,7 +255,7 @@ Partial Public Class Form8
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button41.BackColor = Color.FromArgb(186, 208, 246)
             Case 71
-                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button37.BackColor = Color.FromArgb(186, 208, 246)
             Case 72
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
