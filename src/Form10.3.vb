@@ -686,14 +686,14 @@ Partial Public Class Form10
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             Case 27
                 PictureBox2.Image = My.Resources.right5
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             ' '-' is 45 (case 13) and '_' is 95 (case 63). Both light Button6.
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 

@@ -558,7 +558,7 @@ Partial Public Class Form10
                 Button35.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.left5
             Case 58
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.left5
@@ -567,7 +567,7 @@ Partial Public Class Form10
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             Case 45
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             Case 95

@@ -639,7 +639,7 @@ Partial Public Class Form8
                 PictureBox1.Image = My.Resources.left5
             ' ':' (58) gives 26 and shares Button32 with ';' (59), which gives 27.
             Case 26
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.left5
@@ -649,7 +649,7 @@ Partial Public Class Form8
                 PictureBox1.Image = My.Resources.cs1
             ' '-' (45) gives 13 and shares Button6 with '_' (95), which gives 63.
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 
