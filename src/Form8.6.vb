@@ -40,9 +40,10 @@ Partial Public Class Form8
         For k = 1 To cch
             srcstring = Mid(str, k, 1) ' srcstring contains source string
             ' Collection.Add raises an error for a key already present, so only the first
-            ' occurrence of each character reaches cd. For example, "aba" gives "ab".
+            ' occurrence of each character reaches cd. For example, "aba" gives "ab". Collection
+            ' keys ignore case, so the key is the character code: "aA" gives "aA".
             On Error Resume Next
-            col.Add(srcstring, srcstring)
+            col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
                 cd = cd & srcstring
             End If
@@ -89,7 +90,7 @@ Partial Public Class Form8
             ' Same duplicate filter as the button handler. Each distinct character is kept once,
             ' in first-seen order.
             On Error Resume Next
-            col.Add(srcstring, srcstring)
+            col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
                 cd = cd & srcstring
             End If
