@@ -6,9 +6,8 @@ Partial Public Class Form10
     ''' <summary>
     ''' Highlights the key for the character at index i of RichTextBox1 and shows which fingers to
     ''' use. PictureBox1 takes the left-hand picture and PictureBox2 the right-hand one. For most
-    ''' unshifted keys the hand that is not typing gets cs1 on the left or cs2 on the right. i must
-    ''' lie between 0 and Text.Length - 1, otherwise e(i) throws IndexOutOfRangeException, so an
-    ''' empty text box always throws.
+    ''' unshifted keys the hand that is not typing gets cs1 on the left or cs2 on the right. Once
+    ''' the last character is typed (i = Text.Length) there is no key left to light.
     ''' </summary>
     Private Function nhighliter()
 
@@ -17,6 +16,7 @@ Partial Public Class Form10
         ' ToCharArray copies the whole text on every call, so the cost of each call grows with the
         ' length of the practice text, not with i.
         e = RichTextBox1.Text.ToCharArray
+        If i >= e.Length Then Return 0
         b = e(i)
         ' Asc gives the character code, which for ASCII text is the standard code point; for
         ' example 'a' gives 97 and a space gives 32.
@@ -466,7 +466,7 @@ Partial Public Class Form10
 
             Case 34
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 
@@ -502,7 +502,7 @@ Partial Public Class Form10
 
             Case 39
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
 
@@ -686,14 +686,14 @@ Partial Public Class Form10
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
             Case 27
                 PictureBox2.Image = My.Resources.right5
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
             ' '-' is 45 (case 13) and '_' is 95 (case 63). Both light Button6.
             Case 13
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 

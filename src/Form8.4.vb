@@ -11,8 +11,8 @@ Partial Public Class Form8
         ' ToCharArray builds a new array of the whole text on every call, so the cost of each
         ' highlight grows with the length of the text.
         Dim c() As Char = RichTextBox1.Text.ToCharArray
-        ' i must lie between 0 and the text length minus one. An empty box, or an i at or past the
-        ' end, raises IndexOutOfRangeException here, before any key or picture is touched.
+        ' Once the last character is typed (i at the end) there is no key left to light.
+        If i >= c.Length Then Return 0
         chart = c(i)
 
         Dim aye As Integer
@@ -373,7 +373,7 @@ Partial Public Class Form8
                 PictureBox2.Image = My.Resources.right5
             Case 34
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button49.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 35
@@ -398,7 +398,7 @@ Partial Public Class Form8
                 PictureBox2.Image = My.Resources.right5
             Case 39
                 PictureBox1.Image = My.Resources.left2
-                Button54.BackColor = Color.FromArgb(130, 244, 107)
+                Button43.BackColor = Color.FromArgb(130, 244, 107)
                 Button37.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox2.Image = My.Resources.right5
             Case 40
@@ -558,7 +558,7 @@ Partial Public Class Form8
                 PictureBox2.Image = My.Resources.right5
                 Button54.BackColor = Color.FromArgb(130, 244, 107)
                 Button32.BackColor = Color.FromArgb(130, 244, 107)
-                PictureBox1.Image = My.Resources.cs1
+                PictureBox1.Image = My.Resources.left5
 
             Case 27
 
@@ -568,7 +568,7 @@ Partial Public Class Form8
 
             Case 13
 
-                PictureBox2.Image = My.Resources.right4
+                PictureBox2.Image = My.Resources.right5
                 Button6.BackColor = Color.FromArgb(130, 244, 107)
                 PictureBox1.Image = My.Resources.cs1
 

@@ -40,9 +40,10 @@ Partial Public Class Form8
         For k = 1 To cch
             srcstring = Mid(str, k, 1) ' srcstring contains source string
             ' Collection.Add raises an error for a key already present, so only the first
-            ' occurrence of each character reaches cd. For example, "aba" gives "ab".
+            ' occurrence of each character reaches cd. For example, "aba" gives "ab". Collection
+            ' keys ignore case, so the key is the character code: "aA" gives "aA".
             On Error Resume Next
-            col.Add(srcstring, srcstring)
+            col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
                 cd = cd & srcstring
             End If
@@ -89,7 +90,7 @@ Partial Public Class Form8
             ' Same duplicate filter as the button handler. Each distinct character is kept once,
             ' in first-seen order.
             On Error Resume Next
-            col.Add(srcstring, srcstring)
+            col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
                 cd = cd & srcstring
             End If
@@ -204,8 +205,9 @@ Partial Public Class Form8
             End If
 
         End If
-        ' The exercise ends once charlength reaches the length of the source text.
-        If charlength < typestring2.Length Then
+        ' While a source character is left at i the key is compared with it; the key on the last
+        ' character is scored like any other, and then the exercise ends.
+        If i < typestring2.Length Then
             ' A matching key is swallowed, and the source character at i is appended instead. The
             ' box therefore always shows the source text.
             If typestring2(i) = e.KeyChar Then
@@ -230,10 +232,13 @@ Partial Public Class Form8
                 RichTextBox2.AppendText(RichTextBox1.Text.Substring(i - 1, 1))
             Else
                 ' Grows the array by one slot. It stores the expected source character, not the
-                ' typed one, so the report lists characters the learner missed.
-                ReDim Preserve wrongchar(p)
-                wrongchar(p) = typestring2(i)
-                p = p + 1
+                ' typed one, so the report lists characters the learner missed. A backspace is no
+                ' miss and is not stored.
+                If Asc(e.KeyChar) <> Asc(vbBack) Then
+                    ReDim Preserve wrongchar(p)
+                    wrongchar(p) = typestring2(i)
+                    p = p + 1
+                End If
                 showcross(e.KeyChar.ToString)
                 wrongcount = wrongcount + 1
                 If back = True Then
@@ -257,7 +262,6 @@ Partial Public Class Form8
                         RichTextBox2.SelectionStart = response + 1
                         wrongcount = wrongcount - 1
                     Else
-                        wrongcount = wrongcount + 1
                         i = i + 1
                         dehighlighter()
                         nhighliter()
@@ -269,7 +273,8 @@ Partial Public Class Form8
             End If
 
 
-        Else
+        End If
+        If i >= typestring2.Length Then
             Timer1.Stop()
 
             MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

@@ -2,6 +2,7 @@
 Public Class EnglishExamTests
     Private Shared ReadOnly Lit As Color = Color.FromArgb(130, 244, 107)
     Private Shared ReadOnly Rest As Color = Color.FromArgb(186, 208, 246)
+    Private Const Done As String = "Congrates!! You had comleted the exercise. Go back and Practice Next Excercise."
 
     ''' <summary>Start -> Start Typing -> Exam Mode; with minutes given, chooses them.</summary>
     Private Function ExamMode(ByVal minutes As Integer) As ixralin.Form1
@@ -66,6 +67,20 @@ Public Class EnglishExamTests
 
         exam.Button61.PerformClick()
         Assert.Equal("Enable backspace", exam.Button61.Text)
+        ' z for g is one mistake, as with backspace on: 7 keys with 2 mistakes in one second give
+        ' (7 - 2) / 5 * 60 = 60.
+        Type(exam.RichTextBox1, "z")
+        Assert.Equal("60", exam.Label5.Text)
+        ' The rest of the passage, then x for its last character: that key is scored (crossed) like
+        ' any other, and then the exercise ends.
+        Dim passage = exam.RichTextBox1.Text
+        Type(exam.RichTextBox1, passage.Substring(7, passage.Length - 8))
+        Assert.Null(exam.Button52.Image)
+        Dim texts = Answering(Sub() Type(exam.RichTextBox1, "x"))
+        Assert.Equal({Done}, texts)
+        Assert.NotNull(exam.Button52.Image)
+        Assert.Equal(Rest, exam.Button45.BackColor)
+        Assert.Equal(passage, exam.RichTextBox1.Text)
         exam.Button60.PerformClick()
         Pump()
         Assert.False(exam.Visible)
@@ -101,38 +116,68 @@ Public Class EnglishExamTests
     <Fact>
     Sub UploadedTxtOpensForm8WhichCountsDownToTimeUpAndTheReport()
         Dim menu = ExamMode(1)
-        Dim path = TempFile("mine.txt", "abc def")
+        Dim path = TempFile("mine.txt", "abc def ghi jkl")
         Dim texts = Uploading(menu.OpenFileDialog1, path, Sub() menu.Button5.PerformClick())
         Assert.Empty(texts)
         Dim exam = Program.Form8
         Assert.True(exam.Visible)
         Assert.Same(Program.Form3, exam.MdiParent)
-        Assert.Equal("abc def", exam.RichTextBox1.Text)
+        Assert.Equal("abc def ghi jkl", exam.RichTextBox1.Text)
         Assert.Equal("0", exam.Label1.Text)
         Assert.Equal("60", exam.Label8.Text)
         Assert.Equal(Lit, exam.Button29.BackColor)
         Assert.Same(exam.RichTextBox2, exam.ActiveControl)
         Assert.True(exam.Label8.Right <= Screen.PrimaryScreen.Bounds.Width)
 
-        ' a b right, x for c wrong, then space d right: five keys before the first tick.
-        Type(exam.RichTextBox2, "abx d")
-        Assert.Equal("ab d", exam.RichTextBox2.Text)
+        ' a b right, x for c wrong, a backspace (no mistake of its own), then c space d right:
+        ' five keys kept before the first tick.
+        Type(exam.RichTextBox2, "abx" & vbBack & "c d")
+        Assert.Equal("abc d", exam.RichTextBox2.Text)
         Assert.Null(exam.Button52.Image)
         Assert.Equal(Lit, exam.Button28.BackColor)
         Assert.Equal(Rest, exam.Button29.BackColor)
         Assert.Equal("0", exam.Label3.Text)
 
-        For n As Integer = 1 To 59
+        ' Backspace off: y for e is one mistake, as with backspace on. 14 keys with 2 mistakes in
+        ' one second: (14 - 2 * 5) / 5 * 60 = 48.
+        exam.Button61.PerformClick()
+        Assert.Equal("Enable backspace", exam.Button61.Text)
+        Tick(exam.Timer1)
+        Type(exam.RichTextBox2, "yf ghi jk")
+        Assert.Equal("48", exam.Label5.Text)
+
+        For n As Integer = 1 To 58
             Tick(exam.Timer1)
         Next
         Assert.Equal("0", exam.Label1.Text)
         Assert.Equal("1", exam.Label8.Text)
         texts = Answering(Sub() Tick(exam.Timer1))
         Assert.Equal("Time up...!", texts(0))
-        Assert.Contains("characters:- c", texts(1))
+        Assert.Contains("characters:- ce", texts(1))
         Assert.Contains("c=100%", texts(2))
+        Assert.Contains("e=100%", texts(2))
         Assert.False(exam.RichTextBox2.Enabled)
         Assert.Equal("00", exam.Label1.Text)
+    End Sub
+
+    <Fact>
+    Sub Form8ScoresTheLastKeyThenEnds()
+        Dim menu = ExamMode(3)
+        Uploading(menu.OpenFileDialog1, TempFile("short.txt", "abcdef"), Sub() menu.Button5.PerformClick())
+        Dim exam = Program.Form8
+        ' Five keys in two and a half minutes: a gross speed of 0 and an accuracy of 0, not an overflow.
+        Type(exam.RichTextBox2, "abcd")
+        For n As Integer = 1 To 150
+            Tick(exam.Timer1)
+        Next
+        Type(exam.RichTextBox2, "e")
+        Assert.Equal("0", exam.Label3.Text)
+        Assert.Equal("0", exam.Label7.Text)
+        ' The last key is compared and taken like any other, then the exercise ends.
+        Dim texts = Answering(Sub() Type(exam.RichTextBox2, "f"))
+        Assert.Equal({Done}, texts)
+        Assert.Equal("abcdef", exam.RichTextBox2.Text)
+        Assert.Equal(Rest, exam.Button41.BackColor)
     End Sub
 
     <Fact>
