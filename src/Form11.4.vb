@@ -10,9 +10,9 @@ Partial Public Class form11
         ' ToCharArray builds a new array of the whole text on every call, so a long practice text
         ' is copied again each time the highlight moves.
         Dim newArray As [Char]() = RichTextBox1.Text.ToCharArray()
-        ' i must lie between 0 and the text length minus one. An empty RichTextBox1 or an index
-        ' past the last character throws IndexOutOfRangeException here, before any highlight
-        ' changes.
+        ' i lies between 0 and the text length minus one, or equals the length once the last
+        ' character is typed: then there is no key left to light.
+        If i = newArray.Length Then Return 0
         letr = newArray(i)
         Dim chert As Integer
         ' Asc, not AscW, is used, so characters above 127 give their code in the system ANSI code

@@ -19,8 +19,9 @@ Partial Public Class form11
         ' ToCharArray copies the whole text on every call, but only one character of the copy is
         ' read.
         d = RichTextBox1.Text.ToCharArray
-        ' i + 1 must be below RichTextBox1.Text.Length. On the last character, or on empty text,
-        ' this index throws IndexOutOfRangeException before anything is highlighted.
+        ' i + 1 lies below RichTextBox1.Text.Length, or equals it when i is on the last
+        ' character: then no key at i + 1 was lit.
+        If i + 1 = d.Length Then Return 0
         g = d(i + 1)
 
         ' Asc returns the code of the character in the system's ANSI code page, not its Unicode

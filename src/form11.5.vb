@@ -104,8 +104,7 @@ Partial Public Class form11
                         RichTextBox1.Select(i + 0, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j -= 1
-                        ' Once the last character is done, no key at i + 1 is lit.
-                        If i + 1 < charArrary.Length Then ehighlighter()
+                        ehighlighter()
                         nhighliter()
                     End If
                 Else
@@ -157,7 +156,7 @@ Partial Public Class form11
 
                     i = i + 1
                     dehighlighter()
-                    If i < charArrary.Length Then nhighliter()
+                    nhighliter()
 
                     ' The wrongcount argument is not used by result; it reads the field.
                     Call result(wrongcount)
@@ -186,7 +185,7 @@ Partial Public Class form11
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
                             dehighlighter()
-                            If i < charArrary.Length Then nhighliter()
+                            nhighliter()
                         End If
 
                     ElseIf back = False Then
@@ -201,7 +200,7 @@ Partial Public Class form11
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                             i = i + 1
                             dehighlighter()
-                            If i < charArrary.Length Then nhighliter()
+                            nhighliter()
                         End If
 
                     End If
