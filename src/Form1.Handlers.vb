@@ -438,7 +438,7 @@ Partial Public Class Form1
                 Me.TabControl1.Hide()
                 Form10.MdiParent = Form3
                 Form10.TextBox1.Text = story.Name
-                Form10.ttt = Me.ComboBox1.SelectedItem
+                Form10.timeLimit = Me.ComboBox1.SelectedItem
                 Form10.Show()
             End If
         Next
@@ -453,7 +453,7 @@ Partial Public Class Form1
                 Me.TabControl1.Hide()
                 Form8.MdiParent = Form3
                 Form8.TextBox1.Text = System.IO.File.ReadAllText(OpenFileDialog1.FileName)
-                Form8.ttt = Me.ComboBox1.SelectedItem
+                Form8.timeLimit = Me.ComboBox1.SelectedItem
                 Form8.check = True
                 Form8.Show()
             Else

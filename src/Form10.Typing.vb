@@ -14,7 +14,7 @@ Partial Public Class Form10
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' result treats inc / 60 as minutes, so inc counts seconds; scaling by 60 puts the limit
         ' in the same unit, e.g. 5 becomes 300.
-        ttt = ttt * 60
+        timeLimit = timeLimit * 60
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
 
@@ -255,21 +255,21 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' inc counts the seconds since the first key; Label1 shows them as minutes and Label8 as the
-    ''' seconds of the running minute. The clock stops once inc reaches the limit ttt, which Load
+    ''' seconds of the running minute. The clock stops once inc reaches timeLimit, which Load
     ''' turned into seconds, so a 1 minute test stops at 01:00.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         inc = inc + 1
         Label1.Text = Format(inc \ 60, "00")
         Label8.Text = Format(inc Mod 60, "00")
-        If inc >= ttt Then
+        If inc >= timeLimit Then
             Timer1.Stop()
         End If
     End Sub
 
     Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
         ' After the time limit no key is scored, and the key is left unhandled.
-        If (inc >= ttt) Then
+        If (inc >= timeLimit) Then
             e.Handled = False
 
 

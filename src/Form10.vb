@@ -7,7 +7,7 @@ Partial Public Class Form10
     Dim Xratio As Single
     Dim Yratio As Single
     Public check As Boolean
-    Public ttt As Integer
+    Public timeLimit As Integer
     Dim back As Boolean
     Dim inc, j, wrongcount, charlength As Integer
     Dim typedChar() As Char

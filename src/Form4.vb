@@ -143,7 +143,7 @@ Partial Public Class Form4
         Form11.TextBox1.Text = ch2.Name
         ' SelectedItem is Nothing when no duration has been picked in ComboBox1, and that Nothing
         ' is passed on as-is.
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -151,7 +151,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch3.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -159,7 +159,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch4.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch5.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -175,7 +175,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch6.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch7.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -191,7 +191,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch8.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -199,7 +199,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch9.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch10.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -215,7 +215,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch11.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -223,7 +223,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch12.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -235,7 +235,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi1.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -243,7 +243,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi2.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi3.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -259,7 +259,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi4.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi5.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -275,7 +275,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi6.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi7.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -291,7 +291,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi8.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi9.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi10.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = hi11.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class Form4
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = h12.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub
@@ -360,7 +360,7 @@ Public Function readfile1(ByVal path As String)
         ' changes between the two reads, the preview and the practice text can differ.
         Form9.TextBox1.Text = System.IO.File.ReadAllText(path)
         ' The same duration handoff as Form11 is used: Nothing if no duration is selected.
-        Form9.ttt = Me.ComboBox1.SelectedItem
+        Form9.timeLimit = Me.ComboBox1.SelectedItem
         Form9.check = True
         Form9.Show()
         ' The function has no declared type, so it returns Object, and the value is always 0.
@@ -398,7 +398,7 @@ Public Function readfile1(ByVal path As String)
         Me.TabControl1.Hide()
         Form11.MdiParent = Form3
         Form11.TextBox1.Text = ch1.Name
-        Form11.ttt = Me.ComboBox1.SelectedItem
+        Form11.timeLimit = Me.ComboBox1.SelectedItem
         hides()
         Form11.Show()
     End Sub

@@ -46,11 +46,11 @@ Partial Public Class Form8
         ResizeThem()
 
 
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(ttt)
+        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
 
         ' Whole minutes left after the current one. The seconds of the running minute are kept in
         ' count, so a 3-minute test shows 2 here while count runs down.
-        time1 = ttt - 1
+        time1 = timeLimit - 1
 
         TargetDT = DateTime.Now.Add(ts)
 
@@ -89,7 +89,7 @@ Partial Public Class Form8
 
         highlighter()
 
-        Label1.Text = ttt - 1
+        Label1.Text = timeLimit - 1
 
         Label8.Text = count
 

@@ -7,7 +7,7 @@ Partial Public Class Form8
     Dim Xratio As Single
     Dim Yratio As Single
     Public check As Boolean
-    Public ttt As Integer
+    Public timeLimit As Integer
     Dim TargetDT As DateTime
     Dim inc, time1 As Integer
     Dim count As Integer = 60

@@ -32,10 +32,10 @@ Partial Public Class Form9
         GetTheChildren()
         ResizeThem()
 
-        ' ttt is in minutes; the labels start one minute below it because the seconds label counts
-        ' down to the next minute.
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(ttt)
-        time1 = ttt - 1
+        ' timeLimit is in minutes; the labels start one minute below it because the seconds label
+        ' counts down to the next minute.
+        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
+        time1 = timeLimit - 1
         TargetDT = DateTime.Now.Add(ts)
 
 
@@ -65,7 +65,7 @@ Partial Public Class Form9
         End If
         highlighter()
         RichTextBox2.Focus()
-        Label1.Text = ttt - 1
+        Label1.Text = timeLimit - 1
         Label8.Text = count
         ' enable toggles, so this single call leaves back opposite to its starting value.
         enable()
@@ -552,8 +552,8 @@ Partial Public Class Form9
         ' seconds "1" become "2" and "60" on the next tick.
         If (count = 1) Then
             time1 = time1 - 1
-            ' time1 starts one below ttt, so time is up on the rollover where time1 drops from 0
-            ' to -1. With ttt 2 that is the second rollover.
+            ' time1 starts one below timeLimit, so time is up on the rollover where time1 drops from 0
+            ' to -1. With timeLimit 2 that is the second rollover.
             If (time1 = -1 And count = 1) Then
                 Timer1.Stop()
                 Label1.Text = "00"

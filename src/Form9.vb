@@ -7,7 +7,7 @@ Partial Public Class Form9
     Dim Xratio As Single
     Dim Yratio As Single
     Public check As Boolean
-    Public ttt As Integer
+    Public timeLimit As Integer
     Dim TargetDT As DateTime
     Dim back As Boolean
     Dim inc, j, time1 As Integer

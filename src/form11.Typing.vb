@@ -72,7 +72,7 @@ Partial Public Class form11
 
         ' Once inc reaches the limit, keys are no longer checked, marked or counted, and the timer
         ' stays stopped.
-        If inc >= ttt Then
+        If inc >= timeLimit Then
             e.Handled = False
         Else
 
@@ -610,8 +610,8 @@ Partial Public Class form11
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         inc = inc + 1
 
-        ' The timer stops on the tick on which inc reaches ttt, so the clock ends on the limit.
-        If inc >= ttt Then
+        ' The timer stops on the tick on which inc reaches timeLimit, so the clock ends on the limit.
+        If inc >= timeLimit Then
             Timer1.Stop()
 
         End If

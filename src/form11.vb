@@ -16,13 +16,13 @@ Partial Public Class form11
     Dim Yratio As Single 'Used to adjust our Y axis
     Dim i As Integer
     Public check As Boolean
-    Public ttt As Integer
+    Public timeLimit As Integer
 #Region "loading form,Full screen & Customise screen"
     ''' <summary>
-    ''' ttt is multiplied by 60 on each load, so 5 becomes 300.
+    ''' timeLimit is multiplied by 60 on each load, so 5 becomes 300.
     ''' </summary>
     Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ttt = ttt * 60
+        timeLimit = timeLimit * 60
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
         ' Controls are laid out for 1280x1024. A 1920-wide screen gives Xratio 1.5, so a

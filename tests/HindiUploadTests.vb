@@ -24,7 +24,7 @@ Public Class HindiUploadTests
         Dim t = Program.Form9
         t.TextBox1.Text = text
         t.check = True
-        t.ttt = minutes
+        t.timeLimit = minutes
         t.Show()
         Pump()
         Return t
