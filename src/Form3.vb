@@ -41,9 +41,9 @@ Public Class Form3
         intY = Screen.PrimaryScreen.Bounds.Height
         ' stores original form height
 
-        Xratio = CSng(intX / 1280)
+        Xratio = intX / 1280
         ' finds ratio of current screen resolution to screen resolution at time of design
-        Yratio = CSng(intY / 1024)
+        Yratio = intY / 1024
 
         Dim ctl As Control
         ' Top-level controls go in first. GetTheChildren adds the nested ones.
@@ -82,10 +82,7 @@ Public Class Form3
     ''' </summary>
     Private Sub GetTheChildren()
 
-        Dim Control As Control
-        For Each Control In Me.GetAllControls(Me)
-            Dim ChildControl As Control = Control
-            ' child Control
+        For Each ChildControl As Control In Me.GetAllControls(Me)
 
             If ChildControl.Parent Is Me Then
             ElseIf TypeOf ChildControl.Parent Is TabPage Then
@@ -141,17 +138,17 @@ Public Class Form3
 
         For I As Integer = 0 To CtlArray.Count - 1
 
-            If TypeOf (CtlArray(I)) Is MenuStrip Then
-            ElseIf TypeOf (CtlArray(I)) Is Panel And DirectCast(CtlArray(I), Object).parent IsNot Me Then
+            If TypeOf CtlArray(I) Is MenuStrip Then
+            ElseIf TypeOf CtlArray(I) Is Panel And CtlArray(I).parent IsNot Me Then
             Else
-                DirectCast(CtlArray(I), Object).autosize = False
-                DirectCast(CtlArray(I), Object).dock = CType(DockStyle.None, System.Windows.Forms.DockStyle)
+                CtlArray(I).autosize = False
+                CtlArray(I).dock = DockStyle.None
 
-                DirectCast(CtlArray(I), Object).Font = New Font(DirectCast(CtlArray(I), Object).Font.Name.ToString, DirectCast(CtlArray(I), Object).Font.Size * Yratio)
-                DirectCast(CtlArray(I), Object).width = (DirectCast(CtlArray(I), Object).width * Xratio) + 1
-                DirectCast(CtlArray(I), Object).left = DirectCast(CtlArray(I), Object).left * Xratio
-                DirectCast(CtlArray(I), Object).height = DirectCast(CtlArray(I), Object).height * Yratio
-                DirectCast(CtlArray(I), Object).top = DirectCast(CtlArray(I), Object).top * Yratio
+                CtlArray(I).Font = New Font(CtlArray(I).Font.Name.ToString, CtlArray(I).Font.Size * Yratio)
+                CtlArray(I).width = (CtlArray(I).width * Xratio) + 1
+                CtlArray(I).left = CtlArray(I).left * Xratio
+                CtlArray(I).height = CtlArray(I).height * Yratio
+                CtlArray(I).top = CtlArray(I).top * Yratio
             End If
             
         Next
