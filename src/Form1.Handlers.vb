@@ -101,30 +101,30 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub GetTheChildren()
         Dim ctls() As Control
-        Dim intX As Integer
+        Dim index As Integer
 
         ctls = GetAllControls(Me)
 
-        For intX = 0 To ctls.Length - 1
+        For index = 0 To ctls.Length - 1
 
-            If ctls(intX).Parent Is Me Then
+            If ctls(index).Parent Is Me Then
 
                 'this gets the children of all tabpages
-            ElseIf TypeOf ctls(intX).Parent Is TabPage Then
-                If ctls(intX).Name = "" Then
-                    CtlArray.Add(ctls(intX))
+            ElseIf TypeOf ctls(index).Parent Is TabPage Then
+                If ctls(index).Name = "" Then
+                    CtlArray.Add(ctls(index))
                 Else
-                    CtlArray.Add(ctls(intX))
+                    CtlArray.Add(ctls(index))
                 End If
-            ElseIf Not TypeOf ctls(intX) Is TabPage Then
-                If ctls(intX).Name = "" Then
+            ElseIf Not TypeOf ctls(index) Is TabPage Then
+                If ctls(index).Name = "" Then
 
-                    CtlArray.Add(ctls(intX))
+                    CtlArray.Add(ctls(index))
                 Else
-                    CtlArray.Add(ctls(intX))
+                    CtlArray.Add(ctls(index))
                 End If
             End If
-        Next intX
+        Next index
     End Sub
     ''' <summary>
     ''' Depth-first walk. Each control is listed before its children, and the container itself is
@@ -163,7 +163,7 @@ Partial Public Class Form1
 
                     CtlArray(count).autosize = False
 
-                    CtlArray(count).dock = 0
+                    CtlArray(count).dock = DockStyle.None
 
 
                     ' Font size follows the vertical ratio only, so text height tracks screen
@@ -189,7 +189,7 @@ Partial Public Class Form1
 
                     CtlArray(count).autosize = False
 
-                    CtlArray(count).dock = 0
+                    CtlArray(count).dock = DockStyle.None
 
 
                     CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
@@ -212,7 +212,7 @@ Partial Public Class Form1
 
                     CtlArray(count).autosize = False
 
-                    CtlArray(count).dock = 0
+                    CtlArray(count).dock = DockStyle.None
 
 
                     CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
@@ -233,7 +233,7 @@ Partial Public Class Form1
 
                     CtlArray(count).autosize = False
 
-                    CtlArray(count).dock = 0
+                    CtlArray(count).dock = DockStyle.None
 
                     CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
 
@@ -253,7 +253,7 @@ Partial Public Class Form1
 
                     CtlArray(count).autosize = False
 
-                    CtlArray(count).dock = 0
+                    CtlArray(count).dock = DockStyle.None
 
                     CtlArray(count).Font = New Font(CtlArray(count).Font.Name.ToString, CtlArray(count).Font.Size * Yratio)
 
