@@ -1,4 +1,4 @@
-''' <summary>Job 6: the English exam, Form10 on a stored passage and Form8 on an uploaded .txt.</summary>
+''' <summary>The English exam, Form10 on a stored passage and Form8 on an uploaded .txt.</summary>
 Public Class EnglishExamTests
     Private Shared ReadOnly Lit As Color = Color.FromArgb(130, 244, 107)
     Private Shared ReadOnly Rest As Color = Color.FromArgb(186, 208, 246)

@@ -1,4 +1,4 @@
-''' <summary>Job 4: Form1's lesson links open Form2, where the lesson is typed key by key.</summary>
+''' <summary>Form1's lesson links open Form2, where the lesson is typed key by key.</summary>
 Public Class Form2Tests
 
     Private Shared ReadOnly Lit As Integer = Color.FromArgb(130, 244, 107).ToArgb()

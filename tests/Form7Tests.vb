@@ -1,4 +1,4 @@
-''' <summary>Job 5: Form1's Test Typing Speed links open Form7, where a passage is typed against the clock.</summary>
+''' <summary>Form1's Test Typing Speed links open Form7, where a passage is typed against the clock.</summary>
 Public Class Form7Tests
 
     Private Shared ReadOnly Lit As Integer = Color.FromArgb(130, 244, 107).ToArgb()

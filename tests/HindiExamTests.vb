@@ -1,4 +1,4 @@
-''' <summary>Job 9: the Hindi exam, Form4's exam links open form11 for the minutes chosen.</summary>
+''' <summary>The Hindi exam, Form4's exam links open form11 for the minutes chosen.</summary>
 Public Class HindiExamTests
 
     Private ReadOnly Lit As Integer = Color.FromArgb(130, 244, 107).ToArgb()

@@ -1,4 +1,4 @@
-''' <summary>Job 8: Form4's lesson links open form6; keys, mistakes, the Alt-code hint, the report.</summary>
+''' <summary>Form4's lesson links open form6; keys, mistakes, the Alt-code hint, the report.</summary>
 Public Class HindiLessonTests
 
     Private Shared ReadOnly Lit As Color = Color.FromArgb(130, 244, 107)

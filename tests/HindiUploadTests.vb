@@ -1,4 +1,4 @@
-''' <summary>Job 10: the Hindi exam on one's own .txt, Form4's upload opening Form9.</summary>
+''' <summary>The Hindi exam on one's own .txt, Form4's upload opening Form9.</summary>
 Public Class HindiUploadTests
     Private Const Passage As String = "jke us ,d fdrkc i<+h"
     Private Shared ReadOnly Rest As Color = Color.FromArgb(186, 208, 246)

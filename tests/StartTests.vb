@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Jobs 1, 2, 3, 7 and 11: the start screen, both menus, the slides, switching, help.</summary>
+''' <summary>The start screen, both menus, the slides, switching, help.</summary>
 Public Class StartTests
 
     Private Function StartTyping(ByVal hindi As Boolean) As ixralin.Form3
