@@ -28,14 +28,11 @@ Partial Public Class Form2
         Me.ControlBox = False
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
-        Dim typeexample() As Char = RichTextBox1.Text.ToCharArray
         TextBox1.Visible = False
-        Dim filePath As String = TextBox1.Text
         ' On entry TextBox1 holds a resource name, which is replaced by that resource's content. A
         ' name with no resource gives Nothing, leaving the text empty.
-        TextBox1.Text = My.Resources.ResourceManager.GetObject(filePath)
-        Dim value As String = TextBox1.Text
-        RichTextBox1.Text = value
+        TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+        RichTextBox1.Text = TextBox1.Text
 
         highlighter()
 
