@@ -80,11 +80,10 @@ Partial Public Class Form2
         Dim stringtochar As Char()
 
         'the text typed so far; the most recent letter is at the index i-1
-        Dim letters As String = RichTextBox1.Text
 
 
         'hence stringtochar is an array containing the individual charcters of the entire line typed so far, alphabet stores the most recently typed alphabet
-        stringtochar = letters.ToCharArray()
+        stringtochar = RichTextBox1.Text.ToCharArray()
         ' An empty box, or i of 0, gives index -1 here and raises IndexOutOfRangeException. An i
         ' past the end of the text raises the same exception.
         alphabet = stringtochar(i - 1)
