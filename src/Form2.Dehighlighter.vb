@@ -421,7 +421,7 @@ Partial Public Class Form2
             End Select
 
         ' The result is always 0 and carries no information about what was lit.
-        Return (0)
+        Return 0
     End Function
 
 #End Region

@@ -240,7 +240,7 @@ Partial Public Class Form2
             ' least 1 so that keys inside the first second do not divide by 0: 150 correct
             ' characters after 60 seconds give (150 / 5) / (60 / 60) = 30.
             gross = (zz.Length / 5) / (Math.Max(inc, 1) / 60)
-            Label3.Text = (gross)
+            Label3.Text = gross
 
 
             ' Each miss removes one character before the same scaling. With 10 misses this is (140
@@ -249,20 +249,20 @@ Partial Public Class Form2
             net = ((zz.Length - wrongcount) / 5) / (Math.Max(inc, 1) / 60)
 
             If net < 0 Then
-                Label5.Text = (0)
+                Label5.Text = 0
             Else
 
-                Label5.Text = (net)
+                Label5.Text = net
             End If
             ' Net as a share of gross, rounded when assigned to Integer: 28 / 30 * 100 = 93.33,
             ' stored as 93. A gross that rounds to 0 counts as 1.
             error_percent = (net / Math.Max(gross, 1)) * 100
 
             If error_percent < 0 Then
-                Label7.Text = (0)
+                Label7.Text = 0
             Else
 
-                Label7.Text = (error_percent)
+                Label7.Text = error_percent
             End If
 
 
@@ -574,7 +574,7 @@ Partial Public Class Form2
         If k < 10 Then
             Label8.Text = ("0" & k)
         Else
-            Label8.Text = (k)
+            Label8.Text = k
         End If
 
         ' Label1 is compared and incremented as a number through late binding, so "00" becomes
