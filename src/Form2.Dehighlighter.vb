@@ -75,27 +75,27 @@ Partial Public Class Form2
         'clear the previous highlighting, then highlight the key(s) for the last character typed
         Call clearpicture()
 
-        Dim howmany As Integer
-        Dim alphabet As Char
-        Dim stringtochar As Char()
+        Dim code As Integer
+        Dim ch As Char
+        Dim chars As Char()
 
         'the text typed so far; the most recent letter is at the index i-1
 
 
-        'hence stringtochar is an array containing the individual charcters of the entire line typed so far, alphabet stores the most recently typed alphabet
-        stringtochar = RichTextBox1.Text.ToCharArray()
+        'hence chars is an array containing the individual charcters of the entire line typed so far, ch stores the most recently typed alphabet
+        chars = RichTextBox1.Text.ToCharArray()
         ' An empty box, or i of 0, gives index -1 here and raises IndexOutOfRangeException. An i
         ' past the end of the text raises the same exception.
-        alphabet = stringtochar(i - 1)
+        ch = chars(i - 1)
         ' Subtracting 32 maps printable ASCII 32..126 onto 0..94. For example, 'a' is 97 - 32 = 65
         ' and 'A' is 65 - 32 = 33. Enter gives 10 - 32 = -22, and any value outside 0..94 matches
         ' no case, so after clearing nothing is lit.
-        howmany = Asc(alphabet) - 32
+        code = Asc(ch) - 32
 
             ' A shifted character lights its base key plus Button43 or Button54 as Shift. Its
             ' unshifted partner lights only the base key, so both cases for one physical key must
             ' name the same button.
-            Select Case howmany
+            Select Case code
                 ' 91, 93 and 92 are '{', '}' and '|'. Their unshifted forms '[', ']' and '\' are
                 ' 59, 61 and 60, on the same buttons.
                 Case 91

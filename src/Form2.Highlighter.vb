@@ -12,22 +12,22 @@ Partial Public Class Form2
     Private Function highlighter() As Object
         ' ToCharArray copies the whole text on every call, so the cost grows with the length of
         ' the box text even though only one character is read.
-        Dim character1() As Char = RichTextBox1.Text.ToCharArray()
+        Dim chars() As Char = RichTextBox1.Text.ToCharArray()
         ' i must be a valid index into the box text. When the text is empty or i reaches its
         ' length, this line throws IndexOutOfRangeException and nothing is highlighted.
-        Dim typechar As Char = character1(i)
+        Dim ch As Char = chars(i)
         ' Asc gives the character's code, so each Case value is that code: 97 is "a", 65 is "A",
         ' 32 is a space. Characters above 127 get a code-page dependent value from Asc, and line
         ' breaks give 10 or 13. None of these match a case, so the keyboard keeps the previous
         ' character's highlight.
-        Dim typingchar As Integer = Asc(typechar)
+        Dim code As Integer = Asc(ch)
         ' Each case names one printable ASCII character. Cases come in pairs that light the same
         ' key button, one unshifted and one shifted. For example, 91 "[" and 123 "{" both light
         ' Button19, and 97 "a" and 65 "A" both light Button29. A shifted case lights a second
         ' button, Button43 or Button54, and puts left5 or right5 on the hand that is not pressing
         ' the key. An unshifted case puts cs1 or cs2 on that hand instead. There is no Case Else,
         ' so a character without its own case changes nothing.
-        Select Case typingchar
+        Select Case code
 
 
             ' "{", "}" and "|" light Button19, Button18 and Button17, the same buttons as their

@@ -14,20 +14,20 @@ Partial Public Class Form2
     ''' 244, 107.
     ''' </summary>
     Private Function nhighliter()
-        Dim c As Char
+        Dim ch As Char
         ' The text is copied into a new array on every call, so the hint always follows the
         ' current contents of the box. i lies between 0 and the text length minus 1, or equals
         ' the length once the last character is typed: then there is no key left to light.
         Dim chars() As Char = RichTextBox1.Text.ToCharArray()
         If i = chars.Length Then Return 0
-        c = chars(i)
+        ch = chars(i)
         ' Asc gives the character code, and each Case below is such a code: 97 to 122 are a to z,
         ' 65 to 90 are A to Z, 48 to 57 are 0 to 9, 32 is the space, and the rest are punctuation.
-        Dim j As Integer = Asc(c)
+        Dim code As Integer = Asc(ch)
         ' Each code appears in only one Case, so the order of the branches does not matter. There
         ' is no Case Else, so a character not listed here, such as a tab or a line break, changes
         ' no picture or colour.
-        Select Case j
+        Select Case code
             ' Shifted and unshifted characters on one key light the same button. '{' (123) lights
             ' Button19 together with Button54, while '[' (91) lights Button19 alone. In a shifted
             ' case the hand on the Shift side gets its left5 or right5 picture. In an unshifted
@@ -348,7 +348,7 @@ Partial Public Class Form2
             ' Both branches light Button55. They differ only in whether right1 goes on PictureBox2
             ' or left1 on PictureBox1.
             Case 32
-                If j = 121 Or j = 89 Or j = 86 Or j = 73 Or j = 79 Or j = 80 Or j = 72 Or j = 74 Or j = 75 Or j = 76 Or j = 78 Or j = 77 Or j = 117 Or j = 105 Or j = 111 Or j = 112 Or j = 104 Or j = 106 Or j = 107 Or j = 108 Or j = 110 Or j = 109 Then
+                If code = 121 Or code = 89 Or code = 86 Or code = 73 Or code = 79 Or code = 80 Or code = 72 Or code = 74 Or code = 75 Or code = 76 Or code = 78 Or code = 77 Or code = 117 Or code = 105 Or code = 111 Or code = 112 Or code = 104 Or code = 106 Or code = 107 Or code = 108 Or code = 110 Or code = 109 Then
                     PictureBox2.Image = My.Resources.right1
                     Button55.BackColor = Color.FromArgb(130, 244, 107)
                     PictureBox1.Image = My.Resources.cs1
