@@ -225,13 +225,13 @@ Partial Public Class Form2
     End Function
     Private Function result(ByVal key As String) As Object
 
-        Dim zz As String = typedChar
+        Dim typedText As String = typedChar
         Dim gross As Integer
         Dim net As Integer
-        Dim error_percent As Integer
+        Dim accuracy As Integer
 
         ' Below five stored characters the speed labels keep their previous values.
-        If zz.Length < 5 Then
+        If typedText.Length < 5 Then
 
 
             gross = 1
@@ -239,14 +239,14 @@ Partial Public Class Form2
             ' Characters are counted as five-letter words and inc is read as elapsed seconds, at
             ' least 1 so that keys inside the first second do not divide by 0: 150 correct
             ' characters after 60 seconds give (150 / 5) / (60 / 60) = 30.
-            gross = (zz.Length / 5) / (Math.Max(inc, 1) / 60)
+            gross = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
             Label3.Text = gross
 
 
             ' Each miss removes one character before the same scaling. With 10 misses this is (140
             ' / 5) / 1 = 28. More misses than stored characters make it negative, which is shown
             ' as 0.
-            net = ((zz.Length - wrongcount) / 5) / (Math.Max(inc, 1) / 60)
+            net = ((typedText.Length - wrongcount) / 5) / (Math.Max(inc, 1) / 60)
 
             If net < 0 Then
                 Label5.Text = 0
@@ -256,13 +256,13 @@ Partial Public Class Form2
             End If
             ' Net as a share of gross, rounded when assigned to Integer: 28 / 30 * 100 = 93.33,
             ' stored as 93. A gross that rounds to 0 counts as 1.
-            error_percent = (net / Math.Max(gross, 1)) * 100
+            accuracy = (net / Math.Max(gross, 1)) * 100
 
-            If error_percent < 0 Then
+            If accuracy < 0 Then
                 Label7.Text = 0
             Else
 
-                Label7.Text = error_percent
+                Label7.Text = accuracy
             End If
 
 
