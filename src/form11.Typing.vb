@@ -741,7 +741,7 @@ Partial Public Class form11
         Return cnt
     End Function
 
-    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub form11_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Form4.TabControl1.Show()
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class form11
     ''' <summary>
     ''' timeLimit is multiplied by 60 on each load, so 5 becomes 300.
     ''' </summary>
-    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         timeLimit = timeLimit * 60
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
