@@ -39,17 +39,13 @@ Partial Public Class form11
         ' Set after ResizeThem, so this font keeps size 20 and is not scaled.
         RichTextBox1.Font = New Font("Kruti Dev 010", 20)
         TextBox1.Visible = False
-        Dim asdd As String = TextBox1.Text
         If check = True Then
-            Dim chars As Char() = asdd.ToCharArray
-            RichTextBox1.Text = asdd
+            RichTextBox1.Text = TextBox1.Text
         Else
             ' When check is False, TextBox1's text is a resource name and is replaced by that
             ' resource.
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(asdd)
-            Dim asd As String = TextBox1.Text
-            Dim k As Char() = asd.ToCharArray
-            RichTextBox1.Text = asd
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
         End If
         ' i starts at 0, so the first character is highlighted.
         RichTextBox1.Select(i, 1)

@@ -42,18 +42,13 @@ Partial Public Class form6
 
         RichTextBox1.Font = New Font("Kruti Dev 010", 20)
         TextBox1.Visible = False
-        Dim teral As String = TextBox1.Text
-        Dim a() As Char
         ' When check is True, TextBox1 already holds the lesson text. Otherwise it holds a
         ' resource name, and the text stored under that name replaces it.
         If check = True Then
-            a = CType(teral, Char())
-            RichTextBox1.Text = teral
+            RichTextBox1.Text = TextBox1.Text
         Else
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(teral)
-            Dim n As String = TextBox1.Text
-            Dim b() As Char = CType(n, Char())
-            RichTextBox1.Text = n
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
         End If
 
         RichTextBox1.Select(i, 1)
