@@ -83,8 +83,7 @@ Partial Public Class form11
 
             ' The box's own text is the exercise; each key is compared with the character at
             ' position i.
-            Dim str As String = RichTextBox1.Text
-            Dim charArrary() As Char = str.ToCharArray()
+            Dim charArrary() As Char = RichTextBox1.Text.ToCharArray()
             ' When back is True a backspace moves i and j back one place and removes the last
             ' recorded key.
             If back = True Then
@@ -672,14 +671,11 @@ Partial Public Class form11
         Dim findit As Integer
         Dim total As Integer
         Dim leng, index As Long
-        Dim content As String
         Dim charcoll As New Collection
         Dim temp As String
         Dim duplicateitems As String
         Dim c As Integer
-        Dim letters_array() As String
-        Dim msg, percent, wrong, t As String
-        letters_array = Nothing
+        Dim msg, percent, wrong As String
 
         msg = "vkidks VkbZfiax dh leL;k bu v{kjks esa gS " & vbLf
         c = 0

@@ -488,7 +488,7 @@ Partial Public Class form6
         Dim acc, results As String
         Dim showacc As Integer
         Dim key As String
-        Dim str, str1(), str2 As String
+        Dim str, str2 As String
         ' results starts with a fixed heading line, and acc is appended after each percentage.
         results = "vkidks VkbZfiax dh leL;k bu v{kjks esa gS " & vbCrLf
         showacc = 0
