@@ -89,7 +89,7 @@ Partial Public Class form11
             If back = True Then
                 If Asc(e.KeyChar) = 8 Then 'Ascii For Backspace
                     e.Handled = True
-                    RichTextBox1.Select(i - 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
                     ' j is the number of recorded keys, so at zero there is nothing to take back
                     ' and typedChar must not shrink further.
@@ -100,7 +100,7 @@ Partial Public Class form11
                         ' savetypedchar relies on.
                         ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
                         i -= 1
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j -= 1
                         ehighlighter()
@@ -132,7 +132,7 @@ Partial Public Class form11
                         If Asc(e.KeyChar) = 8 Then
 
                             e.Handled = True
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         Else
 
@@ -140,7 +140,7 @@ Partial Public Class form11
                             e.Handled = True
 
 
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
 
@@ -178,7 +178,7 @@ Partial Public Class form11
                         If Asc(e.KeyChar) = 8 Then
                             wrongcount -= 1
                         Else
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.Red
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -193,7 +193,7 @@ Partial Public Class form11
 
                             wrongcount -= 1
                         Else
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.Red
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)

@@ -60,7 +60,7 @@ Partial Public Class form11
     Private Sub GetTheChildren()
         Dim ctrarr As Control() = GetAllControls(Me)
 
-        For x As Integer = 0 To (ctrarr.Length) - 1
+        For x As Integer = 0 To ctrarr.Length - 1
             Dim ctl As Control = ctrarr(x)
             ' A TabPage's parent is its TabControl, so TabPages are skipped and the controls
             ' inside them are kept.

@@ -15,7 +15,7 @@ Partial Public Class form6
                 ' Marking the key handled stops the RichTextBox from acting on the backspace
                 ' itself, so the exercise text stays intact and only the highlight moves back.
                 e.Handled = True
-                RichTextBox1.Select(i - 0, 1)
+                RichTextBox1.Select(i, 1)
                 RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
                 ' With nothing typed there is nothing to undo, and charlength keeps its previous
                 ' value.
@@ -26,7 +26,7 @@ Partial Public Class form6
                     ' array becomes empty, with an upper bound of -1.
                     ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
                     i -= 1
-                    RichTextBox1.Select(i + 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                     j -= 1
                 End If
@@ -53,12 +53,12 @@ Partial Public Class form6
                 If back Then
                     If Asc(e.KeyChar) = Keys.Back Then
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                     Else
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                     End If
 
@@ -89,7 +89,7 @@ Partial Public Class form6
 
                         wrongcount -= 1
                     Else
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         ' A wrong key is marked red and the position still moves on, so i advances
                         ' on every key that is not a backspace.
                         RichTextBox1.SelectionBackColor = Color.Red
@@ -105,7 +105,7 @@ Partial Public Class form6
                         wrongcount -= 1
                     Else
                         ' The wrong key was counted once above, as with backspace on.
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
