@@ -87,7 +87,7 @@ Partial Public Class form11
             ' When back is True a backspace moves i and j back one place and removes the last
             ' recorded key.
             If back = True Then
-                If Asc(e.KeyChar) = 8 Then 'Ascii For Backspace
+                If Asc(e.KeyChar) = Keys.Back Then 'Ascii For Backspace
                     e.Handled = True
                     RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
@@ -112,7 +112,7 @@ Partial Public Class form11
             Else
                 ' With backspace blocked the key is not recorded, and charlength keeps the value
                 ' from the previous key.
-                If Asc(e.KeyChar) = 8 Then 'Ascii For Backspace
+                If Asc(e.KeyChar) = Keys.Back Then 'Ascii For Backspace
                 Else
                     charlength = savetypedchar(e.KeyChar.ToString)
                 End If
@@ -129,7 +129,7 @@ Partial Public Class form11
 
 
                     If back = True Then
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
 
                             e.Handled = True
                             RichTextBox1.Select(i, 1)
@@ -162,7 +162,7 @@ Partial Public Class form11
                 Else
                     ' Spaces are counted as errors but never stored in wrongchar, so the report
                     ' never lists a space. A backspace is no error, so it is not stored either.
-                    If Convert.ToString(e.KeyChar) <> " " And Asc(e.KeyChar) <> 8 Then
+                    If Convert.ToString(e.KeyChar) <> " " And Asc(e.KeyChar) <> Keys.Back Then
                         ReDim Preserve wrongchar(p)
                         ' The expected character is stored, not the typed one, so the report is
                         ' grouped by characters of the text.
@@ -175,7 +175,7 @@ Partial Public Class form11
                     wrongcount += 1
 
                     If back = True Then
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
                             wrongcount -= 1
                         Else
                             RichTextBox1.Select(i, 1)
@@ -189,7 +189,7 @@ Partial Public Class form11
 
                     ElseIf back = False Then
 
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
 
                             wrongcount -= 1
                         Else
