@@ -717,7 +717,7 @@ Partial Public Class form11
                 c = CInt((findit / total) * 100)
                 ' Characters whose share rounds to 0 percent are left out of the report.
                 If (c > 0) Then
-                    msg = msg & duplicateitems.Substring(loop1, 1).ToString & " & " & c.ToString & " " & percent & vbCrLf
+                    msg = msg & duplicateitems.Substring(loop1, 1) & " & " & c.ToString & " " & percent & vbCrLf
                 End If
             Next
 

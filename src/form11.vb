@@ -117,10 +117,10 @@ Partial Public Class form11
                 CtlArray(i).left = CtlArray(i).left * Xratio
                 CtlArray(i).height = CtlArray(i).height * Yratio
                 CtlArray(i).top = CtlArray(i).top * Yratio
-                CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CType(CtlArray(i).Font.Size * Yratio, Single), FontStyle.Bold)
+                CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CtlArray(i).Font.Size * Yratio, FontStyle.Bold)
                 If TypeOf CtlArray(i) Is Button Then
                     ' Button fonts scale twice plus 1: size 10 at Yratio 1.05 ends near 12.
-                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CType(CtlArray(i).Font.Size * Yratio + 1, Single), FontStyle.Bold)
+                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CtlArray(i).Font.Size * Yratio + 1, FontStyle.Bold)
                 End If
             End If
         Next

@@ -528,7 +528,7 @@ Partial Public Class form6
                 ' Characters whose share rounds to 0 are left out, e.g. 1 miss out of 300
                 ' occurrences.
                 If showacc > 0 Then
-                    results = results + str2.Substring(m, 1).ToString + " & " + showacc.ToString + " " + acc + vbCrLf
+                    results = results + str2.Substring(m, 1) + " & " + showacc.ToString + " " + acc + vbCrLf
                 End If
             Next
             Dialog2.RichTextBox1.Text = results
