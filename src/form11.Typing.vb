@@ -243,35 +243,35 @@ Partial Public Class form11
     ''' 28 / 30 * 100 = 93.
     ''' </summary>
     Private Function result(ByVal key As String)
-        Dim y As Integer
-        Dim typedstring As New String(typedChar)
+        Dim gross As Integer
+        Dim typedText As New String(typedChar)
         ' Below five keys, or before the first second, the labels keep their previous values.
-        If typedstring.Length < 5 Or inc = 0 Then
-            y = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' CInt rounds to the nearest whole number, with halves going to the even number.
-            y = CInt((typedstring.Length / 5) / (inc / 60))
-            Label3.Text = y
+            gross = CInt((typedText.Length / 5) / (inc / 60))
+            Label3.Text = gross
 
-            Dim t As Integer
-            t = CInt((typedstring.Length - wrongcount) / 5 / (inc / 60))
+            Dim net As Integer
+            net = CInt((typedText.Length - wrongcount) / 5 / (inc / 60))
 
             ' Net speed goes below zero when wrongcount exceeds the number of keys, and is shown
             ' as 0.
-            If (t < 0) Then
+            If (net < 0) Then
                 Label5.Text = 0
             Else
-                Label5.Text = t
+                Label5.Text = net
             End If
 
-            Dim x As Integer
-            ' x follows the sign of t, so it is clamped the same way. A gross speed of 0
+            Dim accuracy As Integer
+            ' accuracy follows the sign of net, so it is clamped the same way. A gross speed of 0
             ' counts as 1 here, giving 0.
-            x = CInt((t / Math.Max(y, 1)) * 100)
-            If (x < 0) Then
+            accuracy = CInt((net / Math.Max(gross, 1)) * 100)
+            If (accuracy < 0) Then
                 Label7.Text = 0
             Else
-                Label7.Text = x
+                Label7.Text = accuracy
             End If
         End If
 

@@ -149,30 +149,30 @@ Partial Public Class form6
     End Function
 
     Private Function result(ByVal key As String)
-        Dim correctword, speed, accuracy As Integer
-        Dim word As String
-        word = New String(typedChar)
+        Dim net, gross, accuracy As Integer
+        Dim typedText As String
+        typedText = New String(typedChar)
         ' Below five characters, or before the first tick (inc = 0), the labels keep their
         ' previous values.
-        If word.Length < 5 Or inc = 0 Then
-            speed = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' A word is five characters, and inc is treated as seconds. 50 characters after 60
             ' ticks gives 50 / 5 / 1 = 10.
-            speed = word.Length / 5 / (inc / 60)
-            Label3.Text = speed
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' Net speed subtracts every counted mistake before dividing. With 5 mistakes, the
             ' example above gives 45 / 5 / 1 = 9.
-            correctword = (word.Length - wrongcount) / 5 / (inc / 60)
-            If correctword < 0 Then
+            net = (typedText.Length - wrongcount) / 5 / (inc / 60)
+            If net < 0 Then
                 Label5.Text = 0
             Else
-                Label5.Text = correctword
+                Label5.Text = net
             End If
 
             ' Accuracy is net speed over gross speed: 9 and 10 give 90. A gross speed of 0
             ' counts as 1 here, giving 0.
-            accuracy = (correctword / Math.Max(speed, 1)) * 100
+            accuracy = (net / Math.Max(gross, 1)) * 100
             If accuracy < 0 Then
                 Label7.Text = 0
             Else
