@@ -83,7 +83,7 @@ Partial Public Class form11
 
             ' The box's own text is the exercise; each key is compared with the character at
             ' position i.
-            Dim charArrary() As Char = RichTextBox1.Text.ToCharArray()
+            Dim chars() As Char = RichTextBox1.Text.ToCharArray()
             ' When back is True a backspace moves i and j back one place and removes the last
             ' recorded key.
             If back = True Then
@@ -120,9 +120,9 @@ Partial Public Class form11
 
             ' Every character up to the last one is compared; the exercise ends once i has
             ' passed the last character.
-            If (i < charArrary.Length) Then
+            If (i < chars.Length) Then
                 ' A backspace also reaches this comparison, after i has already moved back.
-                If charArrary(i) = e.KeyChar Then 'CHARACTER IS CORRECT
+                If chars(i) = e.KeyChar Then 'CHARACTER IS CORRECT
                     e.Handled = True
                     blink2 = False
                     removecross()
@@ -166,7 +166,7 @@ Partial Public Class form11
                         ReDim Preserve wrongchar(p)
                         ' The expected character is stored, not the typed one, so the report is
                         ' grouped by characters of the text.
-                        wrongchar(p) = charArrary(i)
+                        wrongchar(p) = chars(i)
                         p += 1
                     End If
 
@@ -208,7 +208,7 @@ Partial Public Class form11
                 End If
 
             End If
-            If (i >= charArrary.Length) Then
+            If (i >= chars.Length) Then
                 blink2 = False
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

@@ -6,8 +6,8 @@ Partial Public Class form6
         ' Start on a timer that is already running has no effect, so the clock begins with the
         ' first key and keeps running.
         Timer1.Start()
-        ' myarray is the exercise text, and i indexes the character to be typed next.
-        Dim myarray As Char() = RichTextBox1.Text.ToCharArray
+        ' chars is the exercise text, and i indexes the character to be typed next.
+        Dim chars As Char() = RichTextBox1.Text.ToCharArray
 
         If back Then
             ' Keys.Back is 8, the character code a backspace key press delivers.
@@ -45,8 +45,8 @@ Partial Public Class form6
         ' i is the index of the character to check, so the last character is checked like any
         ' other. For a 10-character text, the tenth key is checked and then the completion
         ' message follows.
-        If i < myarray.Length Then
-            If myarray(i) = e.KeyChar Then
+        If i < chars.Length Then
+            If chars(i) = e.KeyChar Then
                 e.Handled = True
                 blink2 = False
                 removecross()
@@ -73,11 +73,11 @@ Partial Public Class form6
                 result(wrongcount)
 
             Else
-                ' The logged character is the expected one, myarray(i), not the key pressed. A
+                ' The logged character is the expected one, chars(i), not the key pressed. A
                 ' wrong key that is itself a space, or a backspace, is not logged.
                 If Not e.KeyChar = " " And Not Asc(e.KeyChar) = Keys.Back Then
                     ReDim Preserve wrongchar(p)
-                    wrongchar(p) = myarray(i)
+                    wrongchar(p) = chars(i)
                     p = p + 1
                 End If
 
@@ -121,7 +121,7 @@ Partial Public Class form6
             End If
 
         End If
-        If i = myarray.Length Then
+        If i = chars.Length Then
             blink2 = False
             ' Stopping the timer freezes both the clock and inc, so later figures use the final
             ' time.
