@@ -17,17 +17,17 @@ Partial Public Class form11
     Private Function dehighlighter() As Object
         ' ToCharArray copies the whole text on every call, so the cost grows with the length of
         ' the typed text even though only one character is read.
-        Dim aray() As Char = RichTextBox1.Text.ToCharArray()
-        Dim widthx As Char
+        Dim chars() As Char = RichTextBox1.Text.ToCharArray()
+        Dim ch As Char
         ' i must lie from 1 to the text length. With i = 0 the index is -1, and a value past the
         ' end is also out of range; either throws IndexOutOfRangeException, which is not caught
-        ' here. Example: with text "ab" and i = 2, aray(1) gives "b".
-        widthx = aray(i - 1)
+        ' here. Example: with text "ab" and i = 2, chars(1) gives "b".
+        ch = chars(i - 1)
         ' Asc maps the character through the current ANSI code page. Codes 0 to 127 are plain
         ' ASCII and match the same keys on any machine. The codes above 127 tested below depend on
         ' that page, so under another code page the same typed character can give a different code
         ' or match nothing. A line break gives 10 and a tab gives 9, and neither has a case.
-        Dim code As Integer = Asc(widthx)
+        Dim code As Integer = Asc(ch)
         ' Select Case True runs the first case whose test is true. Each code appears once, so the
         ' cases can be reordered freely. A second case for the same code would never run.
         Select Case True

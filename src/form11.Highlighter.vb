@@ -13,20 +13,20 @@ Partial Public Class form11
     ''' and it always returns 0.
     ''' </summary>
     Private Function highlighter()
-        Dim c As Char
+        Dim ch As Char
         ' ToCharArray copies the whole text on every call, so the cost grows with the length of
         ' RichTextBox1.Text.
-        Dim arr As Char() = RichTextBox1.Text.ToCharArray
+        Dim chars As Char() = RichTextBox1.Text.ToCharArray
         ' i must be a valid index. There is no bounds check, so an empty box or an i at or past
         ' the text length throws IndexOutOfRangeException here.
-        c = arr(i)
+        ch = chars(i)
 
         ' Subtracting 32 maps printable ASCII onto 0 to 94. For example, space (Asc 32) becomes 0,
         ' 'A' (65) becomes 33, 'a' (97) becomes 65 and '~' (126) becomes 94. Asc reads the ANSI
         ' code page, so values of 99 and above come from characters at Asc 131 and up. Control
         ' characters such as tab (9) or line feed (10) give negative values. Those, like any value
         ' without a case, match nothing, and this method then changes nothing on screen.
-        Select Case Asc(c) - 32
+        Select Case Asc(ch) - 32
 
 
             ' Every case from 99 upward is a character entered with an Alt code. Each of them runs
@@ -38,185 +38,185 @@ Partial Public Class form11
                 ' The highlight colour RGB(130, 244, 107) is written out in every case. Changing
                 ' the colour means changing every occurrence.
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 129
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 131
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 133
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 139
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 150
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 152
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 156
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 157
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 165
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 172
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 173
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 174
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 184
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 185
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 189
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 192
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 193
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 194
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
             Case 195
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             Case 196
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             Case 201
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             Case 211
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             ' Case labels need not be in numeric order. Select Case runs only the first matching
             ' label, so a repeated value would silently shadow the later case. Each value appears
             ' exactly once here.
             Case 151
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             Case 175
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 180
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 182
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 190
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             ' Cases 99 to 108 are Asc 131 to 140.
             Case 99
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 100
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 101
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 102
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 103
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 104
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 105
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 106
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 107
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
             Case 108
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & Asc(c)
+                Label17.Text = "To type this character press Alt + 0" & Asc(ch)
 
 
             ' This is the start of the keyboard characters, which cover every printable ASCII code

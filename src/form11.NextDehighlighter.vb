@@ -13,24 +13,24 @@ Partial Public Class form11
     ''' clear the key that was lit.
     ''' </summary>
     Private Function ehighlighter()
-        Dim ua As Integer
-        Dim g As Char
-        Dim d() As Char
+        Dim code As Integer
+        Dim ch As Char
+        Dim chars() As Char
         ' ToCharArray copies the whole text on every call, but only one character of the copy is
         ' read.
-        d = RichTextBox1.Text.ToCharArray
+        chars = RichTextBox1.Text.ToCharArray
         ' i + 1 lies below RichTextBox1.Text.Length, or equals it when i is on the last
         ' character: then no key at i + 1 was lit.
-        If i + 1 = d.Length Then Return 0
-        g = d(i + 1)
+        If i + 1 = chars.Length Then Return 0
+        ch = chars(i + 1)
 
         ' Asc returns the code of the character in the system's ANSI code page, not its Unicode
         ' value. The cases above 95 below therefore depend on that code page.
-        ua = Asc(g)
+        code = Asc(ch)
         ' Subtracting 32 makes a space 0. For example, "A" (65) becomes 33 and "a" (97) becomes
         ' 65. A value that matches no case, such as a line break (10, giving -22), leaves every
         ' key and blink2 unchanged.
-        Select Case ua - 32
+        Select Case code - 32
 #Region "shift+key[no-capital]"
             ' Most keys appear twice in this Select. The shifted character also colours Button54
             ' or Button43, and the unshifted one colours only the key. Here "{" (123 - 32 = 91)

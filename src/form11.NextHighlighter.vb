@@ -6,25 +6,25 @@ Partial Public Class form11
         ' Lights the on-screen key, any Shift key and the finger pictures for the character at
         ' index i of RichTextBox1, or shows an Alt code for characters outside the listed keys.
         ' PictureBox1 always takes the left-hand picture and PictureBox2 the right-hand one.
-        Dim letr As Char
+        Dim ch As Char
         ' ToCharArray builds a new array of the whole text on every call, so a long practice text
         ' is copied again each time the highlight moves.
-        Dim newArray As [Char]() = RichTextBox1.Text.ToCharArray()
+        Dim chars As [Char]() = RichTextBox1.Text.ToCharArray()
         ' i lies between 0 and the text length minus one, or equals the length once the last
         ' character is typed: then there is no key left to light.
-        If i = newArray.Length Then Return 0
-        letr = newArray(i)
-        Dim chert As Integer
+        If i = chars.Length Then Return 0
+        ch = chars(i)
+        Dim code As Integer
         ' Asc, not AscW, is used, so characters above 127 give their code in the system ANSI code
         ' page rather than their Unicode value. The Alt + 0 hints below only match what Windows
         ' types when the two agree.
-        chert = Asc(letr)
+        code = Asc(ch)
 
         ' Every Case value is the character code minus 32, so space is Case 0. For example '{' is
         ' 123, so it is handled by Case 91. A character with no matching Case changes nothing: a
         ' newline (10, giving -22) or a tab leaves the last highlight and label as they were. A
         ' new character needs its own Case written with the same offset.
-        Select Case chert - 32
+        Select Case code - 32
             ' The cases from here to Case 190 show an Alt code instead of a key. The label adds
             ' "0" in front of the real code, so Case 138 (code 170) reads "Alt + 0170". Windows
             ' reads a leading 0 in an Alt sequence as an ANSI code rather than an OEM one. All of
@@ -33,174 +33,174 @@ Partial Public Class form11
             Case 138
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 129
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 131
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 133
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 139
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 150
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 152
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 156
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 157
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 165
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 172
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 173
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 174
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 184
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 185
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 189
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 192
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 193
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 194
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 195
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 196
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 201
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 211
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 151
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 175
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 180
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 182
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 190
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
             ' Cases 99 to 108 cover codes 131 to 140, so Case 99 shows "Alt + 0131".
             Case 99
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 100
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 101
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 102
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 103
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 104
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 105
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 106
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 107
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
             Case 108
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & chert
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             ' The symbol, digit and shifted-symbol cases call clearpicture() before lighting
@@ -554,7 +554,7 @@ Partial Public Class form11
             ' Case 0 is the space character, code 32. It lights Button55 and shows a picture
             ' ending in 1 on one hand.
             Case 0
-                If chert = 121 Or chert = 89 Or chert = 86 Or chert = 73 Or chert = 79 Or chert = 80 Or chert = 72 Or chert = 74 Or chert = 75 Or chert = 76 Or chert = 78 Or chert = 77 Or chert = 117 Or chert = 105 Or chert = 111 Or chert = 112 Or chert = 104 Or chert = 106 Or chert = 107 Or chert = 108 Or chert = 110 Or chert = 109 Then
+                If code = 121 Or code = 89 Or code = 86 Or code = 73 Or code = 79 Or code = 80 Or code = 72 Or code = 74 Or code = 75 Or code = 76 Or code = 78 Or code = 77 Or code = 117 Or code = 105 Or code = 111 Or code = 112 Or code = 104 Or code = 106 Or code = 107 Or code = 108 Or code = 110 Or code = 109 Then
                     PictureBox2.Image = My.Resources.right1
                     Button55.BackColor = Color.FromArgb(130, 244, 107)
                     PictureBox1.Image = My.Resources.cs1

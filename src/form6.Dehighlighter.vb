@@ -12,23 +12,23 @@ Partial Public Class form6
     ''' </summary>
     Private Function dehighlighter()
 
-        Dim c As Char
-        Dim string2() As Char
+        Dim ch As Char
+        Dim chars() As Char
 
         ' The array is rebuilt from the current text on every call. If the box is empty the array
         ' has no elements, and the index below throws for any i.
-        string2 = RichTextBox1.Text.ToCharArray()
+        chars = RichTextBox1.Text.ToCharArray()
 
         ' i is read as a 1-based position: i = 1 reads the first character and i = Text.Length
         ' reads the last. If i is 0 or greater than the text length, this throws
         ' IndexOutOfRangeException before any key is touched.
-        c = string2(i - 1)
+        ch = chars(i - 1)
 
         ' Asc gives the character's code in the current ANSI code page. For codes 32 to 126 that
         ' equals the plain ASCII value: "A" gives 65 and "a" gives 97. Codes above 127 depend on
         ' the system code page, so the cases from 131 upward only match under the code page the
         ' text was typed with.
-        Dim asciivalue As Integer = Asc(c)
+        Dim asciivalue As Integer = Asc(ch)
 
         ' Only the first Case whose value matches runs, and the values here are all distinct, so
         ' the order of the cases does not matter. A code that matches no case, such as a line

@@ -9,7 +9,7 @@ Partial Public Class form6
     ''' changing every FromArgb in this function.
     ''' </summary>
     Private Function highlighter() 'yeh function textbox ke current letter ka pta krta han or us letter ki key ko highlight karta han ssaath hee finger ka image bhee show karta han
-        Dim ln As Integer
+        Dim code As Integer
         Dim letter As Char
         ' ToCharArray copies the whole text on every call. Indexing the copy throws
         ' IndexOutOfRangeException when the index is negative or not below the text length, and
@@ -20,16 +20,16 @@ Partial Public Class form6
         ' typing uses, so the number shown in Label17 is the one the learner has to enter. Below
         ' 128 both give the same value. Above it AscW returns Unicode code points, which need not
         ' match, so cases such as 131 to 140 could stop matching.
-        ln = Asc(letter)
+        code = Asc(letter)
 
         ' Select Case runs only the first Case whose value matches, so a value added twice never
         ' reaches the second one. A code with no Case here, such as a newline (10) or any unlisted
         ' value, changes nothing, and whatever the previous call set stays on screen.
-        Select Case ln
+        Select Case code
 
             ' From here down to Case 140, each case is a character entered by Alt code. These
-            ' cases light only Button58 and set no hand picture. The & turns ln into decimal text,
-            ' so ln = 170 gives "To type this character press Alt + 0170". Every value here lies
+            ' cases light only Button58 and set no hand picture. The & turns code into decimal text,
+            ' so code = 170 gives "To type this character press Alt + 0170". Every value here lies
             ' between 131 and 243 and has three digits, so the text always shows a four-digit
             ' Alt+0nnn code. Label17 is written in these cases and in no other.
             Case 170  'ushh
@@ -37,155 +37,155 @@ Partial Public Class form6
                 ' set after it are the ones left showing.
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 161
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 163
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 165 ' colonha
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 171
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 182 'shorthaa
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 184 'shorthii
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 188  'shortou
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 189
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 197 'kagjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 204
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 205
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 206
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 216 'khajiiiigjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 217
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 221 'chanOOOdralabindugjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 224 'gagjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 225 'ggjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 226 ' kkhajij
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 227 'nacha
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 228 ' tttajjjj
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 233 'maacha
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
             Case 243 ' vaaaaacha
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 183 ' /
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 207 ' ,
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 212 ' .fulstop
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 214 ' ?
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 222 '0
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             ' Despite the trailing labels, 131 to 140 are not digit characters. Asc returns these
@@ -194,61 +194,61 @@ Partial Public Class form6
             Case 131 ' 1
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 132 ' 2
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 133 ' 3
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 134 ' 4
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 135 ' 5
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 136 ' 6
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 137 ' 7
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 138 ' 8
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 139 ' 9
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
             Case 140 ' m
                 clearpicture()
                 Button58.BackColor = Color.FromArgb(130, 244, 107)
-                Label17.Text = "To type this character press Alt + 0" & ln
+                Label17.Text = "To type this character press Alt + 0" & code
 
 
 
