@@ -673,7 +673,7 @@ Partial Public Class form11
         Dim leng, index As Long
         Dim charcoll As New Collection
         Dim temp As String
-        Dim duplicateitems As String
+        Dim missedChars As String
         Dim c As Integer
         Dim msg, percent, wrong As String
 
@@ -686,38 +686,38 @@ Partial Public Class form11
         wrong = New String(wrongchar)
         charcoll = New Collection
 
-        duplicateitems = Nothing
+        missedChars = Nothing
         leng = Len(wrong)
 
 
         For index = 1 To leng
             temp = Mid(wrong, index, 1)
             ' Collection.Add throws on a key it already holds, so Err.Number is 0 only for the
-            ' first occurrence. duplicateitems therefore ends up holding distinct characters.
+            ' first occurrence. missedChars therefore ends up holding distinct characters.
             ' Collection keys ignore case, so the key is the character code: in Kruti Dev upper
             ' and lower case are different letters.
             On Error Resume Next
             charcoll.Add(temp, AscW(temp).ToString)
             If (Err.Number = 0) Then
-                duplicateitems = duplicateitems & temp
+                missedChars = missedChars & temp
             End If
 
             Err.Clear()
         Next
 
-        If Not (duplicateitems = Nothing) Then
+        If Not (missedChars = Nothing) Then
             Dim loop1 As Integer
-            For loop1 = 0 To duplicateitems.Length - 1
+            For loop1 = 0 To missedChars.Length - 1
 
-                findit = CountCharacter(wrong, duplicateitems.Substring(loop1, 1))
+                findit = CountCharacter(wrong, missedChars.Substring(loop1, 1))
 
 
                 ' CountCharacter is case-sensitive, like the keys above.
-                total = CountCharacter(RichTextBox1.Text, duplicateitems.Substring(loop1, 1))
+                total = CountCharacter(RichTextBox1.Text, missedChars.Substring(loop1, 1))
                 c = CInt((findit / total) * 100)
                 ' Characters whose share rounds to 0 percent are left out of the report.
                 If (c > 0) Then
-                    msg = msg & duplicateitems.Substring(loop1, 1) & " & " & c.ToString & " " & percent & vbCrLf
+                    msg = msg & missedChars.Substring(loop1, 1) & " & " & c.ToString & " " & percent & vbCrLf
                 End If
             Next
 

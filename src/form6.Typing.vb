@@ -488,7 +488,7 @@ Partial Public Class form6
         Dim acc, results As String
         Dim showacc As Integer
         Dim key As String
-        Dim str, str2 As String
+        Dim str, missedChars As String
         ' results starts with a fixed heading line, and acc is appended after each percentage.
         results = "vkidks VkbZfiax dh leL;k bu v{kjks esa gS " & vbCrLf
         showacc = 0
@@ -497,7 +497,7 @@ Partial Public Class form6
         ' does not run and no report is shown.
         str = New String(wrongchar)
         c = New Collection
-        str2 = Nothing
+        missedChars = Nothing
         k = Len(str)
         For j = 1 To k
             key = Mid$(str, j, 1)
@@ -506,20 +506,20 @@ Partial Public Class form6
             On Error Resume Next
             ' Collection.Add throws when the key is already present. Collection keys ignore case,
             ' so the key is the character code: in Kruti Dev "k" and "K" are different letters.
-            ' str2 therefore holds each mistyped character once, in first-seen order.
+            ' missedChars therefore holds each mistyped character once, in first-seen order.
             c.Add(key, AscW(key).ToString)
             If Err.Number = 0 Then
 
-                str2 = str2 + key
+                missedChars = missedChars + key
             End If
             Err.Clear()
         Next j
-        If Not str2 = Nothing Then
+        If Not missedChars = Nothing Then
 
-            For m = 0 To str2.Length
+            For m = 0 To missedChars.Length
 
-                showacc = CountCharacter(str, str2.Substring(m, 1))
-                n = CountCharacter(RichTextBox1.Text, str2.Substring(m, 1))
+                showacc = CountCharacter(str, missedChars.Substring(m, 1))
+                n = CountCharacter(RichTextBox1.Text, missedChars.Substring(m, 1))
 
                 ' This is the share of a character's occurrences in the exercise text that were
                 ' mistyped, stored as an Integer. Three misses of an "e" that appears 20 times
@@ -528,7 +528,7 @@ Partial Public Class form6
                 ' Characters whose share rounds to 0 are left out, e.g. 1 miss out of 300
                 ' occurrences.
                 If showacc > 0 Then
-                    results = results + str2.Substring(m, 1) + " & " + showacc.ToString + " " + acc + vbCrLf
+                    results = results + missedChars.Substring(m, 1) + " & " + showacc.ToString + " " + acc + vbCrLf
                 End If
             Next
             Dialog2.RichTextBox1.Text = results
