@@ -83,14 +83,13 @@ Partial Public Class form11
 
             ' The box's own text is the exercise; each key is compared with the character at
             ' position i.
-            Dim str As String = RichTextBox1.Text
-            Dim charArrary() As Char = str.ToCharArray()
+            Dim chars() As Char = RichTextBox1.Text.ToCharArray()
             ' When back is True a backspace moves i and j back one place and removes the last
             ' recorded key.
             If back = True Then
-                If Asc(e.KeyChar) = 8 Then 'Ascii For Backspace
+                If Asc(e.KeyChar) = Keys.Back Then 'Ascii For Backspace
                     e.Handled = True
-                    RichTextBox1.Select(i - 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
                     ' j is the number of recorded keys, so at zero there is nothing to take back
                     ' and typedChar must not shrink further.
@@ -101,7 +100,7 @@ Partial Public Class form11
                         ' savetypedchar relies on.
                         ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
                         i -= 1
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j -= 1
                         ehighlighter()
@@ -113,7 +112,7 @@ Partial Public Class form11
             Else
                 ' With backspace blocked the key is not recorded, and charlength keeps the value
                 ' from the previous key.
-                If Asc(e.KeyChar) = 8 Then 'Ascii For Backspace
+                If Asc(e.KeyChar) = Keys.Back Then 'Ascii For Backspace
                 Else
                     charlength = savetypedchar(e.KeyChar.ToString)
                 End If
@@ -121,19 +120,19 @@ Partial Public Class form11
 
             ' Every character up to the last one is compared; the exercise ends once i has
             ' passed the last character.
-            If (i < charArrary.Length) Then
+            If (i < chars.Length) Then
                 ' A backspace also reaches this comparison, after i has already moved back.
-                If charArrary(i) = e.KeyChar Then 'CHARACTER IS CORRECT
+                If chars(i) = e.KeyChar Then 'CHARACTER IS CORRECT
                     e.Handled = True
                     blink2 = False
                     removecross()
 
 
                     If back = True Then
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
 
                             e.Handled = True
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         Else
 
@@ -141,7 +140,7 @@ Partial Public Class form11
                             e.Handled = True
 
 
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
 
@@ -163,11 +162,11 @@ Partial Public Class form11
                 Else
                     ' Spaces are counted as errors but never stored in wrongchar, so the report
                     ' never lists a space. A backspace is no error, so it is not stored either.
-                    If Convert.ToString(e.KeyChar) <> " " And Asc(e.KeyChar) <> 8 Then
+                    If Convert.ToString(e.KeyChar) <> " " And Asc(e.KeyChar) <> Keys.Back Then
                         ReDim Preserve wrongchar(p)
                         ' The expected character is stored, not the typed one, so the report is
                         ' grouped by characters of the text.
-                        wrongchar(p) = charArrary(i)
+                        wrongchar(p) = chars(i)
                         p += 1
                     End If
 
@@ -176,10 +175,10 @@ Partial Public Class form11
                     wrongcount += 1
 
                     If back = True Then
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
                             wrongcount -= 1
                         Else
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.Red
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -190,11 +189,11 @@ Partial Public Class form11
 
                     ElseIf back = False Then
 
-                        If Asc(e.KeyChar) = 8 Then
+                        If Asc(e.KeyChar) = Keys.Back Then
 
                             wrongcount -= 1
                         Else
-                            RichTextBox1.Select(i + 0, 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.Red
                             RichTextBox1.Select(i + 1, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -209,7 +208,7 @@ Partial Public Class form11
                 End If
 
             End If
-            If (i >= charArrary.Length) Then
+            If (i >= chars.Length) Then
                 blink2 = False
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
@@ -244,35 +243,35 @@ Partial Public Class form11
     ''' 28 / 30 * 100 = 93.
     ''' </summary>
     Private Function result(ByVal key As String)
-        Dim y As Integer
-        Dim typedstring As New String(typedChar)
+        Dim gross As Integer
+        Dim typedText As New String(typedChar)
         ' Below five keys, or before the first second, the labels keep their previous values.
-        If typedstring.Length < 5 Or inc = 0 Then
-            y = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' CInt rounds to the nearest whole number, with halves going to the even number.
-            y = CInt((typedstring.Length / 5) / (inc / 60))
-            Label3.Text = y
+            gross = CInt((typedText.Length / 5) / (inc / 60))
+            Label3.Text = gross
 
-            Dim t As Integer
-            t = CInt((typedstring.Length - wrongcount) / 5 / (inc / 60))
+            Dim net As Integer
+            net = CInt((typedText.Length - wrongcount) / 5 / (inc / 60))
 
             ' Net speed goes below zero when wrongcount exceeds the number of keys, and is shown
             ' as 0.
-            If (t < 0) Then
+            If (net < 0) Then
                 Label5.Text = 0
             Else
-                Label5.Text = t
+                Label5.Text = net
             End If
 
-            Dim x As Integer
-            ' x follows the sign of t, so it is clamped the same way. A gross speed of 0
+            Dim accuracy As Integer
+            ' accuracy follows the sign of net, so it is clamped the same way. A gross speed of 0
             ' counts as 1 here, giving 0.
-            x = CInt((t / Math.Max(y, 1)) * 100)
-            If (x < 0) Then
+            accuracy = CInt((net / Math.Max(gross, 1)) * 100)
+            If (accuracy < 0) Then
                 Label7.Text = 0
             Else
-                Label7.Text = x
+                Label7.Text = accuracy
             End If
         End If
 
@@ -672,14 +671,11 @@ Partial Public Class form11
         Dim findit As Integer
         Dim total As Integer
         Dim leng, index As Long
-        Dim content As String
         Dim charcoll As New Collection
         Dim temp As String
-        Dim duplicateitems As String
+        Dim missedChars As String
         Dim c As Integer
-        Dim letters_array() As String
-        Dim msg, percent, wrong, t As String
-        letters_array = Nothing
+        Dim msg, percent, wrong As String
 
         msg = "vkidks VkbZfiax dh leL;k bu v{kjks esa gS " & vbLf
         c = 0
@@ -690,38 +686,38 @@ Partial Public Class form11
         wrong = New String(wrongchar)
         charcoll = New Collection
 
-        duplicateitems = Nothing
+        missedChars = Nothing
         leng = Len(wrong)
 
 
         For index = 1 To leng
             temp = Mid(wrong, index, 1)
             ' Collection.Add throws on a key it already holds, so Err.Number is 0 only for the
-            ' first occurrence. duplicateitems therefore ends up holding distinct characters.
+            ' first occurrence. missedChars therefore ends up holding distinct characters.
             ' Collection keys ignore case, so the key is the character code: in Kruti Dev upper
             ' and lower case are different letters.
             On Error Resume Next
             charcoll.Add(temp, AscW(temp).ToString)
             If (Err.Number = 0) Then
-                duplicateitems = duplicateitems & temp
+                missedChars = missedChars & temp
             End If
 
             Err.Clear()
         Next
 
-        If Not (duplicateitems = Nothing) Then
+        If Not (missedChars = Nothing) Then
             Dim loop1 As Integer
-            For loop1 = 0 To duplicateitems.Length - 1
+            For loop1 = 0 To missedChars.Length - 1
 
-                findit = CountCharacter(wrong, duplicateitems.Substring(loop1, 1))
+                findit = CountCharacter(wrong, missedChars.Substring(loop1, 1))
 
 
                 ' CountCharacter is case-sensitive, like the keys above.
-                total = CountCharacter(RichTextBox1.Text, duplicateitems.Substring(loop1, 1))
+                total = CountCharacter(RichTextBox1.Text, missedChars.Substring(loop1, 1))
                 c = CInt((findit / total) * 100)
                 ' Characters whose share rounds to 0 percent are left out of the report.
                 If (c > 0) Then
-                    msg = msg & duplicateitems.Substring(loop1, 1).ToString & " & " & c.ToString & " " & percent & vbCrLf
+                    msg = msg & missedChars.Substring(loop1, 1) & " & " & c.ToString & " " & percent & vbCrLf
                 End If
             Next
 
@@ -741,7 +737,7 @@ Partial Public Class form11
         Return cnt
     End Function
 
-    Private Sub form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub form11_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Form4.TabControl1.Show()
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class form11
     ''' <summary>
     ''' timeLimit is multiplied by 60 on each load, so 5 becomes 300.
     ''' </summary>
-    Private Sub form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         timeLimit = timeLimit * 60
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
@@ -39,17 +39,13 @@ Partial Public Class form11
         ' Set after ResizeThem, so this font keeps size 20 and is not scaled.
         RichTextBox1.Font = New Font("Kruti Dev 010", 20)
         TextBox1.Visible = False
-        Dim asdd As String = TextBox1.Text
         If check = True Then
-            Dim chars As Char() = asdd.ToCharArray
-            RichTextBox1.Text = asdd
+            RichTextBox1.Text = TextBox1.Text
         Else
             ' When check is False, TextBox1's text is a resource name and is replaced by that
             ' resource.
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(asdd)
-            Dim asd As String = TextBox1.Text
-            Dim k As Char() = asd.ToCharArray
-            RichTextBox1.Text = asd
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
         End If
         ' i starts at 0, so the first character is highlighted.
         RichTextBox1.Select(i, 1)
@@ -64,7 +60,7 @@ Partial Public Class form11
     Private Sub GetTheChildren()
         Dim ctrarr As Control() = GetAllControls(Me)
 
-        For x As Integer = 0 To (ctrarr.Length) - 1
+        For x As Integer = 0 To ctrarr.Length - 1
             Dim ctl As Control = ctrarr(x)
             ' A TabPage's parent is its TabControl, so TabPages are skipped and the controls
             ' inside them are kept.
@@ -121,10 +117,10 @@ Partial Public Class form11
                 CtlArray(i).left = CtlArray(i).left * Xratio
                 CtlArray(i).height = CtlArray(i).height * Yratio
                 CtlArray(i).top = CtlArray(i).top * Yratio
-                CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CType(CtlArray(i).Font.Size * Yratio, Single), FontStyle.Bold)
+                CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CtlArray(i).Font.Size * Yratio, FontStyle.Bold)
                 If TypeOf CtlArray(i) Is Button Then
                     ' Button fonts scale twice plus 1: size 10 at Yratio 1.05 ends near 12.
-                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CType(CtlArray(i).Font.Size * Yratio + 1, Single), FontStyle.Bold)
+                    CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString, CtlArray(i).Font.Size * Yratio + 1, FontStyle.Bold)
                 End If
             End If
         Next

@@ -6,8 +6,8 @@ Partial Public Class form6
         ' Start on a timer that is already running has no effect, so the clock begins with the
         ' first key and keeps running.
         Timer1.Start()
-        ' myarray is the exercise text, and i indexes the character to be typed next.
-        Dim myarray As Char() = RichTextBox1.Text.ToCharArray
+        ' chars is the exercise text, and i indexes the character to be typed next.
+        Dim chars As Char() = RichTextBox1.Text.ToCharArray
 
         If back Then
             ' Keys.Back is 8, the character code a backspace key press delivers.
@@ -15,7 +15,7 @@ Partial Public Class form6
                 ' Marking the key handled stops the RichTextBox from acting on the backspace
                 ' itself, so the exercise text stays intact and only the highlight moves back.
                 e.Handled = True
-                RichTextBox1.Select(i - 0, 1)
+                RichTextBox1.Select(i, 1)
                 RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
                 ' With nothing typed there is nothing to undo, and charlength keeps its previous
                 ' value.
@@ -26,7 +26,7 @@ Partial Public Class form6
                     ' array becomes empty, with an upper bound of -1.
                     ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
                     i -= 1
-                    RichTextBox1.Select(i + 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                     j -= 1
                 End If
@@ -45,20 +45,20 @@ Partial Public Class form6
         ' i is the index of the character to check, so the last character is checked like any
         ' other. For a 10-character text, the tenth key is checked and then the completion
         ' message follows.
-        If i < myarray.Length Then
-            If myarray(i) = e.KeyChar Then
+        If i < chars.Length Then
+            If chars(i) = e.KeyChar Then
                 e.Handled = True
                 blink2 = False
                 removecross()
                 If back Then
                     If Asc(e.KeyChar) = Keys.Back Then
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                     Else
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                     End If
 
@@ -73,11 +73,11 @@ Partial Public Class form6
                 result(wrongcount)
 
             Else
-                ' The logged character is the expected one, myarray(i), not the key pressed. A
+                ' The logged character is the expected one, chars(i), not the key pressed. A
                 ' wrong key that is itself a space, or a backspace, is not logged.
                 If Not e.KeyChar = " " And Not Asc(e.KeyChar) = Keys.Back Then
                     ReDim Preserve wrongchar(p)
-                    wrongchar(p) = myarray(i)
+                    wrongchar(p) = chars(i)
                     p = p + 1
                 End If
 
@@ -89,7 +89,7 @@ Partial Public Class form6
 
                         wrongcount -= 1
                     Else
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         ' A wrong key is marked red and the position still moves on, so i advances
                         ' on every key that is not a backspace.
                         RichTextBox1.SelectionBackColor = Color.Red
@@ -105,7 +105,7 @@ Partial Public Class form6
                         wrongcount -= 1
                     Else
                         ' The wrong key was counted once above, as with backspace on.
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -121,7 +121,7 @@ Partial Public Class form6
             End If
 
         End If
-        If i = myarray.Length Then
+        If i = chars.Length Then
             blink2 = False
             ' Stopping the timer freezes both the clock and inc, so later figures use the final
             ' time.
@@ -149,30 +149,30 @@ Partial Public Class form6
     End Function
 
     Private Function result(ByVal key As String)
-        Dim correctword, speed, accuracy As Integer
-        Dim word As String
-        word = New String(typedChar)
+        Dim net, gross, accuracy As Integer
+        Dim typedText As String
+        typedText = New String(typedChar)
         ' Below five characters, or before the first tick (inc = 0), the labels keep their
         ' previous values.
-        If word.Length < 5 Or inc = 0 Then
-            speed = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' A word is five characters, and inc is treated as seconds. 50 characters after 60
             ' ticks gives 50 / 5 / 1 = 10.
-            speed = word.Length / 5 / (inc / 60)
-            Label3.Text = speed
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' Net speed subtracts every counted mistake before dividing. With 5 mistakes, the
             ' example above gives 45 / 5 / 1 = 9.
-            correctword = (word.Length - wrongcount) / 5 / (inc / 60)
-            If correctword < 0 Then
+            net = (typedText.Length - wrongcount) / 5 / (inc / 60)
+            If net < 0 Then
                 Label5.Text = 0
             Else
-                Label5.Text = correctword
+                Label5.Text = net
             End If
 
             ' Accuracy is net speed over gross speed: 9 and 10 give 90. A gross speed of 0
             ' counts as 1 here, giving 0.
-            accuracy = (correctword / Math.Max(speed, 1)) * 100
+            accuracy = (net / Math.Max(gross, 1)) * 100
             If accuracy < 0 Then
                 Label7.Text = 0
             Else
@@ -488,7 +488,7 @@ Partial Public Class form6
         Dim acc, results As String
         Dim showacc As Integer
         Dim key As String
-        Dim str, str1(), str2 As String
+        Dim str, missedChars As String
         ' results starts with a fixed heading line, and acc is appended after each percentage.
         results = "vkidks VkbZfiax dh leL;k bu v{kjks esa gS " & vbCrLf
         showacc = 0
@@ -497,7 +497,7 @@ Partial Public Class form6
         ' does not run and no report is shown.
         str = New String(wrongchar)
         c = New Collection
-        str2 = Nothing
+        missedChars = Nothing
         k = Len(str)
         For j = 1 To k
             key = Mid$(str, j, 1)
@@ -506,20 +506,20 @@ Partial Public Class form6
             On Error Resume Next
             ' Collection.Add throws when the key is already present. Collection keys ignore case,
             ' so the key is the character code: in Kruti Dev "k" and "K" are different letters.
-            ' str2 therefore holds each mistyped character once, in first-seen order.
+            ' missedChars therefore holds each mistyped character once, in first-seen order.
             c.Add(key, AscW(key).ToString)
             If Err.Number = 0 Then
 
-                str2 = str2 + key
+                missedChars = missedChars + key
             End If
             Err.Clear()
         Next j
-        If Not str2 = Nothing Then
+        If Not missedChars = Nothing Then
 
-            For m = 0 To str2.Length
+            For m = 0 To missedChars.Length
 
-                showacc = CountCharacter(str, str2.Substring(m, 1))
-                n = CountCharacter(RichTextBox1.Text, str2.Substring(m, 1))
+                showacc = CountCharacter(str, missedChars.Substring(m, 1))
+                n = CountCharacter(RichTextBox1.Text, missedChars.Substring(m, 1))
 
                 ' This is the share of a character's occurrences in the exercise text that were
                 ' mistyped, stored as an Integer. Three misses of an "e" that appears 20 times
@@ -528,7 +528,7 @@ Partial Public Class form6
                 ' Characters whose share rounds to 0 are left out, e.g. 1 miss out of 300
                 ' occurrences.
                 If showacc > 0 Then
-                    results = results + str2.Substring(m, 1).ToString + " & " + showacc.ToString + " " + acc + vbCrLf
+                    results = results + missedChars.Substring(m, 1) + " & " + showacc.ToString + " " + acc + vbCrLf
                 End If
             Next
             Dialog2.RichTextBox1.Text = results
