@@ -2,16 +2,16 @@ Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Form1.TabControl1.Show()
     End Sub
 
-    Private Sub Form7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Form10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
 
     End Sub
 
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' result treats inc / 60 as minutes, so inc counts seconds; scaling by 60 puts the limit
         ' in the same unit, e.g. 5 becomes 300.
         timeLimit = timeLimit * 60
