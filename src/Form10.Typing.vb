@@ -39,23 +39,15 @@ Partial Public Class Form10
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
 
-        Dim sc As String
-        Dim ar As Char()
-        Dim ar1 As Char()
-        Dim c As String
         TextBox1.Visible = False
-        sc = TextBox1.Text
 
         ' When check is set, TextBox1 already holds the exercise; otherwise its text is a resource
         ' name that is replaced by that resource's content.
         If (check = True) Then
-            ar = sc.ToCharArray
-            RichTextBox1.Text = sc
+            RichTextBox1.Text = TextBox1.Text
         Else
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(sc)
-            c = TextBox1.Text
-            ar1 = c.ToCharArray
-            RichTextBox1.Text = c
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
 
         End If
         highlighter()

@@ -37,25 +37,17 @@ Partial Public Class Form7
 
         Call ResizeThem()
 
-        Dim gi As Char()
-        Dim value1 As String
-        Dim gi2 As Char()
         CheckForIllegalCrossThreadCalls = False
         Me.ControlBox = False
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         TextBox1.Visible = False
-        Dim Textt As String
-        Textt = TextBox1.Text
         ' When check is True, TextBox1 already holds the passage. Otherwise its text is a resource
         ' name, and it is replaced by that resource's text.
         If (check = True) Then
-            gi = Textt.ToCharArray()
-            RichTextBox1.Text = Textt
+            RichTextBox1.Text = TextBox1.Text
         Else
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(Textt)
-            value1 = TextBox1.Text
-            gi2 = value1.ToCharArray()
-            RichTextBox1.Text = value1
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
         End If
 
         highlighter()
