@@ -496,7 +496,6 @@ Partial Public Class Form10
     ''' Button29; unlisted codes change no button.
     ''' </summary>
     Private Sub showcross(ByVal key As String)
-        Dim ua As Integer
         Select Case Asc(key)
 
             Case 123
