@@ -187,7 +187,7 @@ Partial Public Class Form7
         a = RichTextBox1.Text.ToCharArray()
         If back = True Then
 
-            If Asc(e.KeyChar) = 8 Then
+            If Asc(e.KeyChar) = Keys.Back Then
                 e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
                 ' The current character goes back to the base colour before the highlight moves
                 ' one place to the left.
@@ -215,7 +215,7 @@ Partial Public Class Form7
                 Me.charlength = savetypedchar(e.KeyChar.ToString)
             End If
 
-        ElseIf Asc(e.KeyChar) = 8 Then 'it will become 8 only in case of backspace leave this part else one by one character savetypedchar  will be storing the backspace pressed in string type variable name st and then result function will count the number of back space so count greater than 0 will be substracted from original turns to string
+        ElseIf Asc(e.KeyChar) = Keys.Back Then 'it will become 8 only in case of backspace leave this part else one by one character savetypedchar  will be storing the backspace pressed in string type variable name st and then result function will count the number of back space so count greater than 0 will be substracted from original turns to string
         Else
             Me.charlength = savetypedchar(e.KeyChar.ToString)
 
@@ -238,7 +238,7 @@ Partial Public Class Form7
                 If back = True Then
 
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
 
                         e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
                         RichTextBox1.Select(i + 0, 1)
@@ -264,7 +264,7 @@ Partial Public Class Form7
                 ''''''''handling backspace
                 If back = True Then
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
 
                         ' A backspace in this branch was already handled at the top of the method,
                         ' so the count added above is taken back.
@@ -282,7 +282,7 @@ Partial Public Class Form7
                     End If
                 ElseIf back = False Then
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
                         wrongcount = wrongcount - 1
                     Else
                         ' With backspace blocked, a wrong key counts once, as with it allowed.
