@@ -279,7 +279,7 @@ Partial Public Class Form10
 
                     e.Handled = True
 
-                    RichTextBox1.Select((i - 0), 1)
+                    RichTextBox1.Select(i, 1)
                     ' The character being left is reset to the lavender colour before the position
                     ' moves back.
                     RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
@@ -294,7 +294,7 @@ Partial Public Class Form10
                         ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
 
                         i = i - 1
-                        RichTextBox1.Select((i + 0), 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j = j - 1
                     End If
@@ -334,7 +334,7 @@ Partial Public Class Form10
                             e.Handled = True
 
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
 
@@ -342,7 +342,7 @@ Partial Public Class Form10
 
                             e.Handled = True
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                         End If
@@ -374,7 +374,7 @@ Partial Public Class Form10
                             wrongcount = wrongcount - 1
                         Else
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
 
                             RichTextBox1.SelectionBackColor = Color.Red
 
@@ -398,7 +398,7 @@ Partial Public Class Form10
                         Else
                             ' With backspace disabled the wrong key is counted once, above.
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
 
                             RichTextBox1.SelectionBackColor = Color.Red
 

@@ -191,7 +191,7 @@ Partial Public Class Form7
                 e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
                 ' The current character goes back to the base colour before the highlight moves
                 ' one place to the left.
-                RichTextBox1.Select(i - 0, 1)
+                RichTextBox1.Select(i, 1)
 
 
                 RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252) '''''change the preious text color to the original
@@ -205,7 +205,7 @@ Partial Public Class Form7
                     ' and j drops by one, so j stays equal to the number of stored keys.
                     ReDim Preserve Me.typedChar(Me.typedChar.GetUpperBound(0) - 1)
                     i = i - 1
-                    RichTextBox1.Select(i + 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) ''''''change again to the green cause it is backspace
                     j = j - 1
                 End If
@@ -241,13 +241,13 @@ Partial Public Class Form7
                     If Asc(e.KeyChar) = Keys.Back Then
 
                         e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
 
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) '''''change the preious text color to the original
                     Else
 
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) '''''change the preious text color to the original
                     End If
 
@@ -271,7 +271,7 @@ Partial Public Class Form7
                         wrongcount = wrongcount - 1
 
                     Else
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -286,7 +286,7 @@ Partial Public Class Form7
                         wrongcount = wrongcount - 1
                     Else
                         ' With backspace blocked, a wrong key counts once, as with it allowed.
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
