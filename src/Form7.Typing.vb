@@ -355,7 +355,7 @@ Partial Public Class Form7
                 Label5.Text = rt1
             End If
 
-            rt2 = (CType(rt1, Double) / CType(Math.Max(rt, 1), Double)) * 100
+            rt2 = (rt1 / Math.Max(rt, 1)) * 100
             If rt2 < 0 Then
                 Label7.Text = 0
             Else
