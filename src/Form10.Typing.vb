@@ -153,11 +153,11 @@ Partial Public Class Form10
         For i = 0 To CtlArray.Count - 1
 
             ' MenuStrips keep their designed size and font.
-            If TypeOf (CtlArray(i)) Is MenuStrip Then
+            If TypeOf CtlArray(i) Is MenuStrip Then
 
-            ElseIf TypeOf (CtlArray(i)) Is Panel And CtlArray(i).parent IsNot Me Then
+            ElseIf TypeOf CtlArray(i) Is Panel And CtlArray(i).parent IsNot Me Then
 
-                If TypeOf (CtlArray(i)) Is Panel Then
+                If TypeOf CtlArray(i) Is Panel Then
 
                     CtlArray(i).width = ((CtlArray(i).width * Xratio) + 1)
 
@@ -225,11 +225,11 @@ Partial Public Class Form10
         RichTextBox1.Focus()
         If back = True Then
             back = False
-            Button61.Text = ("Enable backspace")
+            Button61.Text = "Enable backspace"
 
         ElseIf back = False Then
             back = True
-            Button61.Text = ("Disable backspace")
+            Button61.Text = "Disable backspace"
 
         End If
     End Sub
@@ -466,7 +466,7 @@ Partial Public Class Form10
             Label3.Text = CStr(cwpm)
             ' Each counted mistake removes one character; 250 characters with 10 mistakes in 120
             ' seconds gives 240 / 5 / 2 = 24.
-            netwpm = ((str2.Length - (wrongcount)) / 5) / (inc / 60)
+            netwpm = ((str2.Length - wrongcount) / 5) / (inc / 60)
             If netwpm < 0 Then
                 Label5.Text = CStr(0)
 

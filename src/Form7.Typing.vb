@@ -224,7 +224,7 @@ Partial Public Class Form7
         ' i is the index of the character to check, so the last character is checked like any
         ' other. Once i is past it, every key only stops the timer and shows the completion
         ' message.
-        If i < (a.Length) Then
+        If i < a.Length Then
 
 
             ' e.Handled is set to True on a correct key so the typed character is not inserted
