@@ -449,41 +449,41 @@ Partial Public Class Form10
     End Function
     Private Function result(ByVal key As String)
 
-        Dim str2 As String
+        Dim typedText As String
 
-        Dim cwpm As Integer
-        Dim netwpm As Integer
-        Dim star As Integer
-        str2 = New String(typedChar)
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
+        typedText = New String(typedChar)
         ' Below five typed characters, or before the first second, the labels keep their old
         ' values.
-        If str2.Length < 5 Or inc = 0 Then
-            cwpm = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' Five characters count as one word and inc / 60 is minutes, so 250 characters in 120
             ' seconds gives 50 / 2 = 25.
-            cwpm = (str2.Length / 5) / (inc / 60)
-            Label3.Text = CStr(cwpm)
+            gross = (typedText.Length / 5) / (inc / 60)
+            Label3.Text = CStr(gross)
             ' Each counted mistake removes one character; 250 characters with 10 mistakes in 120
             ' seconds gives 240 / 5 / 2 = 24.
-            netwpm = ((str2.Length - wrongcount) / 5) / (inc / 60)
-            If netwpm < 0 Then
+            net = ((typedText.Length - wrongcount) / 5) / (inc / 60)
+            If net < 0 Then
                 Label5.Text = CStr(0)
 
             Else
 
-                Label5.Text = CStr(netwpm)
+                Label5.Text = CStr(net)
             End If
             ' Accuracy is net over gross speed, e.g. 24 / 25 * 100 = 96. Assigning a Double to an
             ' Integer rounds half to even rather than truncating. A gross speed of 0 counts as 1
             ' here, giving 0.
-            star = ((netwpm / Math.Max(cwpm, 1)) * 100)
-            If star < 0 Then
+            accuracy = ((net / Math.Max(gross, 1)) * 100)
+            If accuracy < 0 Then
                 Label7.Text = CStr(0)
 
             Else
 
-                Label7.Text = CStr(star)
+                Label7.Text = CStr(accuracy)
             End If
         End If
 

@@ -328,38 +328,38 @@ Partial Public Class Form7
     End Function
     Private Function result(ByVal key As String)
         Dim typedText As New String(Me.typedChar)
-        Dim rt As Integer
-        Dim rt1 As Integer
-        Dim rt2 As Integer
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
 
-        ' Below 5 typed characters no label is updated. Past that, inc and rt count as at least 1,
+        ' Below 5 typed characters no label is updated. Past that, inc and gross count as at least 1,
         ' because a division by zero gives Infinity or NaN and converting that to Integer throws.
         If typedText.Length < 5 Then
-            rt = 1
+            gross = 1
 
         Else
             ' Gross speed counts every 5 typed characters as one word, and inc is divided by 60,
             ' so inc is taken as seconds. For example, 250 characters in 120 seconds gives 50 / 2
             ' = 25.
-            rt = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
-            Label3.Text = rt
+            gross = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
+            Label3.Text = gross
             ' Net speed takes wrongcount off the typed count first. With 10 wrong keys that is 240
             ' / 5 / 2 = 24, and accuracy is 24 / 25 * 100 = 96. Integer results are rounded.
-            rt1 = (typedText.Length - wrongcount) / 5 / (Math.Max(inc, 1) / 60)
+            net = (typedText.Length - wrongcount) / 5 / (Math.Max(inc, 1) / 60)
 
             ' Net speed goes below zero when wrongcount is larger than the typed count, so the
             ' label is held at 0.
-            If rt1 < 0 Then
+            If net < 0 Then
                 Label5.Text = 0
             Else
-                Label5.Text = rt1
+                Label5.Text = net
             End If
 
-            rt2 = (rt1 / Math.Max(rt, 1)) * 100
-            If rt2 < 0 Then
+            accuracy = (net / Math.Max(gross, 1)) * 100
+            If accuracy < 0 Then
                 Label7.Text = 0
             Else
-                Label7.Text = rt2
+                Label7.Text = accuracy
             End If
         End If
         Return 0
