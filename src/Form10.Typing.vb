@@ -270,7 +270,7 @@ Partial Public Class Form10
             ' The clock starts on the first key, not when the form opens.
             Timer1.Start()
 
-            Dim ar As Char() = RichTextBox1.Text.ToCharArray
+            Dim chars As Char() = RichTextBox1.Text.ToCharArray
 
             If back = True Then
 
@@ -318,9 +318,9 @@ Partial Public Class Form10
             End If
             ' While a character of the text is left at i the key is compared with it; the key on
             ' the last character is scored like any other, and then the exercise ends.
-            If (i < ar.Length) Then
+            If (i < chars.Length) Then
 
-                If ar(i) = e.KeyChar Then
+                If chars(i) = e.KeyChar Then
 
                     ' Handling a correct key stops the box from inserting it, so the exercise text
                     ' stays fixed and only colours change.
@@ -418,7 +418,7 @@ Partial Public Class Form10
                 End If
 
             End If
-            If (i >= ar.Length) Then
+            If (i >= chars.Length) Then
 
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")

@@ -183,8 +183,8 @@ Partial Public Class Form7
 
         Timer1.Start()
 
-        Dim a As Char()
-        a = RichTextBox1.Text.ToCharArray()
+        Dim chars As Char()
+        chars = RichTextBox1.Text.ToCharArray()
         If back = True Then
 
             If Asc(e.KeyChar) = Keys.Back Then
@@ -224,13 +224,13 @@ Partial Public Class Form7
         ' i is the index of the character to check, so the last character is checked like any
         ' other. Once i is past it, every key only stops the timer and shows the completion
         ' message.
-        If i < a.Length Then
+        If i < chars.Length Then
 
 
             ' e.Handled is set to True on a correct key so the typed character is not inserted
             ' into RichTextBox1; the passage text stays unchanged and only its highlight colours
             ' move.
-            If a(i) = e.KeyChar Then                          ''''''checking for the character whether key pressed is in proper sequence or not
+            If chars(i) = e.KeyChar Then                          ''''''checking for the character whether key pressed is in proper sequence or not
                 e.Handled = True
                 removecross()
 
@@ -303,7 +303,7 @@ Partial Public Class Form7
             End If
 
         End If
-        If i = a.Length Then
+        If i = chars.Length Then
             Timer1.Stop()
             MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
         End If
