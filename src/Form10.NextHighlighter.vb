@@ -11,22 +11,22 @@ Partial Public Class Form10
     ''' </summary>
     Private Function nhighliter()
 
-        Dim b As Char
-        Dim e() As Char
+        Dim ch As Char
+        Dim chars() As Char
         ' ToCharArray copies the whole text on every call, so the cost of each call grows with the
         ' length of the practice text, not with i.
-        e = RichTextBox1.Text.ToCharArray
-        If i >= e.Length Then Return 0
-        b = e(i)
+        chars = RichTextBox1.Text.ToCharArray
+        If i >= chars.Length Then Return 0
+        ch = chars(i)
         ' Asc gives the character code, which for ASCII text is the standard code point; for
         ' example 'a' gives 97 and a space gives 32.
-        Dim f As Integer = Asc(b)
+        Dim code As Integer = Asc(ch)
 
         ' Subtracting 32 moves the space to 0 and maps the printable ASCII range 32 to 126 onto
         ' the case labels 0 to 94. A code with no matching case, such as a line feed (10 becomes
         ' -22), falls through, and this call changes no control, so whatever was lit before stays
         ' as it is.
-        Select Case f - 32
+        Select Case code - 32
             ' The two characters printed on one key land on two cases that light the same key
             ' button. For example '[' is 91 and '{' is 123, giving cases 59 and 91. Both light
             ' Button19, and the shifted one also lights Button54 and shows left5 on the other
@@ -443,7 +443,9 @@ Partial Public Class Form10
 
             ' Case 0 is the space (32 - 32), and both branches light Button55.
             Case 0
-                If f = 121 Or f = 89 Or f = 86 Or f = 73 Or f = 79 Or f = 80 Or f = 72 Or f = 74 Or f = 75 Or f = 76 Or f = 78 Or f = 77 Or f = 117 Or f = 105 Or f = 111 Or f = 112 Or f = 104 Or f = 106 Or f = 107 Or f = 108 Or f = 110 Or f = 109 Then
+                If code = 121 Or code = 89 Or code = 86 Or code = 73 Or code = 79 Or code = 80 Or code = 72 _
+                Or code = 74 Or code = 75 Or code = 76 Or code = 78 Or code = 77 Or code = 117 Or code = 105 _
+                Or code = 111 Or code = 112 Or code = 104 Or code = 106 Or code = 107 Or code = 108 Or code = 110 Or code = 109 Then
                     PictureBox2.Image = My.Resources.right1
                     Button55.BackColor = Color.FromArgb(130, 244, 107)
                     PictureBox1.Image = My.Resources.cs1

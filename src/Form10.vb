@@ -19,18 +19,18 @@ Partial Public Class Form10
     ''' right* or cs2 image. The function has no As clause, so it returns Object.
     ''' </summary>
     Private Function highlighter()
-        Dim array1() As Char
-        Dim me1 As Char
+        Dim chars() As Char
+        Dim ch As Char
         ' The whole text is copied into a new array just to read one character. If i is negative
         ' or not less than the text length, including when the box is empty, the next line throws
         ' IndexOutOfRangeException.
-        array1 = RichTextBox1.Text.ToCharArray
-        me1 = array1(i)
+        chars = RichTextBox1.Text.ToCharArray
+        ch = chars(i)
         Dim ascii As Integer
         ' The case labels below are Asc character codes, so 65 to 90 are A to Z, 97 to 122 are a
         ' to z and 32 is the space. A character with no matching case, such as a line break or
         ' tab, changes nothing. The previous key stays lit and the images stay as they were.
-        ascii = Asc(me1)
+        ascii = Asc(ch)
         ' Each branch follows one pattern. One hand gets a finger image and the key it presses is
         ' coloured. The other hand gets cs1 or cs2 when it is idle, or left5 or right5 when it
         ' holds Shift. A shifted character lights two buttons: its own key plus Button43 or
