@@ -99,262 +99,262 @@ Partial Public Class Form7
 
             ' '{' is 123, so j = 91. It needs Shift plus the same key as '[', which is j = 59.
             Case 91
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button19.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button19.BackColor = Color.FromArgb(186, 208, 246)
             Case 59
-                Button19.BackColor = (Color.FromArgb(186, 208, 246))
+                Button19.BackColor = Color.FromArgb(186, 208, 246)
             Case 93
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button18.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button18.BackColor = Color.FromArgb(186, 208, 246)
             Case 61
-                Button18.BackColor = (Color.FromArgb(186, 208, 246))
+                Button18.BackColor = Color.FromArgb(186, 208, 246)
             Case 92
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button17.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button17.BackColor = Color.FromArgb(186, 208, 246)
             Case 60
-                Button17.BackColor = (Color.FromArgb(186, 208, 246))
+                Button17.BackColor = Color.FromArgb(186, 208, 246)
             ' Digits '0' to '9' are j = 16 to 25. Each one lights only its own key.
             Case 16
-                Button9.BackColor = (Color.FromArgb(186, 208, 246))
+                Button9.BackColor = Color.FromArgb(186, 208, 246)
             Case 17
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
             Case 18
-                Button13.BackColor = (Color.FromArgb(186, 208, 246))
+                Button13.BackColor = Color.FromArgb(186, 208, 246)
             Case 19
-                Button12.BackColor = (Color.FromArgb(186, 208, 246))
+                Button12.BackColor = Color.FromArgb(186, 208, 246)
             Case 20
-                Button11.BackColor = (Color.FromArgb(186, 208, 246))
+                Button11.BackColor = Color.FromArgb(186, 208, 246)
             Case 21
-                Button10.BackColor = (Color.FromArgb(186, 208, 246))
+                Button10.BackColor = Color.FromArgb(186, 208, 246)
             Case 22
-                Button2.BackColor = (Color.FromArgb(186, 208, 246))
+                Button2.BackColor = Color.FromArgb(186, 208, 246)
             Case 23
-                Button7.BackColor = (Color.FromArgb(186, 208, 246))
+                Button7.BackColor = Color.FromArgb(186, 208, 246)
             Case 24
-                Button4.BackColor = (Color.FromArgb(186, 208, 246))
+                Button4.BackColor = Color.FromArgb(186, 208, 246)
             Case 25
-                Button3.BackColor = (Color.FromArgb(186, 208, 246))
+                Button3.BackColor = Color.FromArgb(186, 208, 246)
             ' '`' is 96, so j = 64. '~' is j = 94 and uses the same key with Shift.
             Case 64
-                Button1.BackColor = (Color.FromArgb(186, 208, 246))
+                Button1.BackColor = Color.FromArgb(186, 208, 246)
 
             Case 94
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button1.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button1.BackColor = Color.FromArgb(186, 208, 246)
             ' The shifted digit symbols light the key of their digit together with a Shift button.
             ' For example, '!' is 33, so j = 1, which lights the '1' key (Button14) with Button43.
             ' '(' is 40, so j = 8, which lights the '9' key (Button3) with Button54.
             Case 1
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button14.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button14.BackColor = Color.FromArgb(186, 208, 246)
             Case 32
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button13.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button13.BackColor = Color.FromArgb(186, 208, 246)
             Case 3
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button12.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button12.BackColor = Color.FromArgb(186, 208, 246)
             Case 4
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button11.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button11.BackColor = Color.FromArgb(186, 208, 246)
             Case 5
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button10.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button10.BackColor = Color.FromArgb(186, 208, 246)
             Case 62
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button2.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button2.BackColor = Color.FromArgb(186, 208, 246)
             Case 6
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button7.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button7.BackColor = Color.FromArgb(186, 208, 246)
             Case 10
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button4.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button4.BackColor = Color.FromArgb(186, 208, 246)
             Case 8
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button3.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button3.BackColor = Color.FromArgb(186, 208, 246)
             Case 9
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button9.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button9.BackColor = Color.FromArgb(186, 208, 246)
             Case 63
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button6.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button6.BackColor = Color.FromArgb(186, 208, 246)
             Case 11
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button5.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button5.BackColor = Color.FromArgb(186, 208, 246)
             ' '=' is 61, so j = 29. It shares Button5 with '+', which is j = 11 and also needs
             ' Shift.
             Case 29
-                Button5.BackColor = (Color.FromArgb(186, 208, 246))
+                Button5.BackColor = Color.FromArgb(186, 208, 246)
 
             ' Lower-case letters 'a' to 'z' are j = 65 to 90 and light the letter key alone.
             Case 65
-                Button29.BackColor = (Color.FromArgb(186, 208, 246))
+                Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case 66
-                Button49.BackColor = (Color.FromArgb(186, 208, 246))
+                Button49.BackColor = Color.FromArgb(186, 208, 246)
             Case 67
-                Button51.BackColor = (Color.FromArgb(186, 208, 246))
+                Button51.BackColor = Color.FromArgb(186, 208, 246)
             Case 68
-                Button31.BackColor = (Color.FromArgb(186, 208, 246))
+                Button31.BackColor = Color.FromArgb(186, 208, 246)
             Case 69
-                Button28.BackColor = (Color.FromArgb(186, 208, 246))
+                Button28.BackColor = Color.FromArgb(186, 208, 246)
             Case 70
-                Button41.BackColor = (Color.FromArgb(186, 208, 246))
+                Button41.BackColor = Color.FromArgb(186, 208, 246)
             Case 71
-                Button37.BackColor = (Color.FromArgb(186, 208, 246))
+                Button37.BackColor = Color.FromArgb(186, 208, 246)
             Case 72
-                Button34.BackColor = (Color.FromArgb(186, 208, 246))
+                Button34.BackColor = Color.FromArgb(186, 208, 246)
             Case 73
-                Button20.BackColor = (Color.FromArgb(186, 208, 246))
+                Button20.BackColor = Color.FromArgb(186, 208, 246)
             Case 74
-                Button30.BackColor = (Color.FromArgb(186, 208, 246))
+                Button30.BackColor = Color.FromArgb(186, 208, 246)
             Case 75
-                Button40.BackColor = (Color.FromArgb(186, 208, 246))
+                Button40.BackColor = Color.FromArgb(186, 208, 246)
             Case 76
-                Button33.BackColor = (Color.FromArgb(186, 208, 246))
+                Button33.BackColor = Color.FromArgb(186, 208, 246)
             Case 77
-                Button47.BackColor = (Color.FromArgb(186, 208, 246))
+                Button47.BackColor = Color.FromArgb(186, 208, 246)
             Case 78
-                Button48.BackColor = (Color.FromArgb(186, 208, 246))
+                Button48.BackColor = Color.FromArgb(186, 208, 246)
             Case 79
-                Button22.BackColor = (Color.FromArgb(186, 208, 246))
+                Button22.BackColor = Color.FromArgb(186, 208, 246)
             Case 80
-                Button21.BackColor = (Color.FromArgb(186, 208, 246))
+                Button21.BackColor = Color.FromArgb(186, 208, 246)
             Case 81
-                Button16.BackColor = (Color.FromArgb(186, 208, 246))
+                Button16.BackColor = Color.FromArgb(186, 208, 246)
             Case 82
-                Button27.BackColor = (Color.FromArgb(186, 208, 246))
+                Button27.BackColor = Color.FromArgb(186, 208, 246)
             Case 83
-                Button39.BackColor = (Color.FromArgb(186, 208, 246))
+                Button39.BackColor = Color.FromArgb(186, 208, 246)
             Case 84
-                Button26.BackColor = (Color.FromArgb(186, 208, 246))
+                Button26.BackColor = Color.FromArgb(186, 208, 246)
             Case 85
-                Button23.BackColor = (Color.FromArgb(186, 208, 246))
+                Button23.BackColor = Color.FromArgb(186, 208, 246)
             Case 86
-                Button50.BackColor = (Color.FromArgb(186, 208, 246))
+                Button50.BackColor = Color.FromArgb(186, 208, 246)
             Case 87
-                Button24.BackColor = (Color.FromArgb(186, 208, 246))
+                Button24.BackColor = Color.FromArgb(186, 208, 246)
             Case 88
-                Button52.BackColor = (Color.FromArgb(186, 208, 246))
+                Button52.BackColor = Color.FromArgb(186, 208, 246)
             Case 89
-                Button25.BackColor = (Color.FromArgb(186, 208, 246))
+                Button25.BackColor = Color.FromArgb(186, 208, 246)
             Case 90
-                Button53.BackColor = (Color.FromArgb(186, 208, 246))
+                Button53.BackColor = Color.FromArgb(186, 208, 246)
             ' Space gives j = 0.
             Case 0
-                Button55.BackColor = (Color.FromArgb(186, 208, 246))
+                Button55.BackColor = Color.FromArgb(186, 208, 246)
 
             ' Upper-case letters 'A' to 'Z' are j = 33 to 58. Each lights the same key as its
             ' lower-case form (j + 32), plus Button43 or Button54 depending on the letter.
             Case 33
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button29.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case 34
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button49.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button49.BackColor = Color.FromArgb(186, 208, 246)
             Case 35
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button51.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button51.BackColor = Color.FromArgb(186, 208, 246)
             Case 36
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button31.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button31.BackColor = Color.FromArgb(186, 208, 246)
             Case 37
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button28.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button28.BackColor = Color.FromArgb(186, 208, 246)
             Case 38
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button41.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button41.BackColor = Color.FromArgb(186, 208, 246)
             Case 39
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button37.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button37.BackColor = Color.FromArgb(186, 208, 246)
             Case 40
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button34.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button34.BackColor = Color.FromArgb(186, 208, 246)
             Case 41
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button20.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button20.BackColor = Color.FromArgb(186, 208, 246)
             Case 42
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button30.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button30.BackColor = Color.FromArgb(186, 208, 246)
             Case 43
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button40.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button40.BackColor = Color.FromArgb(186, 208, 246)
             Case 44
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button33.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button33.BackColor = Color.FromArgb(186, 208, 246)
             Case 45
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button47.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button47.BackColor = Color.FromArgb(186, 208, 246)
             Case 46
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button48.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button48.BackColor = Color.FromArgb(186, 208, 246)
             Case 47
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button22.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button22.BackColor = Color.FromArgb(186, 208, 246)
             Case 48
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button21.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button21.BackColor = Color.FromArgb(186, 208, 246)
             Case 49
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button16.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button16.BackColor = Color.FromArgb(186, 208, 246)
             Case 50
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button27.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button27.BackColor = Color.FromArgb(186, 208, 246)
             Case 51
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button39.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button39.BackColor = Color.FromArgb(186, 208, 246)
             Case 52
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button26.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button26.BackColor = Color.FromArgb(186, 208, 246)
             Case 53
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button23.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button23.BackColor = Color.FromArgb(186, 208, 246)
             Case 54
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button50.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button50.BackColor = Color.FromArgb(186, 208, 246)
             Case 55
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button24.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button24.BackColor = Color.FromArgb(186, 208, 246)
             Case 56
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button52.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button52.BackColor = Color.FromArgb(186, 208, 246)
             Case 57
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button25.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button25.BackColor = Color.FromArgb(186, 208, 246)
             Case 58
-                Button43.BackColor = (Color.FromArgb(186, 208, 246))
-                Button53.BackColor = (Color.FromArgb(186, 208, 246))
+                Button43.BackColor = Color.FromArgb(186, 208, 246)
+                Button53.BackColor = Color.FromArgb(186, 208, 246)
             ' '?' (j = 31), '>' (j = 30) and '<' (j = 28) use the keys of '/', '.' and ',' (j =
             ' 15, 14 and 12) together with Button54.
             Case 31
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button44.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button44.BackColor = Color.FromArgb(186, 208, 246)
             Case 30
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button45.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button45.BackColor = Color.FromArgb(186, 208, 246)
             Case 28
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button46.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button46.BackColor = Color.FromArgb(186, 208, 246)
             Case 15
-                Button44.BackColor = (Color.FromArgb(186, 208, 246))
+                Button44.BackColor = Color.FromArgb(186, 208, 246)
             Case 14
-                Button45.BackColor = (Color.FromArgb(186, 208, 246))
+                Button45.BackColor = Color.FromArgb(186, 208, 246)
             Case 12
-                Button46.BackColor = (Color.FromArgb(186, 208, 246))
+                Button46.BackColor = Color.FromArgb(186, 208, 246)
             ' The apostrophe is 39, so j = 7. The double quote is 34, so j = 2, and lights the
             ' same Button35 with Shift.
             Case 7
-                Button35.BackColor = (Color.FromArgb(186, 208, 246))
+                Button35.BackColor = Color.FromArgb(186, 208, 246)
             Case 2
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button35.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button35.BackColor = Color.FromArgb(186, 208, 246)
             ' ':' is 58, so j = 26. It shares Button32 with ';', which is 59, so j = 27.
             Case 26
-                Button54.BackColor = (Color.FromArgb(186, 208, 246))
-                Button32.BackColor = (Color.FromArgb(186, 208, 246))
+                Button54.BackColor = Color.FromArgb(186, 208, 246)
+                Button32.BackColor = Color.FromArgb(186, 208, 246)
             Case 27
-                Button32.BackColor = (Color.FromArgb(186, 208, 246))
+                Button32.BackColor = Color.FromArgb(186, 208, 246)
             ' '-' is 45, so j = 13. '_' is j = 63 and uses Button6 with Shift.
             Case 13
-                Button6.BackColor = (Color.FromArgb(186, 208, 246))
+                Button6.BackColor = Color.FromArgb(186, 208, 246)
 
         End Select
 
