@@ -69,22 +69,22 @@ Partial Public Class Form10
         ' This runs before the text is read, so it has already run if the indexing below throws.
         clearpicture()
 
-        Dim chr As Char
+        Dim ch As Char
         ' ToCharArray copies the whole text on every call, so the cost grows with the length of
         ' the practice text.
-        Dim temp() As Char = RichTextBox1.Text.ToCharArray
+        Dim chars() As Char = RichTextBox1.Text.ToCharArray
         ' Throws IndexOutOfRangeException when i is 0 or greater than the text length. An empty
         ' text box fails for every i.
-        chr = temp(i - 1)
-        Dim c As Integer
+        ch = chars(i - 1)
+        Dim selector As Integer
 
         ' Shifts printable ASCII (32 to 126) onto 0 to 94, so space becomes 0 and '~' becomes 94.
         ' For example, 'A' (65) gives 33 and 'a' (97) gives 65. Control characters such as a line
         ' feed give a negative value and match no case.
-        c = Asc(chr) - 32
+        selector = Asc(ch) - 32
         ' A value with no case leaves every key unchanged. Every case sets the same colour, so the
         ' colour must stay in step with the normal key colour used elsewhere on the form.
-        Select Case c
+        Select Case selector
 
             ' Each shifted symbol resets the same key as its unshifted partner, plus a Shift key.
             ' For example, '{' (123 gives 91) resets Button54 and Button19, and '[' (91 gives 59)

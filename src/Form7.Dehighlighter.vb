@@ -81,23 +81,24 @@ Partial Public Class Form7
 
         ' The whole text is copied on every call, even though only one character is needed.
         Dim allChar() As Char = RichTextBox1.Text.ToCharArray
-        Dim ckey As Char = allChar(i - 1)
+        Dim ch As Char = allChar(i - 1)
 
-        Dim key As Integer
+        Dim code As Integer
         ' Asc gives the character code, so the cases below follow ASCII order for printable
         ' characters.
-        key = Asc(ckey)
-        Dim j As Integer
-        ' Shifts the code so that space (32) becomes 0. For example, 'A' is 65, so j = 33, and 'a'
-        ' is 97, so j = 65.
-        j = key - 32
-        ' Codes outside these cases light no key here. A line break is code 10, which gives j =
-        ' -22 and matches nothing. Each case value appears once, so the order of the cases does
-        ' not change the result. To add a character, add its unshifted key on its own, and its
-        ' shifted partner with a Shift button.
-        Select Case j
+        code = Asc(ch)
+        Dim selector As Integer
+        ' Shifts the code so that space (32) becomes 0. For example, 'A' is 65, so selector = 33,
+        ' and 'a' is 97, so selector = 65.
+        selector = code - 32
+        ' Codes outside these cases light no key here. A line break is code 10, which gives
+        ' selector = -22 and matches nothing. Each case value appears once, so the order of the
+        ' cases does not change the result. To add a character, add its unshifted key on its own,
+        ' and its shifted partner with a Shift button.
+        Select Case selector
 
-            ' '{' is 123, so j = 91. It needs Shift plus the same key as '[', which is j = 59.
+            ' '{' is 123, so selector = 91. It needs Shift plus the same key as '[', which is
+            ' selector = 59.
             Case 91
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
                 Button19.BackColor = Color.FromArgb(186, 208, 246)
@@ -113,7 +114,7 @@ Partial Public Class Form7
                 Button17.BackColor = Color.FromArgb(186, 208, 246)
             Case 60
                 Button17.BackColor = Color.FromArgb(186, 208, 246)
-            ' Digits '0' to '9' are j = 16 to 25. Each one lights only its own key.
+            ' Digits '0' to '9' are selector = 16 to 25. Each one lights only its own key.
             Case 16
                 Button9.BackColor = Color.FromArgb(186, 208, 246)
             Case 17
@@ -134,7 +135,7 @@ Partial Public Class Form7
                 Button4.BackColor = Color.FromArgb(186, 208, 246)
             Case 25
                 Button3.BackColor = Color.FromArgb(186, 208, 246)
-            ' '`' is 96, so j = 64. '~' is j = 94 and uses the same key with Shift.
+            ' '`' is 96, so selector = 64. '~' is selector = 94 and uses the same key with Shift.
             Case 64
                 Button1.BackColor = Color.FromArgb(186, 208, 246)
 
@@ -142,8 +143,9 @@ Partial Public Class Form7
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button1.BackColor = Color.FromArgb(186, 208, 246)
             ' The shifted digit symbols light the key of their digit together with a Shift button.
-            ' For example, '!' is 33, so j = 1, which lights the '1' key (Button14) with Button43.
-            ' '(' is 40, so j = 8, which lights the '9' key (Button3) with Button54.
+            ' For example, '!' is 33, so selector = 1, which lights the '1' key (Button14) with
+            ' Button43. '(' is 40, so selector = 8, which lights the '9' key (Button3) with
+            ' Button54.
             Case 1
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button14.BackColor = Color.FromArgb(186, 208, 246)
@@ -180,12 +182,12 @@ Partial Public Class Form7
             Case 11
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
                 Button5.BackColor = Color.FromArgb(186, 208, 246)
-            ' '=' is 61, so j = 29. It shares Button5 with '+', which is j = 11 and also needs
-            ' Shift.
+            ' '=' is 61, so selector = 29. It shares Button5 with '+', which is selector = 11 and
+            ' also needs Shift.
             Case 29
                 Button5.BackColor = Color.FromArgb(186, 208, 246)
 
-            ' Lower-case letters 'a' to 'z' are j = 65 to 90 and light the letter key alone.
+            ' Lower-case letters 'a' to 'z' are selector = 65 to 90 and light the letter key alone.
             Case 65
                 Button29.BackColor = Color.FromArgb(186, 208, 246)
             Case 66
@@ -238,12 +240,12 @@ Partial Public Class Form7
                 Button25.BackColor = Color.FromArgb(186, 208, 246)
             Case 90
                 Button53.BackColor = Color.FromArgb(186, 208, 246)
-            ' Space gives j = 0.
+            ' Space gives selector = 0.
             Case 0
                 Button55.BackColor = Color.FromArgb(186, 208, 246)
 
-            ' Upper-case letters 'A' to 'Z' are j = 33 to 58. Each lights the same key as its
-            ' lower-case form (j + 32), plus Button43 or Button54 depending on the letter.
+            ' Upper-case letters 'A' to 'Z' are selector = 33 to 58. Each lights the same key as its
+            ' lower-case form (selector + 32), plus Button43 or Button54 depending on the letter.
             Case 33
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button29.BackColor = Color.FromArgb(186, 208, 246)
@@ -322,8 +324,8 @@ Partial Public Class Form7
             Case 58
                 Button43.BackColor = Color.FromArgb(186, 208, 246)
                 Button53.BackColor = Color.FromArgb(186, 208, 246)
-            ' '?' (j = 31), '>' (j = 30) and '<' (j = 28) use the keys of '/', '.' and ',' (j =
-            ' 15, 14 and 12) together with Button54.
+            ' '?' (selector = 31), '>' (selector = 30) and '<' (selector = 28) use the keys of
+            ' '/', '.' and ',' (selector = 15, 14 and 12) together with Button54.
             Case 31
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
                 Button44.BackColor = Color.FromArgb(186, 208, 246)
@@ -339,20 +341,21 @@ Partial Public Class Form7
                 Button45.BackColor = Color.FromArgb(186, 208, 246)
             Case 12
                 Button46.BackColor = Color.FromArgb(186, 208, 246)
-            ' The apostrophe is 39, so j = 7. The double quote is 34, so j = 2, and lights the
-            ' same Button35 with Shift.
+            ' The apostrophe is 39, so selector = 7. The double quote is 34, so selector = 2, and
+            ' lights the same Button35 with Shift.
             Case 7
                 Button35.BackColor = Color.FromArgb(186, 208, 246)
             Case 2
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
                 Button35.BackColor = Color.FromArgb(186, 208, 246)
-            ' ':' is 58, so j = 26. It shares Button32 with ';', which is 59, so j = 27.
+            ' ':' is 58, so selector = 26. It shares Button32 with ';', which is 59, so
+            ' selector = 27.
             Case 26
                 Button54.BackColor = Color.FromArgb(186, 208, 246)
                 Button32.BackColor = Color.FromArgb(186, 208, 246)
             Case 27
                 Button32.BackColor = Color.FromArgb(186, 208, 246)
-            ' '-' is 45, so j = 13. '_' is j = 63 and uses Button6 with Shift.
+            ' '-' is 45, so selector = 13. '_' is selector = 63 and uses Button6 with Shift.
             Case 13
                 Button6.BackColor = Color.FromArgb(186, 208, 246)
 
