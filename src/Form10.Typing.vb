@@ -2,16 +2,16 @@ Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Form1.TabControl1.Show()
     End Sub
 
-    Private Sub Form7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Form10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
 
     End Sub
 
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' result treats inc / 60 as minutes, so inc counts seconds; scaling by 60 puts the limit
         ' in the same unit, e.g. 5 becomes 300.
         timeLimit = timeLimit * 60
@@ -39,23 +39,15 @@ Partial Public Class Form10
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
 
 
-        Dim sc As String
-        Dim ar As Char()
-        Dim ar1 As Char()
-        Dim c As String
         TextBox1.Visible = False
-        sc = TextBox1.Text
 
         ' When check is set, TextBox1 already holds the exercise; otherwise its text is a resource
         ' name that is replaced by that resource's content.
         If (check = True) Then
-            ar = sc.ToCharArray
-            RichTextBox1.Text = sc
+            RichTextBox1.Text = TextBox1.Text
         Else
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(sc)
-            c = TextBox1.Text
-            ar1 = c.ToCharArray
-            RichTextBox1.Text = c
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
 
         End If
         highlighter()
@@ -161,11 +153,11 @@ Partial Public Class Form10
         For i = 0 To CtlArray.Count - 1
 
             ' MenuStrips keep their designed size and font.
-            If TypeOf (CtlArray(i)) Is MenuStrip Then
+            If TypeOf CtlArray(i) Is MenuStrip Then
 
-            ElseIf TypeOf (CtlArray(i)) Is Panel And CtlArray(i).parent IsNot Me Then
+            ElseIf TypeOf CtlArray(i) Is Panel And CtlArray(i).parent IsNot Me Then
 
-                If TypeOf (CtlArray(i)) Is Panel Then
+                If TypeOf CtlArray(i) Is Panel Then
 
                     CtlArray(i).width = ((CtlArray(i).width * Xratio) + 1)
 
@@ -233,11 +225,11 @@ Partial Public Class Form10
         RichTextBox1.Focus()
         If back = True Then
             back = False
-            Button61.Text = ("Enable backspace")
+            Button61.Text = "Enable backspace"
 
         ElseIf back = False Then
             back = True
-            Button61.Text = ("Disable backspace")
+            Button61.Text = "Disable backspace"
 
         End If
     End Sub
@@ -278,7 +270,7 @@ Partial Public Class Form10
             ' The clock starts on the first key, not when the form opens.
             Timer1.Start()
 
-            Dim ar As Char() = RichTextBox1.Text.ToCharArray
+            Dim chars As Char() = RichTextBox1.Text.ToCharArray
 
             If back = True Then
 
@@ -287,7 +279,7 @@ Partial Public Class Form10
 
                     e.Handled = True
 
-                    RichTextBox1.Select((i - 0), 1)
+                    RichTextBox1.Select(i, 1)
                     ' The character being left is reset to the lavender colour before the position
                     ' moves back.
                     RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252)
@@ -302,7 +294,7 @@ Partial Public Class Form10
                         ReDim Preserve typedChar(typedChar.GetUpperBound(0) - 1)
 
                         i = i - 1
-                        RichTextBox1.Select((i + 0), 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
                         j = j - 1
                     End If
@@ -326,9 +318,9 @@ Partial Public Class Form10
             End If
             ' While a character of the text is left at i the key is compared with it; the key on
             ' the last character is scored like any other, and then the exercise ends.
-            If (i < ar.Length) Then
+            If (i < chars.Length) Then
 
-                If ar(i) = e.KeyChar Then
+                If chars(i) = e.KeyChar Then
 
                     ' Handling a correct key stops the box from inserting it, so the exercise text
                     ' stays fixed and only colours change.
@@ -342,7 +334,7 @@ Partial Public Class Form10
                             e.Handled = True
 
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
 
@@ -350,7 +342,7 @@ Partial Public Class Form10
 
                             e.Handled = True
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
                             RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
 
                         End If
@@ -382,7 +374,7 @@ Partial Public Class Form10
                             wrongcount = wrongcount - 1
                         Else
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
 
                             RichTextBox1.SelectionBackColor = Color.Red
 
@@ -406,7 +398,7 @@ Partial Public Class Form10
                         Else
                             ' With backspace disabled the wrong key is counted once, above.
 
-                            RichTextBox1.Select((i + 0), 1)
+                            RichTextBox1.Select(i, 1)
 
                             RichTextBox1.SelectionBackColor = Color.Red
 
@@ -426,7 +418,7 @@ Partial Public Class Form10
                 End If
 
             End If
-            If (i >= ar.Length) Then
+            If (i >= chars.Length) Then
 
                 Timer1.Stop()
                 MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
@@ -457,41 +449,41 @@ Partial Public Class Form10
     End Function
     Private Function result(ByVal key As String)
 
-        Dim str2 As String
+        Dim typedText As String
 
-        Dim cwpm As Integer
-        Dim netwpm As Integer
-        Dim star As Integer
-        str2 = New String(typedChar)
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
+        typedText = New String(typedChar)
         ' Below five typed characters, or before the first second, the labels keep their old
         ' values.
-        If str2.Length < 5 Or inc = 0 Then
-            cwpm = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' Five characters count as one word and inc / 60 is minutes, so 250 characters in 120
             ' seconds gives 50 / 2 = 25.
-            cwpm = (str2.Length / 5) / (inc / 60)
-            Label3.Text = CStr(cwpm)
+            gross = (typedText.Length / 5) / (inc / 60)
+            Label3.Text = CStr(gross)
             ' Each counted mistake removes one character; 250 characters with 10 mistakes in 120
             ' seconds gives 240 / 5 / 2 = 24.
-            netwpm = ((str2.Length - (wrongcount)) / 5) / (inc / 60)
-            If netwpm < 0 Then
+            net = ((typedText.Length - wrongcount) / 5) / (inc / 60)
+            If net < 0 Then
                 Label5.Text = CStr(0)
 
             Else
 
-                Label5.Text = CStr(netwpm)
+                Label5.Text = CStr(net)
             End If
             ' Accuracy is net over gross speed, e.g. 24 / 25 * 100 = 96. Assigning a Double to an
             ' Integer rounds half to even rather than truncating. A gross speed of 0 counts as 1
             ' here, giving 0.
-            star = ((netwpm / Math.Max(cwpm, 1)) * 100)
-            If star < 0 Then
+            accuracy = ((net / Math.Max(gross, 1)) * 100)
+            If accuracy < 0 Then
                 Label7.Text = CStr(0)
 
             Else
 
-                Label7.Text = CStr(star)
+                Label7.Text = CStr(accuracy)
             End If
         End If
 
@@ -504,7 +496,6 @@ Partial Public Class Form10
     ''' Button29; unlisted codes change no button.
     ''' </summary>
     Private Sub showcross(ByVal key As String)
-        Dim ua As Integer
         Select Case Asc(key)
 
             Case 123

@@ -37,25 +37,17 @@ Partial Public Class Form7
 
         Call ResizeThem()
 
-        Dim gi As Char()
-        Dim value1 As String
-        Dim gi2 As Char()
         CheckForIllegalCrossThreadCalls = False
         Me.ControlBox = False
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         TextBox1.Visible = False
-        Dim Textt As String
-        Textt = TextBox1.Text
         ' When check is True, TextBox1 already holds the passage. Otherwise its text is a resource
         ' name, and it is replaced by that resource's text.
         If (check = True) Then
-            gi = Textt.ToCharArray()
-            RichTextBox1.Text = Textt
+            RichTextBox1.Text = TextBox1.Text
         Else
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(Textt)
-            value1 = TextBox1.Text
-            gi2 = value1.ToCharArray()
-            RichTextBox1.Text = value1
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
+            RichTextBox1.Text = TextBox1.Text
         End If
 
         highlighter()
@@ -191,15 +183,15 @@ Partial Public Class Form7
 
         Timer1.Start()
 
-        Dim a As Char()
-        a = RichTextBox1.Text.ToCharArray()
+        Dim chars As Char()
+        chars = RichTextBox1.Text.ToCharArray()
         If back = True Then
 
-            If Asc(e.KeyChar) = 8 Then
+            If Asc(e.KeyChar) = Keys.Back Then
                 e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
                 ' The current character goes back to the base colour before the highlight moves
                 ' one place to the left.
-                RichTextBox1.Select(i - 0, 1)
+                RichTextBox1.Select(i, 1)
 
 
                 RichTextBox1.SelectionBackColor = Color.FromArgb(236, 231, 252) '''''change the preious text color to the original
@@ -213,7 +205,7 @@ Partial Public Class Form7
                     ' and j drops by one, so j stays equal to the number of stored keys.
                     ReDim Preserve Me.typedChar(Me.typedChar.GetUpperBound(0) - 1)
                     i = i - 1
-                    RichTextBox1.Select(i + 0, 1)
+                    RichTextBox1.Select(i, 1)
                     RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) ''''''change again to the green cause it is backspace
                     j = j - 1
                 End If
@@ -223,7 +215,7 @@ Partial Public Class Form7
                 Me.charlength = savetypedchar(e.KeyChar.ToString)
             End If
 
-        ElseIf Asc(e.KeyChar) = 8 Then 'it will become 8 only in case of backspace leave this part else one by one character savetypedchar  will be storing the backspace pressed in string type variable name st and then result function will count the number of back space so count greater than 0 will be substracted from original turns to string
+        ElseIf Asc(e.KeyChar) = Keys.Back Then 'it will become 8 only in case of backspace leave this part else one by one character savetypedchar  will be storing the backspace pressed in string type variable name st and then result function will count the number of back space so count greater than 0 will be substracted from original turns to string
         Else
             Me.charlength = savetypedchar(e.KeyChar.ToString)
 
@@ -232,13 +224,13 @@ Partial Public Class Form7
         ' i is the index of the character to check, so the last character is checked like any
         ' other. Once i is past it, every key only stops the timer and shows the completion
         ' message.
-        If i < (a.Length) Then
+        If i < chars.Length Then
 
 
             ' e.Handled is set to True on a correct key so the typed character is not inserted
             ' into RichTextBox1; the passage text stays unchanged and only its highlight colours
             ' move.
-            If a(i) = e.KeyChar Then                          ''''''checking for the character whether key pressed is in proper sequence or not
+            If chars(i) = e.KeyChar Then                          ''''''checking for the character whether key pressed is in proper sequence or not
                 e.Handled = True
                 removecross()
 
@@ -246,16 +238,16 @@ Partial Public Class Form7
                 If back = True Then
 
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
 
                         e.Handled = True                  'just to mark that we have handled the key it is not visible because e.keychar=8 is backspace key
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
 
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) '''''change the preious text color to the original
                     Else
 
                         e.Handled = True
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231) '''''change the preious text color to the original
                     End If
 
@@ -272,14 +264,14 @@ Partial Public Class Form7
                 ''''''''handling backspace
                 If back = True Then
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
 
                         ' A backspace in this branch was already handled at the top of the method,
                         ' so the count added above is taken back.
                         wrongcount = wrongcount - 1
 
                     Else
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -290,11 +282,11 @@ Partial Public Class Form7
                     End If
                 ElseIf back = False Then
 
-                    If Asc(e.KeyChar) = 8 Then
+                    If Asc(e.KeyChar) = Keys.Back Then
                         wrongcount = wrongcount - 1
                     Else
                         ' With backspace blocked, a wrong key counts once, as with it allowed.
-                        RichTextBox1.Select(i + 0, 1)
+                        RichTextBox1.Select(i, 1)
                         RichTextBox1.SelectionBackColor = Color.Red
                         RichTextBox1.Select(i + 1, 1)
                         RichTextBox1.SelectionBackColor = Color.FromArgb(246, 251, 231)
@@ -311,7 +303,7 @@ Partial Public Class Form7
             End If
 
         End If
-        If i = a.Length Then
+        If i = chars.Length Then
             Timer1.Stop()
             MsgBox("Congrates!! You had comleted the exercise. Go back and Practice Next Excercise.")
         End If
@@ -336,38 +328,38 @@ Partial Public Class Form7
     End Function
     Private Function result(ByVal key As String)
         Dim typedText As New String(Me.typedChar)
-        Dim rt As Integer
-        Dim rt1 As Integer
-        Dim rt2 As Integer
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
 
-        ' Below 5 typed characters no label is updated. Past that, inc and rt count as at least 1,
+        ' Below 5 typed characters no label is updated. Past that, inc and gross count as at least 1,
         ' because a division by zero gives Infinity or NaN and converting that to Integer throws.
         If typedText.Length < 5 Then
-            rt = 1
+            gross = 1
 
         Else
             ' Gross speed counts every 5 typed characters as one word, and inc is divided by 60,
             ' so inc is taken as seconds. For example, 250 characters in 120 seconds gives 50 / 2
             ' = 25.
-            rt = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
-            Label3.Text = rt
+            gross = (typedText.Length / 5) / (Math.Max(inc, 1) / 60)
+            Label3.Text = gross
             ' Net speed takes wrongcount off the typed count first. With 10 wrong keys that is 240
             ' / 5 / 2 = 24, and accuracy is 24 / 25 * 100 = 96. Integer results are rounded.
-            rt1 = (typedText.Length - wrongcount) / 5 / (Math.Max(inc, 1) / 60)
+            net = (typedText.Length - wrongcount) / 5 / (Math.Max(inc, 1) / 60)
 
             ' Net speed goes below zero when wrongcount is larger than the typed count, so the
             ' label is held at 0.
-            If rt1 < 0 Then
+            If net < 0 Then
                 Label5.Text = 0
             Else
-                Label5.Text = rt1
+                Label5.Text = net
             End If
 
-            rt2 = (CType(rt1, Double) / CType(Math.Max(rt, 1), Double)) * 100
-            If rt2 < 0 Then
+            accuracy = (net / Math.Max(gross, 1)) * 100
+            If accuracy < 0 Then
                 Label7.Text = 0
             Else
-                Label7.Text = rt2
+                Label7.Text = accuracy
             End If
         End If
         Return 0
