@@ -116,7 +116,7 @@ Partial Public Class Form2
                 ' AutoSize is turned off and Dock cleared first, otherwise the control's own
                 ' sizing or its docking would override the scaled bounds.
                 CtlArray(i).autosize = False
-                CtlArray(i).dock = 0
+                CtlArray(i).dock = DockStyle.None
 
                 ' Width gets one extra pixel after scaling: 100 at Xratio 1.5 becomes 151.
                 CtlArray(i).width = CtlArray(i).width * Xratio + 1

@@ -112,7 +112,7 @@ Partial Public Class form11
             Else
                 ' With AutoSize and Dock cleared, the scaled bounds stay as set.
                 CtlArray(i).autosize = False
-                CtlArray(i).dock = 0
+                CtlArray(i).dock = DockStyle.None
                 CtlArray(i).width = (CtlArray(i).width * Xratio) + 1
                 CtlArray(i).left = CtlArray(i).left * Xratio
                 CtlArray(i).height = CtlArray(i).height * Yratio

@@ -113,7 +113,7 @@ Partial Public Class form6
                 ' AutoSize and Dock are switched off first so the control's own sizing does not
                 ' override the scaled bounds.
                 CtlArray(CtlNdx).autosize = False
-                CtlArray(CtlNdx).dock = 0
+                CtlArray(CtlNdx).dock = DockStyle.None
                 CtlArray(CtlNdx).width = CtlArray(CtlNdx).width * Xratio + 1
                 CtlArray(CtlNdx).left = CtlArray(CtlNdx).left * Xratio
                 CtlArray(CtlNdx).height = CtlArray(CtlNdx).height * Yratio
