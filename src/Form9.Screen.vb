@@ -10,11 +10,11 @@ Partial Public Class Form9
 
     End Sub
 
-    Private Sub Form8_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub Form9_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
 
     End Sub
 
-    Private Sub Form8_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form9_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim controlz As Control
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
