@@ -46,13 +46,11 @@ Partial Public Class Form8
         ResizeThem()
 
 
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
-
         ' Whole minutes left after the current one. The seconds of the running minute are kept in
         ' count, so a 3-minute test shows 2 here while count runs down.
         time1 = timeLimit - 1
 
-        TargetDT = DateTime.Now.Add(ts)
+        TargetDT = DateTime.Now.Add(TimeSpan.FromMinutes(timeLimit))
 
         Control.CheckForIllegalCrossThreadCalls = False
 
@@ -62,29 +60,17 @@ Partial Public Class Form8
 
         TextBox1.Visible = False
 
-        Dim myText As String
-
-        myText = TextBox1.Text
-
         If check = True Then
 
-            Dim chars() As Char = myText
-
-            RichTextBox1.Text = myText
+            RichTextBox1.Text = TextBox1.Text
 
         Else
 
             ' Here TextBox1 holds a resource name rather than the passage, and the text is
             ' replaced by that resource's content.
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(myText)
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
 
-            Dim myText1 As String
-
-            myText1 = TextBox1.Text
-
-            Dim chars() As Char = myText1
-
-            RichTextBox1.Text = myText1
+            RichTextBox1.Text = TextBox1.Text
         End If
 
         highlighter()

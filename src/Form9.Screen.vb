@@ -34,9 +34,8 @@ Partial Public Class Form9
 
         ' timeLimit is in minutes; the labels start one minute below it because the seconds label
         ' counts down to the next minute.
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
         time1 = timeLimit - 1
-        TargetDT = DateTime.Now.Add(ts)
+        TargetDT = DateTime.Now.Add(TimeSpan.FromMinutes(timeLimit))
 
 
         Control.CheckForIllegalCrossThreadCalls = False
@@ -45,23 +44,15 @@ Partial Public Class Form9
         Me.FormBorderStyle = FormBorderStyle.None
         TextBox1.Visible = False
 
-        Dim s As String
-        s = TextBox1.Text()
-        Dim st As Char()
         If (check) Then
 
-            st = CType(s, Char())
-            RichTextBox1.Text = s
+            RichTextBox1.Text = TextBox1.Text
         Else
             ' In this branch TextBox1 holds a resource name, not the passage, and is overwritten
             ' with that resource's text. A missing resource gives Nothing, which becomes an empty
             ' passage.
-            TextBox1.Text = CStr(My.Resources.ResourceManager.GetObject(s))
-            Dim s1 As String
-            s1 = TextBox1.Text()
-            Dim st1 As Char()
-            st1 = CType(s1, Char())
-            RichTextBox1.Text = s1
+            TextBox1.Text = CStr(My.Resources.ResourceManager.GetObject(TextBox1.Text))
+            RichTextBox1.Text = TextBox1.Text
         End If
         highlighter()
         RichTextBox2.Focus()
