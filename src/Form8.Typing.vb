@@ -31,8 +31,6 @@ Partial Public Class Form8
         Dim str As String = New String(wrongchar) 'wrongchar keep track of wrong characters
         Dim cd As String
         Dim srcstring As String
-        Dim typestring As String
-        Dim v() As String = Nothing
         cd = ""
 
         cch = Len(str)
@@ -79,8 +77,6 @@ Partial Public Class Form8
         Dim str As String = New String(wrongchar) 'wrongchar keep track of wrong characters
         Dim cd As String
         Dim srcstring As String
-        Dim typestring As String
-        Dim v() As String = Nothing
         cd = ""
 
         cch = Len(str)
@@ -166,9 +162,7 @@ Partial Public Class Form8
         Dim start As Integer
         Dim position As Point
         Dim response As Integer
-        Dim response1 As Integer
         Dim position1 As Point
-        Dim sourcestring As Char
         ' Backspace removes the last typed character and steps i and j back together. With j at 0
         ' there is nothing to remove.
         If back = True Then
@@ -256,8 +250,7 @@ Partial Public Class Form8
                     If Asc(e.KeyChar) = Asc(vbBack) Then
 
                         RichTextBox2.Text = str
-                        response1 = str.Length
-                        position1 = RichTextBox2.GetPositionFromCharIndex(response1)
+                        position1 = RichTextBox2.GetPositionFromCharIndex(str.Length)
                         response = RichTextBox2.GetCharIndexFromPosition(position1)
                         RichTextBox2.SelectionStart = response + 1
                         wrongcount = wrongcount - 1
