@@ -691,7 +691,7 @@ Partial Public Class Form8
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        If ((count = 1)) Then
+        If (count = 1) Then
 
             time1 -= 1
 

@@ -44,7 +44,7 @@ Partial Public Class Form9
         Me.FormBorderStyle = FormBorderStyle.None
         TextBox1.Visible = False
 
-        If (check) Then
+        If check Then
 
             RichTextBox1.Text = TextBox1.Text
         Else
@@ -109,11 +109,11 @@ Partial Public Class Form9
     ''' </summary>
     Private Sub ResizeThem()
         For i As Integer = 0 To CtlArray.Count - 1
-            If TypeOf (CtlArray(i)) Is MenuStrip Then
+            If TypeOf CtlArray(i) Is MenuStrip Then
 
-            ElseIf TypeOf (CtlArray(i)) Is Panel And Not (CtlArray(i).parent Is Me) Then
+            ElseIf TypeOf CtlArray(i) Is Panel And Not (CtlArray(i).parent Is Me) Then
 
-                If TypeOf (CtlArray(i)) Is Panel Then
+                If TypeOf CtlArray(i) Is Panel Then
                     CtlArray(i).width = CtlArray(i).width * Xratio + 1
                     CtlArray(i).left = CtlArray(i).left * Xratio
                     CtlArray(i).height = CtlArray(i).height * Yratio
@@ -132,7 +132,7 @@ Partial Public Class Form9
                 CtlArray(i).height = CtlArray(i).height * Yratio
                 CtlArray(i).top = CtlArray(i).top * Yratio
                 CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString(), CtlArray(i).Font.Size * Yratio)
-                If (TypeOf (CtlArray(i)) Is Button) Then
+                If (TypeOf CtlArray(i) Is Button) Then
 
                     ' The bold font is built from the already scaled size plus one point.
                     ' Example: 10 pt with Yratio 1.2 becomes 12, then 13.
@@ -163,7 +163,7 @@ Partial Public Class Form9
     Function savetext(ByVal st As String)
         ' Returns the whole accumulated text, not just st.
         str = str + st
-        Return (str)
+        Return str
     End Function
     Private Sub enable()
 
@@ -188,7 +188,7 @@ Partial Public Class Form9
         ReDim Preserve typedChar(j)
         typedChar(j) = key
         j = j + 1
-        Return (typedChar.Length)
+        Return typedChar.Length
     End Function
     Private Function result(ByVal key As String)
         Dim wpm, speed, acc As Integer
