@@ -81,19 +81,19 @@ Partial Public Class Form8
         ' Runs before the Select so the keys coloured below are the only ones left highlighted;
         ' moving it after the Select would wipe the new highlight.
         clearpicture()
-        Dim m As Integer = 0
+        Dim code As Integer = 0
         ' Copies the whole text on every call, so the cost grows with its length, although only
         ' one element is read.
         Dim chararray() As Char = RichTextBox1.Text.ToCharArray()
-        Dim m3 As Char = chararray(i - 1)
+        Dim ch As Char = chararray(i - 1)
         ' Asc gives the ASCII code for printable characters 32 to 126, which is what every Case
         ' below matches. Any other character, including a newline, matches no Case and leaves the
         ' keyboard with no highlight.
-        m = Asc(m3)
+        code = Asc(ch)
         ' Every Case uses the same colour, 186, 208, 246, so changing the highlight colour means
         ' changing each line. Upper and lower case share the base key: 'a' (97) and 'A' (65) both
         ' light Button29, and 'A' adds Button43.
-        Select Case m
+        Select Case code
             ' Bracket keys: '{' (123) lights Button54 plus Button19, the same base key as '[' (91)
             ' without Shift; braces, brackets and the bar/backslash pairs follow this pattern.
             Case 123

@@ -7,19 +7,19 @@ Partial Public Class Form8
     ''' image or cs2. The function is declared without an As clause, so it returns Object.
     ''' </summary>
     Private Function highlighter()
-        Dim x As Char
-        Dim ar As Char() = RichTextBox1.Text.ToCharArray
+        Dim ch As Char
+        Dim chars As Char() = RichTextBox1.Text.ToCharArray
         ' i is used as a zero-based index into the text and must lie from 0 to Length - 1. With
-        ' empty text, or with i at or past the end, ar(i) throws IndexOutOfRangeException before
+        ' empty text, or with i at or past the end, chars(i) throws IndexOutOfRangeException before
         ' anything on screen changes.
-        x = ar(i)
+        ch = chars(i)
         ' Asc gives the character code, and subtracting 32 moves space to 0, so each case value is
         ' a code minus 32. For example, 'a' (97) gives 65, 'A' (65) gives 33, '0' (48) gives 16
         ' and '~' (126) gives 94. Printable characters from space to '~' therefore span cases 0 to
         ' 94. A character outside that range matches no case: a line break (10) gives -22, a tab
         ' (9) gives -23, and non-ASCII letters also miss. For those, nothing is cleared or lit,
         ' and the previous highlight stays on screen.
-        Select Case Asc(x) - 32
+        Select Case Asc(ch) - 32
             ' A shifted character lights the same button as the unshifted character on that key.
             ' Here '{' (123) and '[' (91, at Case 59) both light Button19. A second button,
             ' Button54 or Button43, is lit with it as the Shift key. In shifted cases the hand

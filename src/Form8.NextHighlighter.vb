@@ -7,25 +7,25 @@ Partial Public Class Form8
     ''' declared type, so callers receive its result as Object.
     ''' </summary>
     Private Function nhighliter()
-        Dim chart As Char
+        Dim ch As Char
         ' ToCharArray builds a new array of the whole text on every call, so the cost of each
         ' highlight grows with the length of the text.
-        Dim c() As Char = RichTextBox1.Text.ToCharArray
+        Dim chars() As Char = RichTextBox1.Text.ToCharArray
         ' Once the last character is typed (i at the end) there is no key left to light.
-        If i >= c.Length Then Return 0
-        chart = c(i)
+        If i >= chars.Length Then Return 0
+        ch = chars(i)
 
-        Dim aye As Integer
+        Dim code As Integer
         ' Asc returns the character's code, which for printable ASCII is the plain ASCII value,
         ' e.g. "[" is 91.
-        aye = Asc(chart)
+        code = Asc(ch)
 
         ' Each case value is the character code minus 32, so Case N stands for the character with
         ' code N + 32. For example, "a" (97) is Case 65, a space (32) is Case 0 and "~" (126) is
         ' Case 94. Codes below 32, such as a tab or a line break, give negative values, and codes
         ' above 126 give values over 94. Neither matches any case, so no key is lit and the
         ' pictures are left as they were.
-        Select Case aye - 32
+        Select Case code - 32
             ' A shifted character and its unshifted partner on the same key light the same button.
             ' For example, "{" (Case 91) and "[" (Case 59) both use Button19, and the shifted one
             ' also lights Button54 or Button43 as Shift, so moving a key to another button means
@@ -350,7 +350,7 @@ Partial Public Class Form8
                 PictureBox2.Image = My.Resources.cs2
                 '31+32=63
             Case 0
-                If aye = 121 Or aye = 89 Or aye = 86 Or aye = 73 Or aye = 79 Or aye = 80 Or aye = 72 Or aye = 74 Or aye = 75 Or aye = 76 Or aye = 78 Or aye = 77 Or aye = 117 Or aye = 105 Or aye = 111 Or aye = 112 Or aye = 104 Or aye = 106 Or aye = 107 Or aye = 108 Or aye = 110 Or aye = 109 Then
+                If code = 121 Or code = 89 Or code = 86 Or code = 73 Or code = 79 Or code = 80 Or code = 72 Or code = 74 Or code = 75 Or code = 76 Or code = 78 Or code = 77 Or code = 117 Or code = 105 Or code = 111 Or code = 112 Or code = 104 Or code = 106 Or code = 107 Or code = 108 Or code = 110 Or code = 109 Then
 
 
                     PictureBox2.Image = My.Resources.right1

@@ -3,7 +3,8 @@ Partial Public Class Form9
 
     ''' <summary>
     ''' Position in RichTextBox1.Text, counted from 1, of the character that dehighlighter marks. It
-    ''' must be between 1 and the text length when dehighlighter runs, or reading ms(i - 1) throws.
+    ''' must be between 1 and the text length when dehighlighter runs, or reading chars(i - 1)
+    ''' throws.
     ''' </summary>
     Dim i As Integer
 
@@ -54,15 +55,15 @@ Partial Public Class Form9
         ' set here take effect over it.
         clearpicture()
 
-        Dim ks As Char
-        Dim ms As Char()
-        ms = RichTextBox1.Text.ToCharArray()
+        Dim ch As Char
+        Dim chars As Char()
+        chars = RichTextBox1.Text.ToCharArray()
         ' i counts from 1 but the array starts at 0, so i = 1 reads the first character.
-        ks = ms(i - 1)
-        Dim asd1 As Integer
+        ch = chars(i - 1)
+        Dim code As Integer
         ' Asc gives the character code. Codes 32 to 126 are the printable ASCII set, which the
         ' cases below cover.
-        asd1 = Asc(ks)
+        code = Asc(ch)
 
 
         ' Subtracting 32 maps the printable range to 0 to 94, so space becomes 0 and the case
@@ -70,7 +71,7 @@ Partial Public Class Form9
         ' character outside that range, such as a tab or line break (code 9 gives -23), matches no
         ' case, and no key is marked. Each value appears once; a duplicate Case value would never
         ' run, because Select Case stops at the first match.
-        Select Case asd1 - 32
+        Select Case code - 32
             ' "{" (123) and "[" (91, case 59) share Button19; the shifted one adds Button54. The
             ' two pairs that follow work the same way: "}" and "]" share Button18, and "|" and "\"
             ' share Button17.

@@ -7,20 +7,20 @@ Partial Public Class Form9
     ''' returns is 0.
     ''' </summary>
     Private Function nhighliter()
-        Dim rc As Char
-        Dim n As Char()
+        Dim ch As Char
+        Dim chars As Char()
         ' ToCharArray copies the whole text on every call. i lies between 0 and Text.Length - 1,
         ' or equals Text.Length once the last character is typed: then there is no key left to
         ' light.
-        n = RichTextBox1.Text.ToCharArray
-        If i = n.Length Then Return 0
-        rc = n(i)
+        chars = RichTextBox1.Text.ToCharArray
+        If i = chars.Length Then Return 0
+        ch = chars(i)
         ' Only codes 32 to 126 appear below. A tab, a line break or any other character matches no
         ' Case and leaves every picture and button as it was.
-        Dim aschcode As Integer = Asc(rc)
+        Dim code As Integer = Asc(ch)
         ' Select Case runs the first matching branch only. Each code is listed once, so a new Case
         ' for a code already listed would never run.
-        Select Case aschcode
+        Select Case code
             ' A shifted character lights the same button as its unshifted partner plus a Shift
             ' button. For example, "{" (123) and "[" (91) both light Button19, and only "{" adds
             ' Button54. Button54 always goes with left5 on PictureBox1, so the left little finger
@@ -461,7 +461,7 @@ Partial Public Class Form9
             ' Space lights Button55 and shows a thumb image, either right1 with cs1 or left1 with
             ' cs2.
             Case 32
-                If aschcode = 121 Or aschcode = 89 Or aschcode = 86 Or aschcode = 73 Or aschcode = 79 Or aschcode = 80 Or aschcode = 72 Or aschcode = 74 Or aschcode = 75 Or aschcode = 76 Or aschcode = 78 Or aschcode = 77 Or aschcode = 117 Or aschcode = 105 Or aschcode = 111 Or aschcode = 112 Or aschcode = 104 Or aschcode = 106 Or aschcode = 107 Or aschcode = 108 Or aschcode = 110 Or aschcode = 109 Then
+                If code = 121 Or code = 89 Or code = 86 Or code = 73 Or code = 79 Or code = 80 Or code = 72 Or code = 74 Or code = 75 Or code = 76 Or code = 78 Or code = 77 Or code = 117 Or code = 105 Or code = 111 Or code = 112 Or code = 104 Or code = 106 Or code = 107 Or code = 108 Or code = 110 Or code = 109 Then
 
                     PictureBox2.Image = My.Resources.right1
                     Button55.BackColor = Color.FromArgb(130, 244, 107)
