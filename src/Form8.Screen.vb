@@ -262,46 +262,46 @@ Partial Public Class Form8
     ''' </summary>
     Private Function result(ByVal key As Integer)
 
-        Dim s As String
-        Dim out As Integer
-        Dim outt As Integer
-        Dim outtt As Integer
+        Dim typedText As String
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
 
-        s = New String(typedChar)
+        typedText = New String(typedChar)
 
         ' Under five characters, or before the first second, no speed is worked out and the
         ' labels keep their old values.
-        If s.Length < 5 Or inc = 0 Then
-            out = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
 
         Else
 
             ' For 300 characters in 120 s, gross is 300 / 5 / 2 = 30.
-            out = s.Length / 5 / (inc / 60)
-            Label3.Text = out
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' Each error takes off one word (5 characters). With 3 errors, (300 - 15) / 5 / 2 =
             ' 28.5, which Integer rounding turns into 28.
-            outt = ((s.Length - key * 5) / 5) / (inc / 60)
+            net = ((typedText.Length - key * 5) / 5) / (inc / 60)
 
-            If outt < 0 Then
+            If net < 0 Then
                 Label5.Text = 0
 
             Else
-                Label5.Text = outt
+                Label5.Text = net
             End If
 
 
             ' Accuracy is net over gross. 28 / 30 * 100 = 93.3 is shown as 93. A gross speed of 0
             ' counts as 1 here, giving 0.
-            outtt = (outt / Math.Max(out, 1)) * 100
+            accuracy = (net / Math.Max(gross, 1)) * 100
 
-            If outtt < 0 Then
+            If accuracy < 0 Then
                 Label7.Text = 0
 
             Else
 
 
-                Label7.Text = outtt
+                Label7.Text = accuracy
             End If
 
         End If

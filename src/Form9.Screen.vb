@@ -191,34 +191,34 @@ Partial Public Class Form9
         Return typedChar.Length
     End Function
     Private Function result(ByVal key As String)
-        Dim wpm, speed, acc As Integer
-        Dim str1 As New String(typedChar)
+        Dim gross, net, accuracy As Integer
+        Dim typedText As New String(typedChar)
         ' Under five characters no labels are updated and the previous values stay on screen.
         ' Before the first tick (inc = 0) there is no elapsed time to divide by, so the labels
         ' wait too.
-        If str1.Length < 5 Or inc = 0 Then
-            wpm = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' inc counts timer ticks and is read as seconds, so inc / 60 is minutes.
-            wpm = str1.Length / 5 / (inc / 60)
-            Label3.Text = wpm
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' key is multiplied as a number of errors, each costing five characters. Example: 250
             ' characters, inc 120, key 2 gives gross 250 / 5 / 2 = 25 and net (250 - 10) / 5 / 2 =
             ' 24.
-            speed = ((str1.Length - key * 5) / 5) / (inc / 60)
-            If (speed < 0) Then
+            net = ((typedText.Length - key * 5) / 5) / (inc / 60)
+            If (net < 0) Then
                 Label5.Text = 0
             Else
-                Label5.Text = speed
+                Label5.Text = net
             End If
-            ' speed keeps its negative value even when Label5 shows 0, so accuracy can come out
+            ' net keeps its negative value even when Label5 shows 0, so accuracy can come out
             ' negative here and is clamped to 0 below. With the numbers above, 24 / 25 * 100 = 96.
             ' A gross speed rounded to 0 counts as 1 here, giving 0.
-            acc = (speed / Math.Max(wpm, 1)) * 100
-            If (acc < 0) Then
+            accuracy = (net / Math.Max(gross, 1)) * 100
+            If (accuracy < 0) Then
                 Label7.Text = 0
             Else
-                Label7.Text = acc
+                Label7.Text = accuracy
             End If
         End If
         Return 0
