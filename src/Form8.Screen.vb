@@ -46,13 +46,11 @@ Partial Public Class Form8
         ResizeThem()
 
 
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
-
         ' Whole minutes left after the current one. The seconds of the running minute are kept in
         ' count, so a 3-minute test shows 2 here while count runs down.
         time1 = timeLimit - 1
 
-        TargetDT = DateTime.Now.Add(ts)
+        TargetDT = DateTime.Now.Add(TimeSpan.FromMinutes(timeLimit))
 
         Control.CheckForIllegalCrossThreadCalls = False
 
@@ -62,29 +60,17 @@ Partial Public Class Form8
 
         TextBox1.Visible = False
 
-        Dim myText As String
-
-        myText = TextBox1.Text
-
         If check = True Then
 
-            Dim chars() As Char = myText
-
-            RichTextBox1.Text = myText
+            RichTextBox1.Text = TextBox1.Text
 
         Else
 
             ' Here TextBox1 holds a resource name rather than the passage, and the text is
             ' replaced by that resource's content.
-            TextBox1.Text = My.Resources.ResourceManager.GetObject(myText)
+            TextBox1.Text = My.Resources.ResourceManager.GetObject(TextBox1.Text)
 
-            Dim myText1 As String
-
-            myText1 = TextBox1.Text
-
-            Dim chars() As Char = myText1
-
-            RichTextBox1.Text = myText1
+            RichTextBox1.Text = TextBox1.Text
         End If
 
         highlighter()
@@ -276,46 +262,46 @@ Partial Public Class Form8
     ''' </summary>
     Private Function result(ByVal key As Integer)
 
-        Dim s As String
-        Dim out As Integer
-        Dim outt As Integer
-        Dim outtt As Integer
+        Dim typedText As String
+        Dim gross As Integer
+        Dim net As Integer
+        Dim accuracy As Integer
 
-        s = New String(typedChar)
+        typedText = New String(typedChar)
 
         ' Under five characters, or before the first second, no speed is worked out and the
         ' labels keep their old values.
-        If s.Length < 5 Or inc = 0 Then
-            out = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
 
         Else
 
             ' For 300 characters in 120 s, gross is 300 / 5 / 2 = 30.
-            out = s.Length / 5 / (inc / 60)
-            Label3.Text = out
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' Each error takes off one word (5 characters). With 3 errors, (300 - 15) / 5 / 2 =
             ' 28.5, which Integer rounding turns into 28.
-            outt = ((s.Length - key * 5) / 5) / (inc / 60)
+            net = ((typedText.Length - key * 5) / 5) / (inc / 60)
 
-            If outt < 0 Then
+            If net < 0 Then
                 Label5.Text = 0
 
             Else
-                Label5.Text = outt
+                Label5.Text = net
             End If
 
 
             ' Accuracy is net over gross. 28 / 30 * 100 = 93.3 is shown as 93. A gross speed of 0
             ' counts as 1 here, giving 0.
-            outtt = (outt / Math.Max(out, 1)) * 100
+            accuracy = (net / Math.Max(gross, 1)) * 100
 
-            If outtt < 0 Then
+            If accuracy < 0 Then
                 Label7.Text = 0
 
             Else
 
 
-                Label7.Text = outtt
+                Label7.Text = accuracy
             End If
 
         End If
@@ -705,7 +691,7 @@ Partial Public Class Form8
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        If ((count = 1)) Then
+        If (count = 1) Then
 
             time1 -= 1
 

@@ -10,11 +10,11 @@ Partial Public Class Form9
 
     End Sub
 
-    Private Sub Form8_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub Form9_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
 
     End Sub
 
-    Private Sub Form8_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form9_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim controlz As Control
         intX = Screen.PrimaryScreen.Bounds.Width
         intY = Screen.PrimaryScreen.Bounds.Height
@@ -34,9 +34,8 @@ Partial Public Class Form9
 
         ' timeLimit is in minutes; the labels start one minute below it because the seconds label
         ' counts down to the next minute.
-        Dim ts As TimeSpan = TimeSpan.FromMinutes(timeLimit)
         time1 = timeLimit - 1
-        TargetDT = DateTime.Now.Add(ts)
+        TargetDT = DateTime.Now.Add(TimeSpan.FromMinutes(timeLimit))
 
 
         Control.CheckForIllegalCrossThreadCalls = False
@@ -45,23 +44,15 @@ Partial Public Class Form9
         Me.FormBorderStyle = FormBorderStyle.None
         TextBox1.Visible = False
 
-        Dim s As String
-        s = TextBox1.Text()
-        Dim st As Char()
-        If (check) Then
+        If check Then
 
-            st = CType(s, Char())
-            RichTextBox1.Text = s
+            RichTextBox1.Text = TextBox1.Text
         Else
             ' In this branch TextBox1 holds a resource name, not the passage, and is overwritten
             ' with that resource's text. A missing resource gives Nothing, which becomes an empty
             ' passage.
-            TextBox1.Text = CStr(My.Resources.ResourceManager.GetObject(s))
-            Dim s1 As String
-            s1 = TextBox1.Text()
-            Dim st1 As Char()
-            st1 = CType(s1, Char())
-            RichTextBox1.Text = s1
+            TextBox1.Text = CStr(My.Resources.ResourceManager.GetObject(TextBox1.Text))
+            RichTextBox1.Text = TextBox1.Text
         End If
         highlighter()
         RichTextBox2.Focus()
@@ -118,11 +109,11 @@ Partial Public Class Form9
     ''' </summary>
     Private Sub ResizeThem()
         For i As Integer = 0 To CtlArray.Count - 1
-            If TypeOf (CtlArray(i)) Is MenuStrip Then
+            If TypeOf CtlArray(i) Is MenuStrip Then
 
-            ElseIf TypeOf (CtlArray(i)) Is Panel And Not (CtlArray(i).parent Is Me) Then
+            ElseIf TypeOf CtlArray(i) Is Panel And Not (CtlArray(i).parent Is Me) Then
 
-                If TypeOf (CtlArray(i)) Is Panel Then
+                If TypeOf CtlArray(i) Is Panel Then
                     CtlArray(i).width = CtlArray(i).width * Xratio + 1
                     CtlArray(i).left = CtlArray(i).left * Xratio
                     CtlArray(i).height = CtlArray(i).height * Yratio
@@ -141,7 +132,7 @@ Partial Public Class Form9
                 CtlArray(i).height = CtlArray(i).height * Yratio
                 CtlArray(i).top = CtlArray(i).top * Yratio
                 CtlArray(i).Font = New Font(CtlArray(i).Font.Name.ToString(), CtlArray(i).Font.Size * Yratio)
-                If (TypeOf (CtlArray(i)) Is Button) Then
+                If (TypeOf CtlArray(i) Is Button) Then
 
                     ' The bold font is built from the already scaled size plus one point.
                     ' Example: 10 pt with Yratio 1.2 becomes 12, then 13.
@@ -172,7 +163,7 @@ Partial Public Class Form9
     Function savetext(ByVal st As String)
         ' Returns the whole accumulated text, not just st.
         str = str + st
-        Return (str)
+        Return str
     End Function
     Private Sub enable()
 
@@ -197,37 +188,37 @@ Partial Public Class Form9
         ReDim Preserve typedChar(j)
         typedChar(j) = key
         j = j + 1
-        Return (typedChar.Length)
+        Return typedChar.Length
     End Function
     Private Function result(ByVal key As String)
-        Dim wpm, speed, acc As Integer
-        Dim str1 As New String(typedChar)
+        Dim gross, net, accuracy As Integer
+        Dim typedText As New String(typedChar)
         ' Under five characters no labels are updated and the previous values stay on screen.
         ' Before the first tick (inc = 0) there is no elapsed time to divide by, so the labels
         ' wait too.
-        If str1.Length < 5 Or inc = 0 Then
-            wpm = 1
+        If typedText.Length < 5 Or inc = 0 Then
+            gross = 1
         Else
             ' inc counts timer ticks and is read as seconds, so inc / 60 is minutes.
-            wpm = str1.Length / 5 / (inc / 60)
-            Label3.Text = wpm
+            gross = typedText.Length / 5 / (inc / 60)
+            Label3.Text = gross
             ' key is multiplied as a number of errors, each costing five characters. Example: 250
             ' characters, inc 120, key 2 gives gross 250 / 5 / 2 = 25 and net (250 - 10) / 5 / 2 =
             ' 24.
-            speed = ((str1.Length - key * 5) / 5) / (inc / 60)
-            If (speed < 0) Then
+            net = ((typedText.Length - key * 5) / 5) / (inc / 60)
+            If (net < 0) Then
                 Label5.Text = 0
             Else
-                Label5.Text = speed
+                Label5.Text = net
             End If
-            ' speed keeps its negative value even when Label5 shows 0, so accuracy can come out
+            ' net keeps its negative value even when Label5 shows 0, so accuracy can come out
             ' negative here and is clamped to 0 below. With the numbers above, 24 / 25 * 100 = 96.
             ' A gross speed rounded to 0 counts as 1 here, giving 0.
-            acc = (speed / Math.Max(wpm, 1)) * 100
-            If (acc < 0) Then
+            accuracy = (net / Math.Max(gross, 1)) * 100
+            If (accuracy < 0) Then
                 Label7.Text = 0
             Else
-                Label7.Text = acc
+                Label7.Text = accuracy
             End If
         End If
         Return 0
