@@ -174,7 +174,7 @@ Partial Public Class Form8
                 CtlArray(i).autosize = False
                 ' Zero is DockStyle.None. Autosize and docking are turned off so they cannot
                 ' override the scaled size and position set below.
-                CtlArray(i).dock = 0
+                CtlArray(i).dock = DockStyle.None
                 CtlArray(i).width = CtlArray(i).width * Xratio + 1
                 CtlArray(i).left = CtlArray(i).left * Xratio
                 CtlArray(i).height = CtlArray(i).height * Yratio
