@@ -29,21 +29,21 @@ Partial Public Class Form8
         Dim display As String = "You have typing problem in " + vbNewLine
         ' This local str hides the form-level str for the rest of the method.
         Dim str As String = New String(wrongchar) 'wrongchar keep track of wrong characters
-        Dim cd As String
+        Dim missedChars As String
         Dim srcstring As String
-        cd = ""
+        missedChars = ""
 
         cch = Len(str)
         percentage1 = 0
         For k = 1 To cch
             srcstring = Mid(str, k, 1) ' srcstring contains source string
             ' Collection.Add raises an error for a key already present, so only the first
-            ' occurrence of each character reaches cd. For example, "aba" gives "ab". Collection
-            ' keys ignore case, so the key is the character code: "aA" gives "aA".
+            ' occurrence of each character reaches missedChars. For example, "aba" gives "ab".
+            ' Collection keys ignore case, so the key is the character code: "aA" gives "aA".
             On Error Resume Next
             col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
-                cd = cd & srcstring
+                missedChars = missedChars & srcstring
             End If
             Err.Clear()
         Next
@@ -51,16 +51,16 @@ Partial Public Class Form8
 
         ' Comparing a String to Nothing treats it as "", so this shows only when at least one
         ' mistake was recorded.
-        If cd <> Nothing Then
-            MsgBox("You have problem in typing with these characters:- " + cd)
+        If missedChars <> Nothing Then
+            MsgBox("You have problem in typing with these characters:- " + missedChars)
         End If
-        For h As Integer = 0 To cd.Length - 1
-            CountOne = CountCharacter(str, CType(cd.Substring(h, 1), Char))
-            CountTwo = CountCharacter(RichTextBox1.Text, CType(cd.Substring(h, 1), Char))
+        For h As Integer = 0 To missedChars.Length - 1
+            CountOne = CountCharacter(str, CType(missedChars.Substring(h, 1), Char))
+            CountTwo = CountCharacter(RichTextBox1.Text, CType(missedChars.Substring(h, 1), Char))
             ' Share of this character's occurrences in the source text that were mistyped. For
             ' example, 3 misses of "e" against 12 in the source gives 25.
             percentage1 = CType((CountOne / CountTwo) * 100, Integer)
-            display = display & cd.Substring(h, 1) & "=" & percentage1 & "% " & vbNewLine
+            display = display & missedChars.Substring(h, 1) & "=" & percentage1 & "% " & vbNewLine
 
         Next
         MsgBox(display)
@@ -75,9 +75,9 @@ Partial Public Class Form8
         Dim percentage1 As Integer
         Dim display As String = "You have typing problem in " + vbNewLine
         Dim str As String = New String(wrongchar) 'wrongchar keep track of wrong characters
-        Dim cd As String
+        Dim missedChars As String
         Dim srcstring As String
-        cd = ""
+        missedChars = ""
 
         cch = Len(str)
         percentage1 = 0
@@ -88,20 +88,20 @@ Partial Public Class Form8
             On Error Resume Next
             col.Add(srcstring, CStr(AscW(srcstring)))
             If Err.Number = 0 Then
-                cd = cd & srcstring
+                missedChars = missedChars & srcstring
             End If
             Err.Clear()
         Next
 
 
-        If cd <> Nothing Then
-            MsgBox("You have problem in typing with these characters:- " + cd)
+        If missedChars <> Nothing Then
+            MsgBox("You have problem in typing with these characters:- " + missedChars)
         End If
-        For h As Integer = 0 To cd.Length - 1
-            CountOne = CountCharacter(str, CType(cd.Substring(h, 1), Char))
-            CountTwo = CountCharacter(RichTextBox1.Text, CType(cd.Substring(h, 1), Char))
+        For h As Integer = 0 To missedChars.Length - 1
+            CountOne = CountCharacter(str, CType(missedChars.Substring(h, 1), Char))
+            CountTwo = CountCharacter(RichTextBox1.Text, CType(missedChars.Substring(h, 1), Char))
             percentage1 = CType((CountOne / CountTwo) * 100, Integer)
-            display = display & cd.Substring(h, 1) & "=" & percentage1 & "% " & vbNewLine
+            display = display & missedChars.Substring(h, 1) & "=" & percentage1 & "% " & vbNewLine
 
         Next
         MsgBox(display)

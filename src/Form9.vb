@@ -79,15 +79,15 @@ Partial Public Class Form9
     ''' </summary>
     Sub difficulty()
         Dim misses As String = New String(wrongchar)
-        Dim cd As String = ""
+        Dim missedChars As String = ""
         For Each ch As Char In misses
-            If cd.IndexOf(ch) < 0 Then cd = cd & ch
+            If missedChars.IndexOf(ch) < 0 Then missedChars = missedChars & ch
         Next
-        If cd <> "" Then
-            MsgBox("You have problem in typing with these characters:- " + cd)
+        If missedChars <> "" Then
+            MsgBox("You have problem in typing with these characters:- " + missedChars)
         End If
         Dim display As String = "You have typing problem in " + vbNewLine
-        For Each ch As Char In cd
+        For Each ch As Char In missedChars
             display = display & ch & "=" & CInt(CountCharacter(misses, ch) / CountCharacter(RichTextBox1.Text, ch) * 100) & "% " & vbNewLine
         Next
         MsgBox(display)
